@@ -94,7 +94,7 @@ Partial Public Class AG3C_harmonic
                         mesg &= String.Format("{0:X2} ", read_byte)
                     Next
 
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), mesg)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), mesg)
                 End If
 
             End If
@@ -113,7 +113,7 @@ Partial Public Class AG3C_harmonic
                         mesg &= String.Format("{0:X2} ", read_byte)
                     Next
 
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), mesg)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), mesg)
                 End If
 
 
@@ -137,7 +137,7 @@ Partial Public Class AG3C_harmonic
                         mesg &= String.Format("{0:X2} ", read_byte)
                     Next
 
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), mesg)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), mesg)
                 End If
 
             End If
@@ -220,7 +220,7 @@ Partial Public Class AG3C_harmonic
                         mesg &= String.Format("{0:X2} ", read_byte)
                     Next
 
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), mesg)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), mesg)
                 End If
 
             End If

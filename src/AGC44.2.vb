@@ -34,6 +34,7 @@ Partial Public Class AGC44
     Dim A_NKVARH(12) As ULong
 
     Private RecieveRefresh As RecieveRefreshMethodDelegate = AddressOf RecieveRefreshMethod
+    Public Delegate Sub RecieveRefreshMethodDelegate(ByVal text As String)
 
     Public Sub New()
         InitializeComponent()

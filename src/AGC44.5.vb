@@ -80,7 +80,7 @@ Partial Public Class AGC44
                     Next
                     ' DataReceived runs off the UI thread, so the text box is updated through
                     ' Invoke, which waits for the UI thread.
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), Myarraystring)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), Myarraystring)
                 End If
             End If
         ElseIf flay_receive_static = 1 Then
@@ -101,7 +101,7 @@ Partial Public Class AGC44
                     For Each data_port In port_array
                         port_sts_string &= [String].Format("{0:X2} ", data_port)
                     Next
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), port_sts_string)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), port_sts_string)
                 End If
             End If
         ElseIf flay_receive_static = 10 Then
@@ -137,7 +137,7 @@ Partial Public Class AGC44
                     For Each data_port In port_send_array
                         port_send_string &= [String].Format("{0:X2} ", data_port)
                     Next
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), port_send_string)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), port_send_string)
                 End If
             End If
         ElseIf flay_receive_static = 11 Then
@@ -210,7 +210,7 @@ Partial Public Class AGC44
                     For Each data_port In port_send_array
                         port_send_string &= [String].Format("{0:X2} ", data_port)
                     Next
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), port_send_string)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), port_send_string)
                 End If
             End If
         End If

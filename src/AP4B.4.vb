@@ -119,7 +119,7 @@ Partial Public Class AP4B
                     Next
                     ' Invoke marshals the text to the UI thread and waits until RecieveRefresh has
                     ' run there.
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), New Object() {MyString})
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), New Object() {MyString})
                 End If
                 Exit Sub
             End If
@@ -146,7 +146,7 @@ Partial Public Class AP4B
                     For Each receive_byte In ReceivedData
                         MyString += String.Format("{0:X2} ", receive_byte)
                     Next
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), New Object() {MyString})
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), New Object() {MyString})
                 End If
             End If
         End If

@@ -202,12 +202,4 @@ Partial Public Class DUL24X_V2
     Dim flay_receive_arer As Byte
 
 
-    ''' <summary>
-    ''' SerialPort1 raises DataReceived on a secondary thread, and Windows Forms controls may only
-    ''' be touched on the thread that created them. A delegate of this shape can be handed to
-    ''' Control.Invoke or BeginInvoke with the received string, so the text update runs on the UI
-    ''' thread. Changing its parameter list means changing every Invoke call that passes arguments
-    ''' for it.
-    ''' </summary>
-    Public Delegate Sub RecieveRefreshMethodDelegate(ByVal receiveStr As String)
 End Class

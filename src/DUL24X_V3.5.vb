@@ -49,7 +49,7 @@ Partial Public Class DUL24X_V3
                     For Each revdata In readBuffer
                         mystring = mystring & String.Format("{0:X2} ", revdata)
                     Next
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), New Object() {mystring})
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), New Object() {mystring})
                 End If
             End If
         ElseIf flay_receive_static = 1 Then
@@ -67,7 +67,7 @@ Partial Public Class DUL24X_V3
                     For Each revdata In readBuffer
                         mystring = mystring & String.Format("{0:X2} ", revdata)
                     Next
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), New Object() {mystring})
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), New Object() {mystring})
                 End If
             End If
         ElseIf flay_receive_static = 2 Then
@@ -89,7 +89,7 @@ Partial Public Class DUL24X_V3
                     For Each revdata In readBuffer
                         mystring = mystring & String.Format("{0:X2} ", revdata)
                     Next
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), New Object() {mystring})
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), New Object() {mystring})
                 End If
             End If
         ElseIf flay_receive_static = 3 Then
@@ -177,7 +177,7 @@ Partial Public Class DUL24X_V3
                     For Each revdata In readBuffer
                         mystring = mystring & String.Format("{0:X2} ", revdata)
                     Next
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), New Object() {mystring})
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), New Object() {mystring})
                 End If
             End If
 

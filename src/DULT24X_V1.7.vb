@@ -50,7 +50,7 @@ Partial Public Class DULT24X_V1
                     Next
                     ' Invoke blocks this thread until the UI thread has shown the hex dump, which
                     ' is two hex digits and a space per byte, including after the last one.
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf Me.RecieveRefresh), tempstring)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf Me.RecieveRefreshMethod), tempstring)
                 End If
             End If
         ElseIf flay_receive_static = 1 Then  '界面密码修改
@@ -65,7 +65,7 @@ Partial Public Class DULT24X_V1
                     For Each temp_byte In temp_byte_array
                         tempstring = tempstring & String.Format("{0:X2} ", temp_byte)
                     Next
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf Me.RecieveRefresh), tempstring)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf Me.RecieveRefreshMethod), tempstring)
                 End If
             End If
         ElseIf flay_receive_static = 2 Then  '画谐波
@@ -85,7 +85,7 @@ Partial Public Class DULT24X_V1
                     For Each temp_byte In temp_byte_array
                         tempstring = tempstring & String.Format("{0:X2} ", temp_byte)
                     Next
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf Me.RecieveRefresh), tempstring)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf Me.RecieveRefreshMethod), tempstring)
                 End If
             End If
         ElseIf flay_receive_static = 3 Then    '幅角
@@ -166,7 +166,7 @@ Partial Public Class DULT24X_V1
                     For Each temp_byte In temp_byte_array
                         tempstring = tempstring & String.Format("{0:X2} ", temp_byte)
                     Next
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf Me.RecieveRefresh), tempstring)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf Me.RecieveRefreshMethod), tempstring)
                 End If
             End If
 

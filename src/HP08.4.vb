@@ -95,7 +95,7 @@ Partial Public Class HP08
                     Next
                     ' DataReceived runs on a port worker thread, so the hex dump reaches the text
                     ' box through Invoke, which waits for the UI thread.
-                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), New Object() {ShowData})
+                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), New Object() {ShowData})
                 End If
                 Exit Sub
             End If
@@ -113,7 +113,7 @@ Partial Public Class HP08
                     For Each sda As Byte In ReceiveData
                         ShowData = ShowData & String.Format("{0:X2} ", sda)
                     Next
-                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), New Object() {ShowData})
+                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), New Object() {ShowData})
                 End If
                 Exit Sub
             End If
@@ -164,7 +164,7 @@ Partial Public Class HP08
                     For Each sda As Byte In ReceiveData
                         ShowData = ShowData & String.Format("{0:X2} ", sda)
                     Next
-                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), New Object() {ShowData})
+                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), New Object() {ShowData})
                 End If
                 Exit Sub
             End If
@@ -249,7 +249,7 @@ Partial Public Class HP08
                     For Each sda As Byte In ReceiveData
                         ShowData = ShowData & String.Format("{0:X2} ", sda)
                     Next
-                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), New Object() {ShowData})
+                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), New Object() {ShowData})
                 End If
                 Exit Sub
             End If

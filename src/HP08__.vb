@@ -106,11 +106,5 @@ Partial Public Class HP08
     ''' </summary>
     Private flay_receive_error As Byte
     Private flay_receive_arer As Byte
-    ''' <summary>
-    ''' SerialPort raises DataReceived on a worker thread, not the UI thread, so controls on this
-    ''' form must not be touched there directly. A parameterless delegate like this one is the shape
-    ''' Control.Invoke and BeginInvoke accept for handing such work back to the UI thread.
-    ''' </summary>
-    Private Delegate Sub RecieveRefreshMethodDelegate()
 
 End Class

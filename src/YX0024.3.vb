@@ -77,7 +77,7 @@ Partial Public Class YX0024
 
                     ' This event runs off the UI thread, so the text box is updated through
                     ' Invoke.
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), str)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), str)
 
                 End If
 
@@ -111,7 +111,7 @@ Partial Public Class YX0024
                         str = str + String.Format("{0:X2} ", ss)
                     Next
 
-                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), str)
+                    TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), str)
 
                 End If
 

@@ -110,7 +110,7 @@ Partial Public Class ZP08
                     Next
                     ' DataReceived runs off the UI thread, so the text box is updated through
                     ' Invoke.
-                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), str1)
+                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), str1)
                 Else
                 End If
             Else
@@ -130,7 +130,7 @@ Partial Public Class ZP08
                     For Each num_data In a_byte
                         str = str & String.Format("{0:X2} ", num_data)
                     Next
-                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), str)
+                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), str)
                 End If
             Else
 
@@ -154,7 +154,7 @@ Partial Public Class ZP08
                     For Each num_data3 In a_byte3
                         str3 = str3 & String.Format("{0:X2} ", num_data3)
                     Next
-                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), str3)
+                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), str3)
                 Else
                 End If
             Else
@@ -240,7 +240,7 @@ Partial Public Class ZP08
                     For Each num_data4 In a_byte4
                         str4 = str4 & String.Format("{0:X2} ", num_data4)
                     Next
-                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefresh), str4)
+                    Me.TextBoxRecieve.Invoke(New RecieveRefreshMethodDelegate(AddressOf RecieveRefreshMethod), str4)
                 Else
                 End If
 

@@ -1,0 +1,4 @@
+Partial Class AG4C
+    Private Sub InitializeComponent()
+    End Sub
+End Class

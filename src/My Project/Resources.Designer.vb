@@ -1,0 +1,23 @@
+Namespace My.Resources
+    ''' <summary>
+    ''' The program's own images (Resources.resx).
+    ''' </summary>
+    Friend Module Resources
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If resourceMan Is Nothing Then
+                    resourceMan = New Global.System.Resources.ResourceManager("WindowsApplication1.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property 登录框() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("登录框"), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
