@@ -137,6 +137,7 @@ errhand:
         My.Forms.frmmain.ListView1.Clear()
         select_produce_name = ""
         select_addr_value = 0
+        produce_name = ""
         ' Clear the ListView control.
         My.Forms.frmmain.ListView1.Clear()
 

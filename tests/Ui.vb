@@ -1,0 +1,185 @@
+Imports System.Runtime.ExceptionServices
+
+''' <summary>
+''' Test helper. Runs test bodies on one thread with a message loop, as the program runs (its
+''' default form instances belong to one thread); links the program to the device stand-in on a
+''' pty pair with the launcher's DataReceived raiser; answers message boxes as a user would.
+''' </summary>
+Public Module Ui
+    Public Device As ModbusDevice
+    ''' <summary>The program's end of the pty pair.</summary>
+    Public PortName As String
+    ''' <summary>Texts of the message boxes answered, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The button the next message boxes are answered with.</summary>
+    Public Answer As DialogResult = DialogResult.Yes
+    Private pump As Control
+
+    ''' <summary>The program's default form instances (My.Forms) of the UI thread.</summary>
+    Friend ReadOnly Property Forms As WindowsApplication1.My.MyProject.MyForms
+        Get
+            Return WindowsApplication1.My.MyProject.Forms
+        End Get
+    End Property
+    Private ReadOnly startLock As New Object()
+
+    Private Sub Start()
+        SyncLock startLock
+            If pump IsNot Nothing Then Return
+            Dim folder As String = Path.Combine(Path.GetTempPath(), "modbus-" & Process.GetCurrentProcess().Id)
+            Directory.CreateDirectory(folder)
+            PortName = Path.Combine(folder, "program")
+            Dim socat As Process = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & PortName & " pty,raw,echo=0,link=" & folder & "/device") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() socat.Kill()
+            Do Until File.Exists(folder & "/device")
+                Thread.Sleep(20)
+            Loop
+            Dim data As String = AppDomain.CurrentDomain.BaseDirectory
+            Do Until File.Exists(Path.Combine(data, "stubs", "devices.txt"))
+                data = Path.GetDirectoryName(data.TrimEnd("/"c))
+            Loop
+            Device = New ModbusDevice()
+            Device.Load(Path.Combine(data, "stubs", "devices.txt"))
+            Dim serve As New Thread(Sub() Device.Serve(folder & "/device"))
+            serve.IsBackground = True
+            serve.Start()
+            Launcher.StartRaiser()
+
+            Dim ready As New ManualResetEvent(False)
+            Dim ui As New Thread(Sub()
+                                     pump = New Control()
+                                     pump.CreateControl()
+                                     Dim watcher As New System.Windows.Forms.Timer With {.Interval = 50}
+                                     AddHandler watcher.Tick, AddressOf AnswerMessageBoxes
+                                     watcher.Start()
+                                     ready.Set()
+                                     Application.Run()
+                                 End Sub)
+            ui.SetApartmentState(ApartmentState.STA)
+            ui.IsBackground = True
+            ui.Start()
+            ready.WaitOne()
+        End SyncLock
+    End Sub
+
+    ''' <summary>Runs body on the UI thread and rethrows what it throws.</summary>
+    Public Sub Run(ByVal body As Action)
+        Start()
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim done As New ManualResetEvent(False)
+        pump.BeginInvoke(New MethodInvoker(Sub()
+                                               Try
+                                                   Messages.Clear()
+                                                   Answer = DialogResult.Yes
+                                                   ' The port as frmcomm's 打开串口 leaves it.
+                                                   com_partname = PortName
+                                                   com_baud = 9600
+                                                   com_Parity = 0
+                                                   com_databit = 8
+                                                   com_stopbit = 1
+                                                   body()
+                                               Catch ex As Exception
+                                                   failure = ExceptionDispatchInfo.Capture(ex)
+                                               Finally
+                                                   done.Set()
+                                               End Try
+                                           End Sub))
+        If Not done.WaitOne(180000) Then Throw New TimeoutException("the UI thread did not finish")
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>Keeps the message loop going until condition holds; False after ms.</summary>
+    Public Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal ms As Integer = 5000) As Boolean
+        Dim clock As Stopwatch = Stopwatch.StartNew()
+        Do Until condition()
+            If clock.ElapsedMilliseconds > ms Then Return False
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>Keeps the message loop going for ms.</summary>
+    Public Sub Idle(ByVal ms As Integer)
+        WaitFor(Function() False, ms)
+    End Sub
+
+    ''' <summary>
+    ''' Calls open, which shows a modal form, runs body inside that form's loop once it is shown,
+    ''' then closes every form body left open. Returns the form, or Nothing if none was shown.
+    ''' </summary>
+    Public Function Modal(ByVal open As Action, ByVal body As Action(Of Form)) As Form
+        Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+        Dim shown As Form = Nothing
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   shown = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f) AndAlso f.GetType().Name <> "MessageBoxForm")
+                                   If shown Is Nothing Then Return
+                                   timer.Stop()
+                                   Try
+                                       body(shown)
+                                   Catch ex As Exception
+                                       failure = ExceptionDispatchInfo.Capture(ex)
+                                   End Try
+                                   For Each form As Form In Application.OpenForms.Cast(Of Form)().Except(before).Reverse().ToArray()
+                                       form.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        open()
+        timer.Dispose()
+        If failure IsNot Nothing Then failure.Throw()
+        Return shown
+    End Function
+
+    ''' <summary>
+    ''' Starts the program's main window once, as the program does: frmmain's Load shows the port
+    ''' dialog, which is closed, and sets the user lock.
+    ''' </summary>
+    Public Sub StartProgram()
+        If Forms.frmmain.Visible Then Return
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   If Not Forms.frmcomm.Visible Then Return
+                                   timer.Stop()
+                                   Forms.frmcomm.Close()
+                               End Sub
+        timer.Start()
+        Forms.frmmain.Show()
+        timer.Dispose()
+        Assert.True(flay_clat_static)
+    End Sub
+
+    ''' <summary>
+    ''' Searches one address through frmcomm's own controls, as the port dialog does, and selects
+    ''' the module found in frmmain's list.
+    ''' </summary>
+    Public Sub Find(ByVal address As Integer)
+        StartProgram()
+        Dim comm As frmcomm = Forms.frmcomm
+        comm.Show()
+        comm.LinkLabel_COM.Text = PortName
+        comm.LinkLabel_bps.Text = "9600"
+        comm.Label_databit.Text = "8"
+        comm.Label_stopbit.Text = "1"
+        com_parity_value = 0
+        comm.TextBox1.Text = address.ToString()
+        comm.TextBox2.Text = address.ToString()
+        Answer = DialogResult.Yes
+        comm.start_find.PerformClick()
+        Assert.True(WaitFor(Function() comm.IsDisposed, 5000), "the search did not end")
+        Dim list As ListView = Forms.frmmain.ListView1
+        Assert.Equal(address.ToString(), list.Items(0).Text)
+        list.Items(0).Selected = True
+    End Sub
+
+    Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If form.GetType().Name = "MessageBoxForm" AndAlso form.Visible Then
+                Messages.Add(CStr(form.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)))
+                form.DialogResult = Answer
+            End If
+        Next
+    End Sub
+End Module
