@@ -765,6 +765,8 @@ ErrorHandler:
 
             Case "YX0024"
                 YX0024.ShowDialog()
+            Case "AP4B"
+                AP4B.ShowDialog()
 
             Case ""
                 AG4C_harmonic_V2.ShowDialog()
