@@ -26,14 +26,9 @@ Public Module Ui
     Private Sub Start()
         SyncLock startLock
             If pump IsNot Nothing Then Return
-            Dim folder As String = Path.Combine(Path.GetTempPath(), "modbus-" & Process.GetCurrentProcess().Id)
-            Directory.CreateDirectory(folder)
+            ' The start script links the pty pair (stubs/start test).
+            Dim folder As String = Environment.GetEnvironmentVariable("MODBUS_LINK")
             PortName = Path.Combine(folder, "program")
-            Dim socat As Process = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & PortName & " pty,raw,echo=0,link=" & folder & "/device") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() socat.Kill()
-            Do Until File.Exists(folder & "/device")
-                Thread.Sleep(20)
-            Loop
             Dim data As String = AppDomain.CurrentDomain.BaseDirectory
             Do Until File.Exists(Path.Combine(data, "stubs", "devices.txt"))
                 data = Path.GetDirectoryName(data.TrimEnd("/"c))
