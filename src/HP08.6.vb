@@ -117,8 +117,8 @@ ERR_PROC:
         On Error GoTo ERR_PROC
         Dim crc As Integer
         Dim k1(5) As Byte
-        TimeDelay(autosend_time)
         Timer1.Enabled = False
+        TimeDelay(autosend_time)
         TextBoxRecieve.Text = ""
         send_mima_progarm()
         Dim jqpb As Integer
@@ -138,8 +138,8 @@ ERR_PROC:
         k1(6) = crc Mod 256
         k1(7) = crc \ 256
         SerialPort1.Write(k1, 0, 8)
-        Timer1.Enabled = True
 ERR_PROC:
+        Timer1.Enabled = True
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click

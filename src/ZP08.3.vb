@@ -289,7 +289,21 @@ Partial Public Class ZP08
             ' example, a raw 36,000,000 with ranges 10 and 1 gives 36,000,000 * 10 / 3,600,000 =
             ' 100.0. The format is always one decimal place, whatever the range band.
             TextBox_FKWH1.Text = Format(FKWH(0) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_FKWH2.Text = Format(FKWH(1) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_FKWH3.Text = Format(FKWH(2) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_FKWH4.Text = Format(FKWH(3) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_FKWH5.Text = Format(FKWH(4) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_FKWH6.Text = Format(FKWH(5) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_FKWH7.Text = Format(FKWH(6) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
             TextBox_FKWH8.Text = Format(FKWH(7) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_NKWH1.Text = Format(NKWH(0) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_NKWH2.Text = Format(NKWH(1) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_NKWH3.Text = Format(NKWH(2) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_NKWH4.Text = Format(NKWH(3) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_NKWH5.Text = Format(NKWH(4) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_NKWH6.Text = Format(NKWH(5) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_NKWH7.Text = Format(NKWH(6) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
+            TextBox_NKWH8.Text = Format(NKWH(7) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / (3600 * 1000), "0.0")
 
 
             ' calt_count sets a statistics window of calt_all_count frames. Frames 1 to

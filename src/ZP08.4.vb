@@ -71,6 +71,7 @@ Partial Public Class ZP08
                         P_array(l - 16) = CInt(a_byte1(3 + 2 * l)) * 256 + CInt(a_byte1(4 + 2 * l))
                         vi_array(l) = P_array(l - 16)
                         If P_array(l - 16) > 32767 Then
+                            P_array(l - 16) = 0 - (65536 - P_array(l - 16))
                         End If
                     Next
                     For o = 24 To 39
