@@ -322,8 +322,8 @@ err_:
             Me.Width = 949
             Me.Height = 358
             TabControl1.Height = 328
-            ' Tab 1 switches to mode 2 but leaves Timer1 as it was.
             flay_receive_static = 2 '普通采集
+            Timer1.Enabled = True
         ElseIf TabControl1.SelectedIndex = 2 Then
             Me.Width = 949
             Me.Height = 588

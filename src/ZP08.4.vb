@@ -322,6 +322,7 @@ tagerror:
             Me.Height = 358
             TabControl1.Height = 328
             flay_receive_static = 2
+            Timer1.Enabled = True
         ElseIf TabControl1.SelectedIndex = 2 Then
             Me.Width = 1191
             Me.Height = 588

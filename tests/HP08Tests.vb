@@ -2,13 +2,15 @@
 ''' The DC collector screens: HP08 (models HP08 and ZP08, modules 7 and 8) and ZP08 (model 4408,
 ''' module 9), opened from the search as the program does, polling the device stand-in.
 ''' Ranges from the search are 250 V and 5 A, so V = raw/40, I = raw/2000, P = raw/8 and
-''' kWh = raw/2880.
+''' kWh = raw/2880. The program keeps a screen's default instance between openings (and Load
+''' hides Button1 under the lock for good), so each test starts from a new one.
 ''' </summary>
 Public Class HP08Tests
     <Fact>
     Public Sub HP08ShowsTheReadingsOfBothPolls()
         Ui.Run(Sub()
                    Ui.Find(7)
+                   Ui.Forms.HP08 = Nothing
                    Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
                             Sub(form)
                                 Dim screen = DirectCast(form, HP08)
@@ -27,6 +29,7 @@ Public Class HP08Tests
     Public Sub ZP08ShowsEveryEnergyNegativePowerAndFrequency()
         Ui.Run(Sub()
                    Ui.Find(9)
+                   Ui.Forms.ZP08 = Nothing
                    Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
                             Sub(form)
                                 Dim screen = DirectCast(form, ZP08)
@@ -45,6 +48,7 @@ Public Class HP08Tests
     Public Sub ZeroMaskWritesTheValueAndPollingGoesOnWhenTheBoxIsCancelled()
         Ui.Run(Sub()
                    Ui.Find(7)
+                   Ui.Forms.HP08 = Nothing
                    Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
                             Sub(form)
                                 Dim screen = DirectCast(form, HP08)
@@ -62,9 +66,10 @@ Public Class HP08Tests
     End Sub
 
     <Fact>
-    Public Sub ZeroCalibrationGoesOutInDebugModeBehindTheLock()
+    Public Sub ZeroCalibrationInDebugModeBehindTheLockThenTheFrequencyTabPolls()
         Ui.Run(Sub()
                    Ui.Find(9)
+                   Ui.Forms.ZP08 = Nothing
                    flay_clat_static = False
                    Try
                        Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
@@ -74,6 +79,8 @@ Public Class HP08Tests
                                     Assert.Contains(Requests(), Function(r) r.StartsWith("09 06 00 CE 12 34 "))
                                     screen.Button_zero.PerformClick()
                                     Assert.True(Ui.WaitFor(Function() screen.TextBoxRecieve.Text.Contains("09 CE C0 00 00 00 "), 2000))
+                                    screen.TabControl1.SelectedIndex = 1
+                                    Assert.True(Ui.WaitFor(Function() screen.TextBox_F1.Text = "50.0", 2000), "the frequency tab stays silent after debug mode")
                                 End Sub)
                    Finally
                        flay_clat_static = True
