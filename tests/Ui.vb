@@ -101,7 +101,7 @@ Public Module Ui
 
     ''' <summary>
     ''' Calls open, which shows a modal form, runs body inside that form's loop once it is shown,
-    ''' then closes every form body left open. Returns the form, or Nothing if none was shown.
+    ''' then closes every form body left open and disposes the dialog. Returns it, or Nothing if none was shown.
     ''' </summary>
     Public Function Modal(ByVal open As Action, ByVal body As Action(Of Form)) As Form
         Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
@@ -124,6 +124,8 @@ Public Module Ui
         timer.Start()
         open()
         timer.Dispose()
+        ' A closed dialog stays as My.Forms' instance; the next test gets a new one.
+        If shown IsNot Nothing Then shown.Dispose()
         If failure IsNot Nothing Then failure.Throw()
         Return shown
     End Function
