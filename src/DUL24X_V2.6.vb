@@ -216,10 +216,10 @@ Partial Public Class DUL24X_V2
         Label_F24.Visible = False
         TextBox_F24.Visible = False
 
-        ' Only counts 0 to 6 and the even counts 8 to 24 have a branch. Any other value, such as
-        ' 7, 9, 25 or a negative number, matches nothing and leaves every channel hidden. Count 0
-        ' shows voltage channel 1 alone, with no frequency field. Any other handled count n shows
-        ' voltage channels 1 to n, each with the frequency field of the same number.
+        ' Counts 0 to 24 have a branch; the odd counts from 7 to 23 share the last one. Any other
+        ' value, such as 25 or a negative number, matches nothing and leaves every channel hidden.
+        ' Count 0 shows voltage channel 1 alone, with no frequency field. Any other handled count n
+        ' shows voltage channels 1 to n, each with the frequency field of the same number.
         If flay_v_i = 0 Then
             Label_vi1.Visible = True
             TextBox_VI1.Visible = True
@@ -901,6 +901,13 @@ Partial Public Class DUL24X_V2
             TextBox_F23.Visible = True
             Label_F24.Visible = True
             TextBox_F24.Visible = True
+        ElseIf flay_v_i > 6 And flay_v_i < 24 Then
+            For k As Integer = 1 To flay_v_i
+                Controls.Find("Label_vi" & k, True)(0).Visible = True
+                Controls.Find("TextBox_VI" & k, True)(0).Visible = True
+                Controls.Find("Label_F" & k, True)(0).Visible = True
+                Controls.Find("TextBox_F" & k, True)(0).Visible = True
+            Next
         End If
         ' Each maximum starts at the bottom of its range and each minimum at the top, so the first
         ' sample replaces both. Current and voltage maxima start at 0, so a negative reading of

@@ -83,6 +83,8 @@ Partial Public Class DUL24X_V5
 
         TextBox_v_channl.Text = select_v_channal
         TextBox_i_channl.Text = select_i_channal
+        v_channal = select_v_channal
+        i_channal = select_i_channal
 
 
         ' The box shows the same value the timer starts with; CheckBox_sendtime later overrides
