@@ -122,14 +122,14 @@ Partial Public Class AJ3220
                     If (Q_array(2) > 32767) Then
                         Q_array(2) = 0 - (65536 - Q_array(2))
                     End If
-                    ' S_array(2) is register 29 (bytes 61, 62); register 30 at bytes 63 and 64 is
-                    ' not parsed.
+                    ' S_array(2) is register 29 (bytes 61, 62); S_ALL is register 30 (bytes 63, 64).
                     S_array(0) = readBuffer(3 + 2 * i) * 256 + readBuffer(4 + 2 * i)
                     i = i + 1
                     S_array(1) = readBuffer(3 + 2 * i) * 256 + readBuffer(4 + 2 * i)
                     i = i + 1
                     S_array(2) = readBuffer(3 + 2 * i) * 256 + readBuffer(4 + 2 * i)
                     i = i + 1
+                    S_ALL = readBuffer(3 + 2 * i) * 256 + readBuffer(4 + 2 * i)
                     If (S_ALL > 32767) Then
                         S_ALL = S_ALL - 65536
                     End If

@@ -38,7 +38,7 @@ Partial Public Class AP32
             max_count = 0
             ' Register n sits high byte first at buff(3 + 2n) and buff(4 + 2n), so register 0 is
             ' bytes 3-4 and register 29 is bytes 61-62. Order: 0-2 voltage, 3-5 current, 6
-            ' frequency, 7-9 P, 10-12 PF, 13-15 totals, 16-23 energy, 24-26 Q, 27-29 S.
+            ' frequency, 7-9 P, 10-12 PF, 13-15 totals, 16-23 energy, 24-26 Q, 27-29 S, 30 total S.
             V_array(0) = 256 * buff(3 + 2 * max_count) + buff(4 + 2 * max_count)
             max_count = max_count + 1
             V_array(1) = 256 * buff(3 + 2 * max_count) + buff(4 + 2 * max_count)
@@ -139,7 +139,7 @@ Partial Public Class AP32
             max_count = max_count + 1
             S_array(2) = 256 * buff(3 + 2 * max_count) + buff(4 + 2 * max_count)
             max_count = max_count + 1
-
+            S_ALL = 256 * buff(3 + 2 * max_count) + buff(4 + 2 * max_count)
             If S_ALL > 32767 Then
                 S_ALL = S_ALL - 65536
             End If
