@@ -90,7 +90,6 @@ Public Class PowerTests
                             Assert.True(Sent("0D 03 00 0A 00 1A E4 CF"))
 
                             ' 通讯检验: entering the tab and 清空计数 both restart the counts; polling goes on.
-                            Focus(screen)
                             screen.TabControl1.SelectedIndex = 2
                             Assert.Equal({"0", "0", "0"}, {screen.TextBox_send_count.Text, screen.TextBox_receive_count.Text, screen.TextBox_error_count.Text})
                             Assert.True(Ui.WaitFor(Function() Val(screen.TextBox_receive_count.Text) >= 2, 2000))
@@ -158,22 +157,4 @@ Public Class PowerTests
         End SyncLock
     End Function
 
-    ' TabControl1_Selected reads Form.ActiveForm, which Mono takes from the X input focus; with no
-    ' window manager under Xvfb nothing activates a window, so the test gives the screen the focus
-    ' as a user's click would.
-    <System.Runtime.InteropServices.DllImport("libX11")>
-    Private Shared Function XOpenDisplay(ByVal name As IntPtr) As IntPtr
-    End Function
-    <System.Runtime.InteropServices.DllImport("libX11")>
-    Private Shared Function XSetInputFocus(ByVal display As IntPtr, ByVal window As IntPtr, ByVal revertTo As Integer, ByVal time As IntPtr) As Integer
-    End Function
-    <System.Runtime.InteropServices.DllImport("libX11")>
-    Private Shared Function XCloseDisplay(ByVal display As IntPtr) As Integer
-    End Function
-
-    Private Shared Sub Focus(ByVal form As Form)
-        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
-        XSetInputFocus(display, form.Handle, 2, IntPtr.Zero)
-        XCloseDisplay(display)
-    End Sub
 End Class
