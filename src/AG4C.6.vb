@@ -509,6 +509,7 @@ Err:
         send_data(6) = crc16_value Mod 256
         send_data(7) = crc16_value \ 256
         SerialPort1.Write(send_data, 0, 8)
+        If flay_receive_static = 0 Then Timer1.Enabled = True
         Exit Sub
 Err:
     End Sub

@@ -1,4 +1,0 @@
-Partial Class AG4C
-    Private Sub InitializeComponent()
-    End Sub
-End Class
