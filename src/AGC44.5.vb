@@ -274,7 +274,7 @@ err_:
             End If
             flay_receive_arer = 0
         ElseIf TabControl1.SelectedIndex = 1 Then
-            ' Tabs 1 and 2 both poll in mode 10. Tab 3 keeps whatever mode was active.
+            ' Tabs 1 and 2 both poll in mode 10. Tab 3 polls in mode 0, so its counters move.
             flay_receive_static = 10
             Me.Width = 1241
             Me.Height = 666
@@ -289,6 +289,8 @@ err_:
             Me.Height = 496
             TabControl1.Height = 468
             flay_receive_arer = 0
+            flay_receive_static = 0
+            Timer1.Enabled = True
         ElseIf TabControl1.SelectedIndex = 4 Then
             ' The counters restart every time tab 4 is entered.
             send_data_count = 0

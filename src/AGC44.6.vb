@@ -585,6 +585,39 @@ msgwrite_err:
 
     End Sub
 
+    ''' <summary>
+    ''' 2倍放大: function 6 writes 1 to register &amp;H64, as the other forms' 2倍放大 buttons do.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+
+        On Error GoTo msgwrite_err
+        Dim CRC_R As Integer
+        Dim write_bytes(5) As Byte
+
+        write_bytes(0) = select_addr_value
+        write_bytes(1) = &H6
+        write_bytes(2) = 0
+        write_bytes(3) = &H64
+        write_bytes(4) = 0
+        write_bytes(5) = 1
+        CRC_R = CRC16(write_bytes, CByte(UBound(write_bytes)))
+        ReDim Preserve write_bytes(7)
+        write_bytes(6) = CRC_R Mod (256)
+        write_bytes(7) = CRC_R \ (256)
+        SerialPort1.Write(write_bytes, 0, 8)
+
+msgwrite_err:
+
+    End Sub
+
+    Private Sub GroupBox3_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox3.Enter
+
+    End Sub
+
+    Private Sub GroupBox_C_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox_C.Enter
+
+    End Sub
+
     Private Sub RadioButton_VC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
@@ -694,7 +727,7 @@ msgwrite_err:
     ''' Clears 32 registers from 220 with 64 zero bytes at indices 7 to 70; the Write length of 73
     ''' is 71 body bytes plus 2 checksum bytes.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         On Error GoTo msgwrite_err
         Dim CRC_R As Integer
@@ -950,6 +983,39 @@ msgwrite_err:
             write_bytes(53) = 0
             write_bytes(54) = 0
 
+
+            CRC_R = CRC16(write_bytes, CByte(UBound(write_bytes)))
+            ReDim Preserve write_bytes(56)
+            write_bytes(55) = CRC_R Mod (256)
+            write_bytes(56) = CRC_R \ (256)
+
+            SerialPort1.Write(write_bytes, 0, 57)
+            TimeDelay(500)
+        End If
+        Timer1.Enabled = True
+msgwrite_err:
+    End Sub
+
+    ''' <summary>
+    ''' Same frame again, starting at register 328 (1 × 256 + 72), the reverse kvarh block that
+    ''' state 11 reads. The 48 data bytes stay at the array's zeros.
+    ''' </summary>
+    Private Sub Button_SNKVARH_CLEAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SNKVARH_CLEAR.Click
+        On Error GoTo msgwrite_err
+        Dim CRC_R As Integer
+        Dim q As Integer
+        Dim write_bytes(54) As Byte
+        Timer1.Enabled = False
+        q = MsgBox("您确定要清零吗", MsgBoxStyle.YesNo, "提示")
+        If q = Windows.Forms.DialogResult.Yes Then
+
+            write_bytes(0) = select_addr_value
+            write_bytes(1) = &H10
+            write_bytes(2) = 1
+            write_bytes(3) = 72
+            write_bytes(4) = 0
+            write_bytes(5) = 24
+            write_bytes(6) = 48
 
             CRC_R = CRC16(write_bytes, CByte(UBound(write_bytes)))
             ReDim Preserve write_bytes(56)
