@@ -40,6 +40,8 @@ Partial Class frmmain
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton4 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton_crc = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton6 = New System.Windows.Forms.ToolStripButton()
         Me.ListView1 = New System.Windows.Forms.ListView()
         Me.MenuStrip1.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
@@ -137,7 +139,7 @@ Partial Class frmmain
         '
         Me.ToolStrip1.BackColor = System.Drawing.Color.Honeydew
         Me.ToolStrip1.ImageScalingSize = New System.Drawing.Size(40, 40)
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton4})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton4, Me.ToolStripButton_crc, Me.ToolStripButton6})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 26)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(1473, 59)
@@ -174,6 +176,26 @@ Partial Class frmmain
         Me.ToolStripButton4.Size = New System.Drawing.Size(73, 56)
         Me.ToolStripButton4.Text = "显示"
         Me.ToolStripButton4.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'ToolStripButton_crc
+        '
+        Me.ToolStripButton_crc.AutoSize = False
+        Me.ToolStripButton_crc.Image = CType(resources.GetObject("ToolStripButton_crc.Image"), System.Drawing.Image)
+        Me.ToolStripButton_crc.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton_crc.Name = "ToolStripButton_crc"
+        Me.ToolStripButton_crc.Size = New System.Drawing.Size(90, 56)
+        Me.ToolStripButton_crc.Text = "校验码计算"
+        Me.ToolStripButton_crc.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'ToolStripButton6
+        '
+        Me.ToolStripButton6.AutoSize = False
+        Me.ToolStripButton6.Image = CType(resources.GetObject("ToolStripButton6.Image"), System.Drawing.Image)
+        Me.ToolStripButton6.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton6.Name = "ToolStripButton6"
+        Me.ToolStripButton6.Size = New System.Drawing.Size(73, 56)
+        Me.ToolStripButton6.Text = "温度转换"
+        Me.ToolStripButton6.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
         'ListView1
         '
@@ -229,6 +251,8 @@ Partial Class frmmain
     Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton_crc As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
     Friend WithEvents 搜索ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 演示ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 

@@ -165,13 +165,15 @@ ErrorHandler:
         On Error GoTo ErrorHandler
 
         ' Uses the same column layout as ListView1_MouseClick, read again so that a double-click
-        ' or the 显示 button acts on the current selection.
+        ' or the 显示 button acts on the current selection. Column 2 gives the version that routes
+        ' JP23 and ZI08.
         select_produce_name = ListView1.SelectedItems(0).SubItems(1).Text
         select_addr_value = ListView1.SelectedItems(0).SubItems(0).Text
         select_v_range = Val(ListView1.SelectedItems(0).SubItems(3).Text)
         select_I_range = Val(ListView1.SelectedItems(0).SubItems(4).Text)
         select_v_channal = Val(ListView1.SelectedItems(0).SubItems(5).Text)
         select_i_channal = Val(ListView1.SelectedItems(0).SubItems(6).Text)
+        version_name = ListView1.SelectedItems(0).SubItems(2).Text
 
         ' Cases are tested top to bottom and only the first match runs, so a code listed twice
         ' acts on its first branch alone. Matching is exact and case-sensitive on the model text
@@ -952,11 +954,11 @@ ErrorHandler:
         AboutBox1.ShowDialog()
     End Sub
 
-    Private Sub ToolStripButton_crc_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton_crc_Click(sender As Object, e As EventArgs) Handles ToolStripButton_crc.Click
         MODBUSRTU_CRC.Show()
     End Sub
 
-    Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
         temp_change.Show()
     End Sub
 End Class

@@ -442,7 +442,7 @@ L0:
             ComboBox_addr.Items.Add(a)
         Next
          ComboBox_addr.EndUpdate()
-        If select_addr_value > 0 And select_addr_value < 247 Then
+        If select_addr_value > 0 And select_addr_value <= 247 Then
             ' For example, address 5 selects index 4.
             ComboBox_addr.SelectedIndex = select_addr_value - 1
         Else
@@ -476,8 +476,8 @@ L0:
         Else
             ComboBox_Parity.SelectedIndex = 0
         End If
-        If com_databit = 1 Or com_databit = 2 Then
-            ComboBox_stopbit.SelectedIndex = com_databit - 1
+        If com_stopbit = 1 Or com_stopbit = 2 Then
+            ComboBox_stopbit.SelectedIndex = com_stopbit - 1
         Else
             ComboBox_stopbit.SelectedIndex = 0
         End If

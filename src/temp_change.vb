@@ -104,6 +104,7 @@ Public Class temp_change
                 Else
                     '负温度值处理冷端温度
                     find_count = pos_find_count_array(buffer_signal_type) + temp \ 10
+                    If (find_count = pos_find_count_array(buffer_signal_type)) Then find_count = find_count - 1
                     If (find_count = find_count_array(buffer_signal_type)) Then
                         '如果是查到断面上的最后1个点，直接输出
                         find_count = find_count_array(buffer_signal_type) - 1
@@ -151,6 +152,7 @@ Public Class temp_change
                 Else
                     '热电偶负温度冷端温度处理
                     find_count = pos_find_count_array(buffer_signal_type) + temp \ 10
+                    If (find_count = pos_find_count_array(buffer_signal_type)) Then find_count = find_count - 1
                     If (find_count = find_count_array(buffer_signal_type)) Then
                         '如果是查到断面上的最后1个点，直接输出
                         find_count = find_count_array(buffer_signal_type) - 1

@@ -1,10 +1,12 @@
-''' <summary>The CRC tool (MODBUSRTU_CRC) and the temperature tool (temp_change), through their own controls.</summary>
+''' <summary>The CRC tool (MODBUSRTU_CRC) and the temperature tool (temp_change), opened by their main-window toolbar buttons and driven through their own controls.</summary>
 Public Class ToolTests
     <Fact>
     Public Sub CrcToolComputesChecksAndRejectsOddDigits()
         Ui.Run(Sub()
-                   Dim tool As New MODBUSRTU_CRC()
-                   tool.Show()
+                   Ui.StartProgram()
+                   Ui.Forms.frmmain.ToolStripButton_crc.PerformClick()
+                   Dim tool As MODBUSRTU_CRC = Ui.Forms.MODBUSRTU_CRC
+                   Assert.True(tool.Visible)
                    Assert.Equal("01 03 00 0A 00 01", tool.TextBox_cal.Text)
                    tool.Button1.PerformClick()
                    Assert.Equal(" A4 08 ", tool.TextBox1.Text)
@@ -24,8 +26,10 @@ Public Class ToolTests
     <Fact>
     Public Sub TemperatureToolConvertsBothWays()
         Ui.Run(Sub()
-                   Dim tool As New temp_change()
-                   tool.Show()
+                   Ui.StartProgram()
+                   Ui.Forms.frmmain.ToolStripButton6.PerformClick()
+                   Dim tool As temp_change = Ui.Forms.temp_change
+                   Assert.True(tool.Visible)
                    ' PT100 (index 1, chosen by Load): 100 °C is 138.51 Ω, and back.
                    tool.TextBox_t.Text = "100"
                    tool.Button_t_change_r.PerformClick()
@@ -43,6 +47,19 @@ Public Class ToolTests
                    tool.TextBox_t.Text = ""
                    tool.Button_r_change_t.PerformClick()
                    Assert.Equal("100.00", tool.TextBox_t.Text)
+
+                   ' Cold junction -5 °C lies on the segment -10..0 (-0.392..0 mV): E(-5) = -0.196 mV,
+                   ' so 100 °C gives 4.096 + 0.196, and -50 °C (-1.889 mV) gives -1.889 + 0.196.
+                   tool.TextBox_col_t.Text = "-5"
+                   tool.TextBox_t.Text = "100"
+                   tool.Button_t_change_r.PerformClick()
+                   Assert.Equal("4.292", tool.TextBox_r.Text)
+                   tool.TextBox_t.Text = ""
+                   tool.Button_r_change_t.PerformClick()
+                   Assert.Equal("100.00", tool.TextBox_t.Text)
+                   tool.TextBox_t.Text = "-50"
+                   tool.Button_t_change_r.PerformClick()
+                   Assert.Equal("-1.693", tool.TextBox_r.Text)
                    tool.Close()
                End Sub)
     End Sub
