@@ -21,9 +21,9 @@ Partial Public Class YX0024
             receive_data_count += 1
             TextBox_receive_count.Text = receive_data_count
             ' And is not short-circuit, so both conditions are always evaluated. The log line only
-            ' grows while tab 2 is selected and flay_receive_arer is 55. Time fields are not
+            ' grows while tab 1 is selected and flay_receive_arer is 55. Time fields are not
             ' zero-padded, so 9:05:03 shows as 9:5:3.
-            If TabControl1.SelectedIndex = 2 And flay_receive_arer = 55 Then
+            If TabControl1.SelectedIndex = 1 And flay_receive_arer = 55 Then
                 '判断磁盘信息页面是否是激活的，计算机实时信息也能实时显示
                 '接收计时器开始,刷新IO状态
                 RichTextBox_receive.Text = RichTextBox_receive.Text & "接收:第" & receive_data_count & " 次  " & Now.Hour & ":" & Now.Minute & ":" & Now.Second & " " & str & vbCrLf

@@ -214,12 +214,6 @@ adc_jump_error:
             End If
             flay_receive_arer = 0
         ElseIf TabControl1.SelectedIndex = 1 Then
-
-            Me.Width = 881
-            Me.Height = 496
-            TabControl1.Height = 468
-            flay_receive_arer = 0
-        ElseIf TabControl1.SelectedIndex = 2 Then
             ' Entering the traffic tab restarts the counts and clears the log, so the shown
             ' numbers cover only this visit.
             send_data_count = 0
@@ -236,7 +230,7 @@ adc_jump_error:
                 Me.Height = 137
                 Button_save_receive.Enabled = False
             ElseIf Button_display_receive.Text = "关闭接收区" Then
-                ' 55 enables logging in Timer1_Tick. Tabs 0 and 1 set it back to 0.
+                ' 55 enables logging in Timer1_Tick. Tab 0 sets it back to 0.
                 flay_receive_arer = 55
                 Me.Width = 543
                 TabControl1.Height = 274
@@ -461,8 +455,8 @@ adc_jump_error:
         ' Cleared to 55 here. DataReceived sets 88 again only on a 117-byte reply with a matching
         ' CRC.
         flay_receive_error = 55
-        ' Traffic is logged only while tab 2 is shown with the receive area open (55).
-        If TabControl1.SelectedIndex = 2 And flay_receive_arer = 55 Then
+        ' Traffic is logged only while tab 1 is shown with the receive area open (55).
+        If TabControl1.SelectedIndex = 1 And flay_receive_arer = 55 Then
             Dim str As String
             Dim dd As Byte
             str = ""

@@ -1,0 +1,121 @@
+''' <summary>
+''' DULT24X_V1 (model ZT08, address 20) and YX0024 (model YX00 + "24", address 21), opened as the
+''' program opens them: search, select the row, receive_produce_name.
+''' </summary>
+Public Class DULTYXTests
+    <Runtime.InteropServices.DllImport("libX11.so.6")>
+    Private Shared Function XOpenDisplay(ByVal name As IntPtr) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11.so.6")>
+    Private Shared Function XDefaultRootWindow(ByVal display As IntPtr) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11.so.6")>
+    Private Shared Function XInternAtom(ByVal display As IntPtr, ByVal name As String, ByVal onlyIfExists As Boolean) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11.so.6")>
+    Private Shared Function XChangeProperty(ByVal display As IntPtr, ByVal window As IntPtr, ByVal prop As IntPtr, ByVal type As IntPtr, ByVal format As Integer, ByVal mode As Integer, ByVal data() As IntPtr, ByVal count As Integer) As Integer
+    End Function
+    <Runtime.InteropServices.DllImport("libX11.so.6")>
+    Private Shared Function XCloseDisplay(ByVal display As IntPtr) As Integer
+    End Function
+
+    ''' <summary>
+    ''' Xvfb runs no window manager, so no form is ever active and Form.ActiveForm is Nothing. As
+    ''' a window manager does when the user clicks a window, names the form on the root window's
+    ''' _NET_ACTIVE_WINDOW (type WINDOW = 33), which Mono's Form.ActiveForm reads.
+    ''' </summary>
+    Private Shared Sub Activate(ByVal form As Form)
+        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+        XChangeProperty(display, XDefaultRootWindow(display), XInternAtom(display, "_NET_ACTIVE_WINDOW", False), New IntPtr(33), 32, 0, {form.Handle}, 1)
+        XCloseDisplay(display)
+    End Sub
+
+    ''' <summary>The 24 status labels of YX0024, "1" first for bit 0.</summary>
+    Private Shared Function Bits(ByVal screen As YX0024) As String
+        Return String.Concat(Enumerable.Range(0, 24).Select(Function(n) screen.Controls.Find("Label_bit" & n, True)(0).Text))
+    End Function
+
+    <Fact>
+    Public Sub DULTShowsSignedChannelsScaledByRange()
+        Ui.Run(Sub()
+                   Ui.Find(20)
+                   Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
+                            Sub(form)
+                                Dim screen = DirectCast(form, DULT24X_V1)
+                                ' raw × 1000 / 10000: 5000 -2500 7350 1234 -820 9998 315 4560
+                                Assert.True(Ui.WaitFor(Function() screen.TextBox_Vi8.Text = "456.0", 3000), screen.TextBox_Vi8.Text)
+                                Assert.Equal({"500.0", "-250.0", "735.0", "123.4", "-82.0", "999.8", "31.5", "456.0"},
+                                             {screen.TextBox_VI1.Text, screen.TextBox_VI2.Text, screen.TextBox_VI3.Text, screen.TextBox_vi4.Text,
+                                              screen.TextBox_vi5.Text, screen.TextBox_Vi6.Text, screen.TextBox_Vi7.Text, screen.TextBox_Vi8.Text})
+                                Assert.True(screen.TextBox_Vi8.Visible)
+                                Assert.False(screen.TextBox_vi9.Visible)
+                                Assert.Contains("14 03 00 00 00 1F 06 C7", Ui.Device.Requests)
+                            End Sub)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub YX0024ShowsTheStatusBitsOfRegisters0And1()
+        Ui.Run(Sub()
+                   Ui.Find(21)
+                   Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
+                            Sub(form)
+                                Dim screen = DirectCast(form, YX0024)
+                                ' R0:R1 = 00A5 3C69
+                                Assert.True(Ui.WaitFor(Function() Bits(screen) = "100101100011110010100101", 3000), Bits(screen))
+                                Assert.Equal(Drawing.Color.Red, screen.Label_bit0.ForeColor)
+                                Assert.Equal(Drawing.Color.Black, screen.Label_bit1.ForeColor)
+                                Assert.Contains("15 03 00 00 00 38 47 0C", Ui.Device.Requests)
+                            End Sub)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub YX0024CounterTabCountsAndClears()
+        Ui.Run(Sub()
+                   Ui.Find(21)
+                   ' A dialog once shut by Form.Close() never counts as active again under Mono, and
+                   ' TabControl1_Selected needs the active form: a fresh default instance.
+                   Ui.Forms.YX0024 = Nothing
+                   Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
+                            Sub(form)
+                                Dim screen = DirectCast(form, YX0024)
+                                Assert.True(Ui.WaitFor(Function() Val(screen.TextBox_receive_count.Text) >= 2, 3000))
+                                Activate(screen)
+                                Assert.True(Ui.WaitFor(Function() Form.ActiveForm Is screen, 2000))
+                                screen.TabControl1.SelectedIndex = 1
+                                ' Entering the tab restarts the counts.
+                                Assert.Equal({"0", "0", "0"}, {screen.TextBox_send_count.Text, screen.TextBox_receive_count.Text, screen.TextBox_error_count.Text})
+                                Assert.Equal(543, screen.Width)
+                                Assert.True(Ui.WaitFor(Function() Val(screen.TextBox_receive_count.Text) >= 3, 3000))
+                                Assert.True(Val(screen.TextBox_send_count.Text) >= 3)
+                                screen.Button_clr_count.PerformClick()
+                                Assert.Equal({"0", "0", "0"}, {screen.TextBox_send_count.Text, screen.TextBox_receive_count.Text, screen.TextBox_error_count.Text})
+                                Assert.True(Ui.WaitFor(Function() Val(screen.TextBox_receive_count.Text) >= 1, 3000))
+                            End Sub)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub YX0024SwitchesAllRelaysOnInDebugMode()
+        Ui.Run(Sub()
+                   Ui.Find(21)
+                   flay_clat_static = False
+                   Try
+                       Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
+                                Sub(form)
+                                    Dim screen = DirectCast(form, YX0024)
+                                    Assert.True(screen.Button1.Visible)
+                                    screen.Button1.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() screen.TextBoxRecieve.Text.Contains("15 06 00 CE 12 34 E6 56"), 2000), screen.TextBoxRecieve.Text)
+                                    Assert.True(screen.Button_REALY_ON.Enabled)
+                                    screen.Button_REALY_ON.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() screen.TextBoxRecieve.Text.Contains("15 0F 00 00 00 18 56 D5"), 2000), screen.TextBoxRecieve.Text)
+                                    Assert.Contains("15 0F 00 00 00 18 03 FF FF FF 31 B4", Ui.Device.Requests)
+                                End Sub)
+                   Finally
+                       flay_clat_static = True
+                   End Try
+               End Sub)
+    End Sub
+End Class
