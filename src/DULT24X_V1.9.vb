@@ -522,7 +522,13 @@ sys_err:
         msg(6) = temp Mod &H100
         msg(7) = temp \ &H100
 
+        ' Polling pauses while the write goes out, so it does not run into a poll or its reply on
+        ' the line. In debug mode polling is already off and stays off.
+        Dim polling As Boolean = Timer1.Enabled
+        Timer1.Enabled = False
+        TimeDelay(autosend_time)
         SerialPort1.Write(msg, 0, UBound(msg) + 1)
+        Timer1.Enabled = polling
 
         Exit Sub
 sys_err:

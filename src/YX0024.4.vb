@@ -203,7 +203,7 @@ Partial Public Class YX0024
         Dim set_output_relay(5) As Byte
         Dim x As Integer
         x = InputBox("请输入继电器通道", , )
-        If x > 4 Or x < 1 Then
+        If x > 24 Or x < 1 Then
             MsgBox("通道错误", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.YesNo, "警告")
             Exit Sub
         End If
@@ -229,7 +229,7 @@ Partial Public Class YX0024
 
         Dim set_output_relay(5) As Byte
         x = InputBox("请输入继电器通道", , )
-        If x > 4 Or x < 1 Then
+        If x > 24 Or x < 1 Then
             MsgBox("通道错误", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.YesNo, "警告")
             Exit Sub
         End If

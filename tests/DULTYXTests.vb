@@ -30,6 +30,25 @@ Public Class DULTYXTests
         XCloseDisplay(display)
     End Sub
 
+    ''' <summary>
+    ''' Answers the next InputBox with text on a tick of clock, or of a timer of its own. Mono's
+    ''' InputBox is a plain Form with a TextBox and an "OK" button.
+    ''' </summary>
+    Private Shared Sub AnswerInputBox(ByVal text As String, Optional ByVal clock As System.Windows.Forms.Timer = Nothing)
+        Dim own As Boolean = clock Is Nothing
+        If own Then clock = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+        Dim answer As EventHandler = Nothing
+        answer = Sub()
+                     Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType() Is GetType(Form) AndAlso f.Visible)
+                     If box Is Nothing Then Return
+                     RemoveHandler clock.Tick, answer
+                     If own Then clock.Dispose()
+                     box.Controls.OfType(Of TextBox)().Single().Text = text
+                     box.Controls.OfType(Of Button)().Single(Function(b) b.Text = "OK").PerformClick()
+                 End Sub
+        AddHandler clock.Tick, answer
+    End Sub
+
     ''' <summary>The 24 status labels of YX0024, "1" first for bit 0.</summary>
     Private Shared Function Bits(ByVal screen As YX0024) As String
         Return String.Concat(Enumerable.Range(0, 24).Select(Function(n) screen.Controls.Find("Label_bit" & n, True)(0).Text))
@@ -50,6 +69,26 @@ Public Class DULTYXTests
                                 Assert.True(screen.TextBox_Vi8.Visible)
                                 Assert.False(screen.TextBox_vi9.Visible)
                                 Assert.Contains("14 03 00 00 00 1F 06 C7", Ui.Device.Requests)
+                            End Sub)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DULTZeroCutOffIsWrittenApartFromThePolls()
+        Ui.Run(Sub()
+                   Ui.Find(20)
+                   Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
+                            Sub(form)
+                                Dim screen = DirectCast(form, DULT24X_V1)
+                                Assert.True(Ui.WaitFor(Function() screen.TextBox_VI1.Text = "500.0", 3000))
+                                Ui.Device.Registers(20)(&H4E) = 0
+                                ' OK is pressed on a poll's tick, right after the poll went out.
+                                AnswerInputBox("80", screen.Timer1)
+                                screen.Button_CUT_ZERO.PerformClick()
+                                Assert.True(Ui.WaitFor(Function() Ui.Device.Registers(20)(&H4E) = 80, 2000))
+                                Assert.Contains("14 06 00 4E 00 50 EB 24", Ui.Device.Requests)
+                                Dim count As Integer = Val(screen.TextBox_receive_count.Text)
+                                Assert.True(Ui.WaitFor(Function() Val(screen.TextBox_receive_count.Text) > count, 2000), "polling did not resume")
                             End Sub)
                End Sub)
     End Sub
@@ -93,6 +132,8 @@ Public Class DULTYXTests
                                 Assert.Equal({"0", "0", "0"}, {screen.TextBox_send_count.Text, screen.TextBox_receive_count.Text, screen.TextBox_error_count.Text})
                                 Assert.True(Ui.WaitFor(Function() Val(screen.TextBox_receive_count.Text) >= 1, 3000))
                             End Sub)
+                   ' Load selects tab 0 again, which with no active form would fail as above.
+                   Ui.Forms.YX0024 = Nothing
                End Sub)
     End Sub
 
@@ -112,6 +153,33 @@ Public Class DULTYXTests
                                     screen.Button_REALY_ON.PerformClick()
                                     Assert.True(Ui.WaitFor(Function() screen.TextBoxRecieve.Text.Contains("15 0F 00 00 00 18 56 D5"), 2000), screen.TextBoxRecieve.Text)
                                     Assert.Contains("15 0F 00 00 00 18 03 FF FF FF 31 B4", Ui.Device.Requests)
+                                End Sub)
+                   Finally
+                       flay_clat_static = True
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub YX0024SwitchesAnyOfItsTwentyFourRelays()
+        Ui.Run(Sub()
+                   Ui.Find(21)
+                   flay_clat_static = False
+                   Try
+                       Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
+                                Sub(form)
+                                    Dim screen = DirectCast(form, YX0024)
+                                    screen.Button1.PerformClick()
+                                    AnswerInputBox("24")
+                                    screen.Button_SREALY_ON.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() screen.TextBoxRecieve.Text.Contains("15 05 00 17 FF 00 3F 2A"), 2000), screen.TextBoxRecieve.Text)
+                                    Assert.Contains("15 05 00 17 FF 00 3F 2A", Ui.Device.Requests)
+                                    Dim sent As Integer = Ui.Device.Requests.Count
+                                    AnswerInputBox("25")
+                                    screen.Button_SREALY_OFF.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() Ui.Messages.Contains("通道错误"), 2000))
+                                    Ui.Idle(200)
+                                    Assert.Equal(sent, Ui.Device.Requests.Count)
                                 End Sub)
                    Finally
                        flay_clat_static = True
