@@ -3,33 +3,6 @@
 ''' program opens them: search, select the row, receive_produce_name.
 ''' </summary>
 Public Class DULTYXTests
-    <Runtime.InteropServices.DllImport("libX11.so.6")>
-    Private Shared Function XOpenDisplay(ByVal name As IntPtr) As IntPtr
-    End Function
-    <Runtime.InteropServices.DllImport("libX11.so.6")>
-    Private Shared Function XDefaultRootWindow(ByVal display As IntPtr) As IntPtr
-    End Function
-    <Runtime.InteropServices.DllImport("libX11.so.6")>
-    Private Shared Function XInternAtom(ByVal display As IntPtr, ByVal name As String, ByVal onlyIfExists As Boolean) As IntPtr
-    End Function
-    <Runtime.InteropServices.DllImport("libX11.so.6")>
-    Private Shared Function XChangeProperty(ByVal display As IntPtr, ByVal window As IntPtr, ByVal prop As IntPtr, ByVal type As IntPtr, ByVal format As Integer, ByVal mode As Integer, ByVal data() As IntPtr, ByVal count As Integer) As Integer
-    End Function
-    <Runtime.InteropServices.DllImport("libX11.so.6")>
-    Private Shared Function XCloseDisplay(ByVal display As IntPtr) As Integer
-    End Function
-
-    ''' <summary>
-    ''' Xvfb runs no window manager, so no form is ever active and Form.ActiveForm is Nothing. As
-    ''' a window manager does when the user clicks a window, names the form on the root window's
-    ''' _NET_ACTIVE_WINDOW (type WINDOW = 33), which Mono's Form.ActiveForm reads.
-    ''' </summary>
-    Private Shared Sub Activate(ByVal form As Form)
-        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
-        XChangeProperty(display, XDefaultRootWindow(display), XInternAtom(display, "_NET_ACTIVE_WINDOW", False), New IntPtr(33), 32, 0, {form.Handle}, 1)
-        XCloseDisplay(display)
-    End Sub
-
     ''' <summary>
     ''' Answers the next InputBox with text on a tick of clock, or of a timer of its own. Mono's
     ''' InputBox is a plain Form with a TextBox and an "OK" button.
@@ -113,15 +86,10 @@ Public Class DULTYXTests
     Public Sub YX0024CounterTabCountsAndClears()
         Ui.Run(Sub()
                    Ui.Find(21)
-                   ' A dialog once shut by Form.Close() never counts as active again under Mono, and
-                   ' TabControl1_Selected needs the active form: a fresh default instance.
-                   Ui.Forms.YX0024 = Nothing
                    Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
                             Sub(form)
                                 Dim screen = DirectCast(form, YX0024)
                                 Assert.True(Ui.WaitFor(Function() Val(screen.TextBox_receive_count.Text) >= 2, 3000))
-                                Activate(screen)
-                                Assert.True(Ui.WaitFor(Function() Form.ActiveForm Is screen, 2000))
                                 screen.TabControl1.SelectedIndex = 1
                                 ' Entering the tab restarts the counts.
                                 Assert.Equal({"0", "0", "0"}, {screen.TextBox_send_count.Text, screen.TextBox_receive_count.Text, screen.TextBox_error_count.Text})
@@ -132,8 +100,6 @@ Public Class DULTYXTests
                                 Assert.Equal({"0", "0", "0"}, {screen.TextBox_send_count.Text, screen.TextBox_receive_count.Text, screen.TextBox_error_count.Text})
                                 Assert.True(Ui.WaitFor(Function() Val(screen.TextBox_receive_count.Text) >= 1, 3000))
                             End Sub)
-                   ' Load selects tab 0 again, which with no active form would fail as above.
-                   Ui.Forms.YX0024 = Nothing
                End Sub)
     End Sub
 
