@@ -427,7 +427,6 @@ Partial Class AG4C_harmonic
         Me.TabControl1.SelectedIndex = 0
         Me.TabControl1.Size = New System.Drawing.Size(925, 471)
         Me.TabControl1.TabIndex = 21
-        Me.TabControl1.Visible = False
         '
         'AG4C_harmonic
         '

@@ -156,7 +156,7 @@ Partial Public Class AG4C_harmonic
         '======
         flay_receive_error = &H37
 
-        If TabControl1.SelectedIndex = 2 And flay_receive_arer = &H37 Then
+        If TabControl1.SelectedIndex = 4 And flay_receive_arer = &H37 Then
             Dim i As Byte
             Dim strHexData As String = ""
             For Each i In data_in
@@ -298,19 +298,19 @@ err:
         If RadioButton_PFA.Checked Or RadioButton_PFB.Checked Or RadioButton_PFC.Checked Then
             If RadioButton_PFA.Checked Then
                 temp_pf_value(0) = PF_array(0)
-                If temp_pf_value(0) < 4900 Or temp_pf_value(0) > 5100 Then
+                If temp_pf_value(0) < 490 Or temp_pf_value(0) > 510 Then
                     Exit Sub
                 End If
 
             ElseIf RadioButton_PFB.Checked Then
                 temp_pf_value(1) = PF_array(1)
-                If temp_pf_value(1) < 4900 Or temp_pf_value(1) > 5100 Then
+                If temp_pf_value(1) < 490 Or temp_pf_value(1) > 510 Then
                     Exit Sub
                 End If
 
             ElseIf RadioButton_PFC.Checked Then
                 temp_pf_value(2) = PF_array(2)
-                If temp_pf_value(2) < 4900 Or temp_pf_value(2) > 5100 Then
+                If temp_pf_value(2) < 490 Or temp_pf_value(2) > 510 Then
                     Exit Sub
                 End If
 
@@ -318,17 +318,17 @@ err:
         ElseIf RadioButton_PFA2.Checked Or RadioButton_PFB2.Checked Or RadioButton_PFC2.Checked Then
             If RadioButton_PFA2.Checked Then
                 temp_pf_value(0) = PF_array(3)
-                If temp_pf_value(0) < 4900 Or temp_pf_value(0) > 5100 Then
+                If temp_pf_value(0) < 490 Or temp_pf_value(0) > 510 Then
                     Exit Sub
                 End If
             ElseIf RadioButton_PFB2.Checked Then
                 temp_pf_value(1) = PF_array(4)
-                If temp_pf_value(1) < 4900 Or temp_pf_value(1) > 5100 Then
+                If temp_pf_value(1) < 490 Or temp_pf_value(1) > 510 Then
                     Exit Sub
                 End If
             ElseIf RadioButton_PFC2.Checked Then
                 temp_pf_value(2) = PF_array(5)
-                If temp_pf_value(2) < 4900 Or temp_pf_value(2) > 5100 Then
+                If temp_pf_value(2) < 490 Or temp_pf_value(2) > 510 Then
                     Exit Sub
                 End If
             End If

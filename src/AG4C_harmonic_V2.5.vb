@@ -165,8 +165,8 @@ Partial Public Class AG4C_harmonic_V2
         TextBox_send_count.Text = send_data_count
         ' This is set after every send, and the next tick reads it in the test above.
         flay_receive_error = &H37
-        ' Sent frames are logged only while the third tab is shown and the receive area is open.
-        If TabControl1.SelectedIndex = 2 And flay_receive_arer = &H37 Then
+        ' Sent frames are logged only while tab 4 (通讯检验) is shown and the receive area is open.
+        If TabControl1.SelectedIndex = 4 And flay_receive_arer = &H37 Then
             Dim str_hex As String = ""
             Dim b As Byte
             For Each b In send_data
@@ -300,26 +300,26 @@ err1:
 
     Private Sub Button_hand_cal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_hand_cal.Click
         On Error GoTo err1
-        ' For the power factor choices, the matching PF_array reading must lie between 4900 and
-        ' 5100 inclusive. Otherwise the click returns and sends nothing. Entries 0 to 2 belong to
-        ' the first set of phases and 3 to 5 to the second.
+        ' For the power factor choices, the matching PF_array reading must lie between 490 and
+        ' 510 inclusive (0.490 to 0.510 as shown). Otherwise the click returns and sends nothing.
+        ' Entries 0 to 2 belong to the first set of phases and 3 to 5 to the second.
         If RadioButton_PFA.Checked Or RadioButton_PFB.Checked Or RadioButton_PFC.Checked Then
             If RadioButton_PFA.Checked Then
 
-                If PF_array(0) < 4900 Or PF_array(0) > 5100 Then
+                If PF_array(0) < 490 Or PF_array(0) > 510 Then
                     Exit Sub
                 End If
 
 
             ElseIf RadioButton_PFB.Checked Then
 
-                If PF_array(1) < 4900 Or PF_array(1) > 5100 Then
+                If PF_array(1) < 490 Or PF_array(1) > 510 Then
                     Exit Sub
                 End If
 
             ElseIf RadioButton_PFC.Checked Then
 
-                If PF_array(2) < 4900 Or PF_array(2) > 5100 Then
+                If PF_array(2) < 490 Or PF_array(2) > 510 Then
                     Exit Sub
                 End If
 
@@ -327,20 +327,20 @@ err1:
         ElseIf RadioButton_PFA2.Checked Or RadioButton_PFB2.Checked Or RadioButton_PFC2.Checked Then
             If RadioButton_PFA2.Checked Then
 
-                If PF_array(3) < 4900 Or PF_array(3) > 5100 Then
+                If PF_array(3) < 490 Or PF_array(3) > 510 Then
                     Exit Sub
                 End If
 
 
             ElseIf RadioButton_PFB2.Checked Then
 
-                If PF_array(4) < 4900 Or PF_array(4) > 5100 Then
+                If PF_array(4) < 490 Or PF_array(4) > 510 Then
                     Exit Sub
                 End If
 
             ElseIf RadioButton_PFC2.Checked Then
 
-                If PF_array(5) < 4900 Or PF_array(5) > 5100 Then
+                If PF_array(5) < 490 Or PF_array(5) > 510 Then
                     Exit Sub
                 End If
 
@@ -379,6 +379,7 @@ err1:
             phase_value = 0
         ElseIf RadioButton_PFB.Checked Then
             hand_i_over = &HCD
+            phase_str(1) = PF_array(1)
             phase_value = phase_str(1) Mod 256
         ElseIf RadioButton_PFC.Checked Then
             hand_i_over = &HCE
@@ -407,6 +408,7 @@ err1:
             phase_value = 0
         ElseIf RadioButton_PFB2.Checked Then
             hand_i_over = &HDA
+            phase_str(1) = PF_array(4)
             phase_value = phase_str(1) Mod 256
         ElseIf RadioButton_PFC2.Checked Then
             hand_i_over = &HDB

@@ -372,6 +372,7 @@ quit_sub:
             pf_k = 0
         ElseIf RadioButton_PFB.Checked = True Then
             hand_i_over = &HCD
+            help_data(1) = PF_array(1)
             pf_k = help_data(1) Mod 256
         ElseIf RadioButton_PFC.Checked = True Then
             hand_i_over = &HCE
@@ -409,6 +410,7 @@ quit_sub:
             pf_k = 0
         ElseIf RadioButton_PFB2.Checked = True Then
             hand_i_over = &HDA
+            help_data(1) = PF_array(4)
             pf_k = help_data(1) Mod 256
         ElseIf RadioButton_PFC2.Checked = True Then
             hand_i_over = &HDB
