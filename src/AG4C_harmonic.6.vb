@@ -334,7 +334,7 @@ err:
             End If
         End If
 
-        temp_cal_data = 0  '5000=50%殿度
+        temp_cal_data = 0  '500=50%殿度
         If RadioButton_VA.Checked = True Then
             hand_i_over = &HC2
             temp_cal_data = 0
