@@ -166,7 +166,7 @@ ErrorHandler:
 
         ' Uses the same column layout as ListView1_MouseClick, read again so that a double-click
         ' or the 显示 button acts on the current selection. Column 2 gives the version that routes
-        ' JP23 and ZI08.
+        ' JP23 and ZI08, the row's Tag the suffix that routes AJ32.
         select_produce_name = ListView1.SelectedItems(0).SubItems(1).Text
         select_addr_value = ListView1.SelectedItems(0).SubItems(0).Text
         select_v_range = Val(ListView1.SelectedItems(0).SubItems(3).Text)
@@ -174,6 +174,7 @@ ErrorHandler:
         select_v_channal = Val(ListView1.SelectedItems(0).SubItems(5).Text)
         select_i_channal = Val(ListView1.SelectedItems(0).SubItems(6).Text)
         version_name = ListView1.SelectedItems(0).SubItems(2).Text
+        produce_name2 = ListView1.SelectedItems(0).Tag
 
         ' Cases are tested top to bottom and only the first match runs, so a code listed twice
         ' acts on its first branch alone. Matching is exact and case-sensitive on the model text

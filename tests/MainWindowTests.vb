@@ -19,7 +19,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub SelectedRowOpensTheScreenOfItsVersion()
+    Public Sub SelectedRowOpensTheScreenOfItsVersionAndSuffix()
         Ui.Run(Sub()
                    ' JP23 V1.0, V2.0, V3.0: the search ends on V3.0; the V2.0 row opens AG4C_harmonic_V2.
                    Search(3, 5)
@@ -36,6 +36,13 @@ Public Class MainWindowTests
                    list.SelectedItems.Clear()
                    list.Items(0).Selected = True
                    shown = Ui.Modal(Sub() Ui.Forms.frmmain.演示ToolStripMenuItem.PerformClick(), Sub(form) Assert.IsType(Of DUL24X_V2)(form))
+                   Assert.NotNull(shown)
+
+                   ' AJ32 with suffix 10, then another AJ32: the first row still opens AP32.
+                   Search(11, 12)
+                   list.SelectedItems.Clear()
+                   list.Items(0).Selected = True
+                   shown = Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(), Sub(form) Assert.IsType(Of AP32)(form))
                    Assert.NotNull(shown)
                End Sub)
     End Sub

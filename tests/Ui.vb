@@ -54,6 +54,17 @@ Public Module Ui
             ui.IsBackground = True
             ui.Start()
             ready.WaitOne()
+            ' Forms and their fonts go with the UI thread before the runtime finalizes what is left
+            ' (libgdiplus fonts finalized beside a live UI thread can crash the process at exit).
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                                pump.Invoke(New MethodInvoker(Sub()
+                                                                                                  For Each form As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                                                                                      form.Dispose()
+                                                                                                  Next
+                                                                                                  Application.ExitThread()
+                                                                                              End Sub))
+                                                                ui.Join(5000)
+                                                            End Sub
         End SyncLock
     End Sub
 
