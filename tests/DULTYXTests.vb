@@ -3,25 +3,6 @@
 ''' program opens them: search, select the row, receive_produce_name.
 ''' </summary>
 Public Class DULTYXTests
-    ''' <summary>
-    ''' Answers the next InputBox with text on a tick of clock, or of a timer of its own. Mono's
-    ''' InputBox is a plain Form with a TextBox and an "OK" button.
-    ''' </summary>
-    Private Shared Sub AnswerInputBox(ByVal text As String, Optional ByVal clock As System.Windows.Forms.Timer = Nothing)
-        Dim own As Boolean = clock Is Nothing
-        If own Then clock = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
-        Dim answer As EventHandler = Nothing
-        answer = Sub()
-                     Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType() Is GetType(Form) AndAlso f.Visible)
-                     If box Is Nothing Then Return
-                     RemoveHandler clock.Tick, answer
-                     If own Then clock.Dispose()
-                     box.Controls.OfType(Of TextBox)().Single().Text = text
-                     box.Controls.OfType(Of Button)().Single(Function(b) b.Text = "OK").PerformClick()
-                 End Sub
-        AddHandler clock.Tick, answer
-    End Sub
-
     ''' <summary>The 24 status labels of YX0024, "1" first for bit 0.</summary>
     Private Shared Function Bits(ByVal screen As YX0024) As String
         Return String.Concat(Enumerable.Range(0, 24).Select(Function(n) screen.Controls.Find("Label_bit" & n, True)(0).Text))
@@ -56,7 +37,7 @@ Public Class DULTYXTests
                                 Assert.True(Ui.WaitFor(Function() screen.TextBox_VI1.Text = "500.0", 3000))
                                 Ui.Device.Registers(20)(&H4E) = 0
                                 ' OK is pressed on a poll's tick, right after the poll went out.
-                                AnswerInputBox("80", screen.Timer1)
+                                Ui.AnswerInputBox("80", screen.Timer1)
                                 screen.Button_CUT_ZERO.PerformClick()
                                 Assert.True(Ui.WaitFor(Function() Ui.Device.Registers(20)(&H4E) = 80, 2000))
                                 Assert.Contains("14 06 00 4E 00 50 EB 24", Ui.Device.Requests)
@@ -136,12 +117,12 @@ Public Class DULTYXTests
                                 Sub(form)
                                     Dim screen = DirectCast(form, YX0024)
                                     screen.Button1.PerformClick()
-                                    AnswerInputBox("24")
+                                    Ui.AnswerInputBox("24")
                                     screen.Button_SREALY_ON.PerformClick()
                                     Assert.True(Ui.WaitFor(Function() screen.TextBoxRecieve.Text.Contains("15 05 00 17 FF 00 3F 2A"), 2000), screen.TextBoxRecieve.Text)
                                     Assert.Contains("15 05 00 17 FF 00 3F 2A", Ui.Device.Requests)
                                     Dim sent As Integer = Ui.Device.Requests.Count
-                                    AnswerInputBox("25")
+                                    Ui.AnswerInputBox("25")
                                     screen.Button_SREALY_OFF.PerformClick()
                                     Assert.True(Ui.WaitFor(Function() Ui.Messages.Contains("通道错误"), 2000))
                                     Ui.Idle(200)

@@ -52,12 +52,12 @@ Public Class HP08Tests
                    Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
                             Sub(form)
                                 Dim screen = DirectCast(form, HP08)
-                                AnswerInputBox("300")
+                                Ui.AnswerInputBox("300")
                                 screen.Button_CUT_ZERO.PerformClick()
                                 Assert.True(Ui.WaitFor(Function() Ui.Device.Registers(7)(&H4E) = 300, 1000))
                                 Assert.Contains(Requests(), Function(r) r.StartsWith("07 06 00 CE 12 34 "))
 
-                                AnswerInputBox(Nothing)
+                                Ui.AnswerInputBox(Nothing)
                                 screen.Button_CUT_ZERO.PerformClick()
                                 Dim polls As Integer = Requests().Count(Function(r) r.StartsWith("07 03 00 00 00 4C "))
                                 Assert.True(Ui.WaitFor(Function() Requests().Count(Function(r) r.StartsWith("07 03 00 00 00 4C ")) > polls, 2500), "polling stopped")
@@ -93,24 +93,4 @@ Public Class HP08Tests
             Return Ui.Device.Requests.ToArray()
         End SyncLock
     End Function
-
-    ''' <summary>
-    ''' Answers the next InputBox: Mono's is a plain Form with the text box and OK/Cancel as its
-    ''' accept and cancel buttons. Nothing cancels it.
-    ''' </summary>
-    Private Shared Sub AnswerInputBox(ByVal text As String)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType() Is GetType(Form))
-                                   If box Is Nothing Then Return
-                                   timer.Dispose()
-                                   If text Is Nothing Then
-                                       DirectCast(box.CancelButton, Button).PerformClick()
-                                   Else
-                                       box.Controls.OfType(Of TextBox)().Single().Text = text
-                                       DirectCast(box.AcceptButton, Button).PerformClick()
-                                   End If
-                               End Sub
-        timer.Start()
-    End Sub
 End Class

@@ -8,15 +8,10 @@ Public Class HarmonicTests
     Private Shared Sub Open(Of T As Form)(ByVal address As Integer, ByVal body As Action(Of T), Optional ByVal unlocked As Boolean = False)
         Ui.Run(Sub()
                    Ui.Find(address)
-                   ' Each test opens a new screen, as after starting the program.
-                   Ui.Forms.AG4C_harmonic = Nothing
-                   Ui.Forms.AG4C_harmonic_V2 = Nothing
-                   Ui.Forms.AG4C_harmonic_V3 = Nothing
                    flay_clat_static = Not unlocked
                    Try
                        Dim shown As Form = Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
                                                     Sub(form)
-                                                        Focus(form)
                                                         Assert.True(Ui.WaitFor(Function() Form.ActiveForm Is form, 1000), "the screen is not active")
                                                         body(DirectCast(form, T))
                                                     End Sub)
@@ -25,25 +20,6 @@ Public Class HarmonicTests
                        flay_clat_static = True
                    End Try
                End Sub)
-    End Sub
-
-    ' TabControl1_Selected reads Form.ActiveForm, which Mono takes from the X input focus; with no
-    ' window manager under Xvfb nothing activates a window, so the test gives the screen the focus
-    ' as a user's click would.
-    <System.Runtime.InteropServices.DllImport("libX11")>
-    Private Shared Function XOpenDisplay(ByVal name As IntPtr) As IntPtr
-    End Function
-    <System.Runtime.InteropServices.DllImport("libX11")>
-    Private Shared Function XSetInputFocus(ByVal display As IntPtr, ByVal window As IntPtr, ByVal revertTo As Integer, ByVal time As IntPtr) As Integer
-    End Function
-    <System.Runtime.InteropServices.DllImport("libX11")>
-    Private Shared Function XCloseDisplay(ByVal display As IntPtr) As Integer
-    End Function
-
-    Private Shared Sub Focus(ByVal form As Form)
-        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
-        XSetInputFocus(display, form.Handle, 2, IntPtr.Zero)
-        XCloseDisplay(display)
     End Sub
 
     ''' <summary>Waits until every box shows its text (the dynamic display blanks them on each poll).</summary>

@@ -3,7 +3,7 @@ Imports System.Runtime.ExceptionServices
 ''' <summary>
 ''' Test helper. Runs test bodies on one thread with a message loop, as the program runs (its
 ''' default form instances belong to one thread); links the program to the device stand-in on a
-''' pty pair with the launcher's DataReceived raiser; answers message boxes as a user would.
+''' pty pair with the launcher's DataReceived raiser; answers message and input boxes as a user would.
 ''' </summary>
 Public Module Ui
     Public Device As ModbusDevice
@@ -180,6 +180,30 @@ Public Module Ui
         Dim list As ListView = Forms.frmmain.ListView1
         Assert.Equal(address.ToString(), list.Items(0).Text)
         list.Items(0).Selected = True
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next InputBox with text (Nothing cancels it) on a tick of clock, or of a timer
+    ''' of its own. Mono's InputBox is a plain Form with a TextBox and OK/Cancel as its accept and
+    ''' cancel buttons.
+    ''' </summary>
+    Public Sub AnswerInputBox(ByVal text As String, Optional ByVal clock As System.Windows.Forms.Timer = Nothing)
+        Dim own As Boolean = clock Is Nothing
+        If own Then clock = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+        Dim answer As EventHandler = Nothing
+        answer = Sub()
+                     Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType() Is GetType(Form) AndAlso f.Visible)
+                     If box Is Nothing Then Return
+                     RemoveHandler clock.Tick, answer
+                     If own Then clock.Dispose()
+                     If text Is Nothing Then
+                         DirectCast(box.CancelButton, Button).PerformClick()
+                     Else
+                         box.Controls.OfType(Of TextBox)().Single().Text = text
+                         DirectCast(box.AcceptButton, Button).PerformClick()
+                     End If
+                 End Sub
+        AddHandler clock.Tick, answer
     End Sub
 
     Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
