@@ -104,8 +104,6 @@ Public Class AGC44Tests
                    Try
                        Ui.Find(6)
                        flay_clat_static = False
-                       ' A screen loaded under the lock keeps Button1 hidden, so this one starts anew.
-                       Ui.Forms.AGC44 = Nothing
                        Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
                                 Sub(form)
                                     Dim screen = DirectCast(form, AGC44)
@@ -129,7 +127,6 @@ Public Class AGC44Tests
                                 End Sub)
                    Finally
                        flay_clat_static = True
-                       Ui.Forms.AGC44 = Nothing
                        Ui.Device.Registers(6)(&H64) = 0
                    End Try
                End Sub)

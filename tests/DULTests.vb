@@ -52,8 +52,6 @@ Public Class DULTests
         Ui.Run(Sub()
                    Ui.Find(14)
                    flay_clat_static = False
-                   ' A screen loaded under the lock keeps Button1 hidden; start from a new one.
-                   Ui.Forms.DUL24X_V2 = Nothing
                    Try
                        Open(Sub(form)
                                 Dim screen = DirectCast(form, DUL24X_V2)
@@ -151,8 +149,6 @@ Public Class DULTests
         Ui.Run(Sub()
                    Ui.Find(14)
                    flay_clat_static = False
-                   ' A screen loaded under the lock keeps Button1 hidden; start from a new one.
-                   Ui.Forms.DUL24X_V2 = Nothing
                    Try
                        Open(Sub(form)
                                 Dim screen = DirectCast(form, DUL24X_V2)

@@ -10,7 +10,6 @@ Public Class HP08Tests
     Public Sub HP08ShowsTheReadingsOfBothPolls()
         Ui.Run(Sub()
                    Ui.Find(7)
-                   Ui.Forms.HP08 = Nothing
                    Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
                             Sub(form)
                                 Dim screen = DirectCast(form, HP08)
@@ -29,7 +28,6 @@ Public Class HP08Tests
     Public Sub ZP08ShowsEveryEnergyNegativePowerAndFrequency()
         Ui.Run(Sub()
                    Ui.Find(9)
-                   Ui.Forms.ZP08 = Nothing
                    Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
                             Sub(form)
                                 Dim screen = DirectCast(form, ZP08)
@@ -48,7 +46,6 @@ Public Class HP08Tests
     Public Sub ZeroMaskWritesTheValueAndPollingGoesOnWhenTheBoxIsCancelled()
         Ui.Run(Sub()
                    Ui.Find(7)
-                   Ui.Forms.HP08 = Nothing
                    Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
                             Sub(form)
                                 Dim screen = DirectCast(form, HP08)
@@ -69,7 +66,6 @@ Public Class HP08Tests
     Public Sub ZeroCalibrationInDebugModeBehindTheLockThenTheFrequencyTabPolls()
         Ui.Run(Sub()
                    Ui.Find(9)
-                   Ui.Forms.ZP08 = Nothing
                    flay_clat_static = False
                    Try
                        Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),

@@ -137,10 +137,6 @@ Public Class PowerTests
     Private Shared Sub Open(ByVal address As Integer, ByVal unlocked As Boolean, ByVal body As Action(Of Form))
         Ui.Run(Sub()
                    Ui.Find(address)
-                   ' Fresh default instances: a closed dialog keeps its controls' state for the next ShowDialog.
-                   Ui.Forms.AP32 = Nothing
-                   Ui.Forms.AJ3220 = Nothing
-                   Ui.Forms.AP4B = Nothing
                    If unlocked Then flay_clat_static = False
                    Try
                        Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(), body)
