@@ -117,11 +117,21 @@ Public Module Ui
     Public Function Modal(ByVal open As Action, ByVal body As Action(Of Form)) As Form
         Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
         Dim shown As Form = Nothing
+        Dim candidate As Form = Nothing
         Dim failure As ExceptionDispatchInfo = Nothing
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   shown = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f) AndAlso f.GetType().Name <> "MessageBoxForm")
-                                   If shown Is Nothing Then Return
+                                   ' The newest form is taken when it is still the newest on the next tick with no message
+                                   ' box open: a form's Load may show a message box and then another dialog.
+                                   Dim found As Form = Nothing
+                                   If Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = "MessageBoxForm") Then
+                                       found = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f))
+                                   End If
+                                   If found Is Nothing OrElse found IsNot candidate Then
+                                       candidate = found
+                                       Return
+                                   End If
+                                   shown = found
                                    timer.Stop()
                                    Try
                                        body(shown)
