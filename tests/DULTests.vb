@@ -111,13 +111,8 @@ Public Class DULTests
                    Open(Sub(form) Assert.True(Ui.WaitFor(Function() Shown(form, "TextBox_VI").SequenceEqual(expected), 3000)))
 
                    ' A second search finds ZH08 and then ZI08 (0 voltage, 8 current channels).
-                   Dim comm As frmcomm = Ui.Forms.frmcomm
-                   comm.Show()
-                   comm.LinkLabel_COM.Text = Ui.PortName
-                   comm.TextBox1.Text = "17"
-                   comm.TextBox2.Text = "18"
-                   comm.start_find.PerformClick()
-                   Assert.True(Ui.WaitFor(Function() comm.IsDisposed, 5000), "the search did not end")
+                   Dim comm As frmcomm = Ui.Search(17, 18)
+                   Assert.True(comm.IsDisposed, "the search did not end")
                    Assert.Equal({0, 8}, {v_channal, i_channal})
                    Ui.Forms.frmmain.ListView1.Items(0).Selected = True
                    Open(Sub(form)

@@ -5,15 +5,7 @@
 Public Class MainWindowTests
     ''' <summary>Searches first..last through frmcomm's own controls and closes it at the end.</summary>
     Private Shared Sub Search(ByVal first As Integer, ByVal last As Integer)
-        Ui.StartProgram()
-        Dim comm As frmcomm = Ui.Forms.frmcomm
-        comm.Show()
-        comm.LinkLabel_COM.Text = Ui.PortName
-        comm.TextBox1.Text = first.ToString()
-        comm.TextBox2.Text = last.ToString()
-        Ui.Answer = DialogResult.Yes
-        comm.start_find.PerformClick()
-        Assert.True(Ui.WaitFor(Function() Ui.Messages.Count > 0, 2000 + 700 * (last - first + 1)), "the search did not end")
+        Dim comm As frmcomm = Ui.Search(first, last)
         If Not comm.IsDisposed Then comm.Close()
         Ui.Messages.Clear()
     End Sub

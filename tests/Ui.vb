@@ -170,10 +170,10 @@ Public Module Ui
     End Sub
 
     ''' <summary>
-    ''' Searches one address through frmcomm's own controls, as the port dialog does, and selects
-    ''' the module found in frmmain's list.
+    ''' Searches first..last through frmcomm's own controls, as the port dialog does, until its
+    ''' last message (搜索完毕 answered Yes, which closes it, or 没有搜索到). Returns frmcomm.
     ''' </summary>
-    Public Sub Find(ByVal address As Integer)
+    Public Function Search(ByVal first As Integer, ByVal last As Integer) As frmcomm
         StartProgram()
         Dim comm As frmcomm = Forms.frmcomm
         comm.Show()
@@ -182,16 +182,21 @@ Public Module Ui
         comm.Label_databit.Text = "8"
         comm.Label_stopbit.Text = "1"
         com_parity_value = 0
-        comm.TextBox1.Text = address.ToString()
-        comm.TextBox2.Text = address.ToString()
+        comm.TextBox1.Text = first.ToString()
+        comm.TextBox2.Text = last.ToString()
         Answer = DialogResult.Yes
+        Messages.Clear()
+        comm.start_find.PerformClick()
+        Assert.True(WaitFor(Function() Messages.Count > 0, 4000 + 500 * (last - first + 1)), "the search did not end")
+        Return comm
+    End Function
+
+    ''' <summary>Searches one address and selects the module found in frmmain's list.</summary>
+    Public Sub Find(ByVal address As Integer)
+        Dim comm As frmcomm = Search(address, address)
         ' A reply read after the next address's tick (a loaded machine) ends a search with "not
         ' found": it is searched again once, as a user would.
-        For attempt As Integer = 1 To 2
-            Messages.Clear()
-            comm.start_find.PerformClick()
-            If WaitFor(Function() comm.IsDisposed, 5000) Then Exit For
-        Next
+        If Not comm.IsDisposed Then comm = Search(address, address)
         Assert.True(comm.IsDisposed, "the search did not end")
         Dim list As ListView = Forms.frmmain.ListView1
         Assert.Equal(address.ToString(), list.Items(0).Text)
