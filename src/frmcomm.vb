@@ -346,7 +346,7 @@ errhand:
         If flay_hardware_interface_error = 1 Then
 
             list_item = My.Forms.frmmain.ListView1.Items.Add(addr_value)
-            list_item.SubItems.AddRange(New String() {produce_name, version_name, v_range, i_range, v_channal, i_channal})
+            list_item.SubItems.AddRange(New String() {produce_name, version_name, v_range, i_range, v_channal, i_channal, vi_range})
             list_item.Tag = produce_name2
             ' The first row is always the one selected, so select_addr_value refers to the first
             ' device listed.

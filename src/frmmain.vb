@@ -166,13 +166,15 @@ ErrorHandler:
 
         ' Uses the same column layout as ListView1_MouseClick, read again so that a double-click
         ' or the 显示 button acts on the current selection. Column 2 gives the version that routes
-        ' JP23 and ZI08, the row's Tag the suffix that routes AJ32.
+        ' JP23 and ZI08, the row's Tag the suffix that routes AJ32, the unshown subitem 7 the
+        ' resolution the screens scale by.
         select_produce_name = ListView1.SelectedItems(0).SubItems(1).Text
         select_addr_value = ListView1.SelectedItems(0).SubItems(0).Text
         select_v_range = Val(ListView1.SelectedItems(0).SubItems(3).Text)
         select_I_range = Val(ListView1.SelectedItems(0).SubItems(4).Text)
         select_v_channal = Val(ListView1.SelectedItems(0).SubItems(5).Text)
         select_i_channal = Val(ListView1.SelectedItems(0).SubItems(6).Text)
+        vi_range = Val(ListView1.SelectedItems(0).SubItems(7).Text)
         version_name = ListView1.SelectedItems(0).SubItems(2).Text
         produce_name2 = ListView1.SelectedItems(0).Tag
 

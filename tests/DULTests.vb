@@ -103,23 +103,23 @@ Public Class DULTests
     End Sub
 
     <Fact>
-    Public Sub V5ScalesByTheSelectedRowsChannelsAfterAnotherModuleWasFound()
+    Public Sub V5ScalesByTheSelectedRowsChannelsAndResolutionAfterAnotherModuleWasFound()
         Ui.Run(Sub()
                    ' ZH08: 4 voltage channels (range 250), then 4 current channels (range 5).
                    Dim expected = {"220.00", "221.50", "219.20", "48.00", "2.5000", "1.2000", "4.8000", "0.7500"}
                    Ui.Find(17)
                    Open(Sub(form) Assert.True(Ui.WaitFor(Function() Shown(form, "TextBox_VI").SequenceEqual(expected), 3000)))
 
-                   ' A second search finds ZH08 and then ZI08 (0 voltage, 8 current channels).
+                   ' A second search finds ZH08 and then ZI08 (0 voltage, 8 current channels, resolution 20000).
                    Dim comm As frmcomm = Ui.Search(17, 18)
                    Assert.True(comm.IsDisposed, "the search did not end")
-                   Assert.Equal({0, 8}, {v_channal, i_channal})
+                   Assert.Equal({0, 8, 20000}, {v_channal, i_channal, vi_range})
                    Ui.Forms.frmmain.ListView1.Items(0).Selected = True
                    Open(Sub(form)
                             Dim screen = DirectCast(form, DUL24X_V5)
                             Assert.True(Ui.WaitFor(Function() Val(screen.TextBox_receive_count.Text) >= 1, 3000))
                             Assert.Equal(expected, Shown(form, "TextBox_VI"))
-                            Assert.Equal({"250", "5", "4", "4"}, {screen.TextBox_vrange.Text, screen.TextBox_irange.Text, screen.TextBox_v_channl.Text, screen.TextBox_i_channl.Text})
+                            Assert.Equal({"250", "5", "4", "4", "10000"}, {screen.TextBox_vrange.Text, screen.TextBox_irange.Text, screen.TextBox_v_channl.Text, screen.TextBox_i_channl.Text, screen.TextBox_fbl.Text})
                         End Sub)
                End Sub)
     End Sub
