@@ -4,8 +4,9 @@ Imports System.Reflection
 ''' Stand-in for the host's serial events: Mono's SerialPort never raises DataReceived. A worker
 ''' thread raises it for every open SerialPort held by an open form whenever more bytes wait than
 ''' at its last raise, one raise at a time, as Windows does on its own thread.
-''' "stubs run PROGRAM.exe" runs the program with it; "stubs device PTY DATAFILE" serves the
-''' device stand-in on PTY.
+''' "stubs run PROGRAM.exe" runs the program with it in an application domain of its own, where the
+''' program is the entry assembly (My.Application.Info and My.Settings name the program, not stubs);
+''' "stubs device PTY DATAFILE" serves the device stand-in on PTY.
 ''' </summary>
 Public Module Launcher
     Private started As Boolean
@@ -18,16 +19,13 @@ Public Module Launcher
             device.Serve(args(1))
             Return
         End If
-        Dim program As Assembly = Assembly.LoadFrom(args(1))
-        Dim folder As String = Path.GetDirectoryName(Path.GetFullPath(args(1)))
-        AddHandler AppDomain.CurrentDomain.AssemblyResolve,
-            Function(sender, e)
-                Dim file As String = Path.Combine(folder, New AssemblyName(e.Name).Name & ".dll")
-                Return If(IO.File.Exists(file), Assembly.LoadFrom(file), Nothing)
-            End Function
-        StartRaiser()
-        Dim entry As MethodInfo = program.EntryPoint
-        entry.Invoke(Nothing, If(entry.GetParameters().Length = 0, Nothing, New Object() {args.Skip(2).ToArray()}))
+        Dim program As String = Path.GetFullPath(args(1))
+        Dim setup As New AppDomainSetup()
+        setup.ApplicationBase = Path.GetDirectoryName(program)
+        setup.ConfigurationFile = program & ".config"
+        Dim domain As AppDomain = AppDomain.CreateDomain(Path.GetFileNameWithoutExtension(program), Nothing, setup)
+        CType(domain.CreateInstanceFromAndUnwrap(GetType(Raiser).Assembly.Location, GetType(Raiser).FullName), Raiser).Start()
+        domain.ExecuteAssembly(program, args.Skip(2).ToArray())
     End Sub
 
     Public Sub StartRaiser()
@@ -81,3 +79,12 @@ Public Module Launcher
         Return ports
     End Function
 End Module
+
+''' <summary>Starts the raiser in the program's own domain, where its forms are.</summary>
+Public Class Raiser
+    Inherits MarshalByRefObject
+
+    Public Sub Start()
+        StartRaiser()
+    End Sub
+End Class
