@@ -1,7 +1,9 @@
 ''' <summary>
 ''' Stand-in for the measuring modules on the serial line (no module is here): answers Modbus RTU
 ''' for the slave addresses of a data file, on the device end of a pty pair. Every address keeps
-''' a table of 16-bit registers. Function 3 and 4 read it, 6 and 16 write it; any other function
+''' a table of 16-bit registers. Function 3 and 4 read it, 6 and 16 write it. A 16 write from
+''' &amp;H50 (address, baud code, parity/stop code) moves the table to the address written once it
+''' is answered; the codes stay stored, as the line settings are not followed. Any other function
 ''' (the modules' own commands, &amp;H5A, &amp;HCE, &amp;HAE, 5, &amp;H0F ...) is answered with its
 ''' first six bytes and their CRC. A bad CRC or an address not served gets no answer. A frame
 ''' ends after a short silence on the line. Every request and reply is printed in hex.
@@ -69,6 +71,10 @@ Public Class ModbusDevice
                     table((reg + i) And &HFFFF) = frame(7 + 2 * i) * 256 + frame(8 + 2 * i)
                 Next
                 reply.AddRange(frame.Take(6))
+                If reg = &H50 Then
+                    Registers.Remove(frame(0))
+                    Registers(table(&H50)) = table
+                End If
             Case Else
                 reply.AddRange(frame.Take(6))
         End Select

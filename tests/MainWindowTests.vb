@@ -61,9 +61,18 @@ Public Class MainWindowTests
                                 End Sub)
                        Assert.Equal({"您确定要修改上面参数吗！", "产品修改参数成功！,是否关闭设置"}, Ui.Messages)
                        ' Address 30, baud index 7 (19200), code 3 (no parity, two stop bits).
-                       Assert.Equal({30, 7, 3}, Ui.Device.Registers(14).Skip(&H50).Take(3))
+                       Assert.Equal({30, 7, 3}, Ui.Device.Registers(30).Skip(&H50).Take(3))
+                       Assert.Equal(0, Ui.Forms.frmmain.ListView1.Items.Count)
+                       ' A new search finds the module at 30 and no longer at 14.
+                       Ui.Find(30)
+                       Assert.Equal("ZU04", Ui.Forms.frmmain.ListView1.Items(0).SubItems(1).Text)
+                       Search(14, 14)
                        Assert.Equal(0, Ui.Forms.frmmain.ListView1.Items.Count)
                    Finally
+                       If Ui.Device.Registers.ContainsKey(30) Then
+                           Ui.Device.Registers(14) = Ui.Device.Registers(30)
+                           Ui.Device.Registers.Remove(30)
+                       End If
                        Array.Copy(saved, 0, Ui.Device.Registers(14), &H50, 3)
                    End Try
                End Sub)
