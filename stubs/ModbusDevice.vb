@@ -3,10 +3,13 @@
 ''' for the slave addresses of a data file, on the device end of a pty pair. Every address keeps
 ''' a table of 16-bit registers. Function 3 and 4 read it, 6 and 16 write it. A 16 write from
 ''' &amp;H50 (address, baud code, parity/stop code) moves the table to the address written once it
-''' is answered; the codes stay stored, as the line settings are not followed. Any other function
-''' (the modules' own commands, &amp;H5A, &amp;HCE, &amp;HAE, 5, &amp;H0F ...) is answered with its
-''' first six bytes and their CRC. A bad CRC or an address not served gets no answer. A frame
-''' ends after a short silence on the line. Every request and reply is printed in hex.
+''' is answered; the codes stay stored, as the line settings are not followed. Function 5 switches
+''' relay k (frame bytes 2-3; on at &amp;HFF00, off at 0), 15 the relays from k (one data bit each,
+''' the first byte's lowest bit first); relay k's status is bit k of registers 0:1 (register 1
+''' holds bits 0-15, register 0 bits 16-31). These and any other function (the modules' own
+''' commands, &amp;H5A, &amp;HCE, &amp;HAE ...) are answered with their first six bytes and their
+''' CRC. A bad CRC or an address not served gets no answer. A frame ends after a short silence on
+''' the line. Every request and reply is printed in hex.
 ''' </summary>
 Public Class ModbusDevice
     Public ReadOnly Registers As New Dictionary(Of Integer, Integer())
@@ -75,6 +78,14 @@ Public Class ModbusDevice
                     Registers.Remove(frame(0))
                     Registers(table(&H50)) = table
                 End If
+            Case 5
+                Relay(table, reg, count = &HFF00)
+                reply.AddRange(frame.Take(6))
+            Case 15
+                For i As Integer = 0 To count - 1
+                    Relay(table, reg + i, (frame(7 + i \ 8) >> (i Mod 8)) Mod 2 = 1)
+                Next
+                reply.AddRange(frame.Take(6))
             Case Else
                 reply.AddRange(frame.Take(6))
         End Select
@@ -83,6 +94,16 @@ Public Class ModbusDevice
         reply.Add(CByte(c \ 256))
         Return reply.ToArray()
     End Function
+
+    ''' <summary>Switches relay k's status bit: bit k of registers 0:1.</summary>
+    Private Shared Sub Relay(ByVal table() As Integer, ByVal k As Integer, ByVal switchOn As Boolean)
+        Dim bit As Integer = 1 << (k Mod 16)
+        If switchOn Then
+            table(1 - k \ 16) = table(1 - k \ 16) Or bit
+        Else
+            table(1 - k \ 16) = table(1 - k \ 16) And Not bit
+        End If
+    End Sub
 
     ''' <summary>Serves the pty end at path until the process ends; call it on its own thread.</summary>
     Public Sub Serve(ByVal path As String)

@@ -89,6 +89,7 @@ Public Class DULTYXTests
         Ui.Run(Sub()
                    Ui.Find(21)
                    flay_clat_static = False
+                   Dim saved() As Integer = Ui.Device.Registers(21).Take(2).ToArray()
                    Try
                        Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
                                 Sub(form)
@@ -100,9 +101,18 @@ Public Class DULTYXTests
                                     screen.Button_REALY_ON.PerformClick()
                                     Assert.True(Ui.WaitFor(Function() screen.TextBoxRecieve.Text.Contains("15 0F 00 00 00 18 56 D5"), 2000), screen.TextBoxRecieve.Text)
                                     Assert.Contains("15 0F 00 00 00 18 03 FF FF FF 31 B4", Ui.Device.Requests)
+                                    ' Back to 产品读数: the status row shows all 24 relays on.
+                                    screen.Button1.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() Bits(screen) = New String("1"c, 24), 3000), Bits(screen))
+                                    screen.Button1.PerformClick()
+                                    screen.Button_REALY_OFF.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() screen.TextBoxRecieve.Text.Contains("15 0F 00 00 00 18 56 D5"), 2000), screen.TextBoxRecieve.Text)
+                                    screen.Button1.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() Bits(screen) = New String("0"c, 24), 3000), Bits(screen))
                                 End Sub)
                    Finally
                        flay_clat_static = True
+                       Array.Copy(saved, Ui.Device.Registers(21), 2)
                    End Try
                End Sub)
     End Sub
@@ -112,6 +122,7 @@ Public Class DULTYXTests
         Ui.Run(Sub()
                    Ui.Find(21)
                    flay_clat_static = False
+                   Dim saved() As Integer = Ui.Device.Registers(21).Take(2).ToArray()
                    Try
                        Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
                                 Sub(form)
@@ -127,9 +138,22 @@ Public Class DULTYXTests
                                     Assert.True(Ui.WaitFor(Function() Ui.Messages.Contains("通道错误"), 2000))
                                     Ui.Idle(200)
                                     Assert.Equal(sent, Ui.Device.Requests.Count)
+                                    ' Relay 24 off, then on again: back at 产品读数 its bit (the last) follows.
+                                    Ui.AnswerInputBox("24")
+                                    screen.Button_SREALY_OFF.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() screen.TextBoxRecieve.Text.Contains("15 05 00 17 00 00"), 2000), screen.TextBoxRecieve.Text)
+                                    screen.Button1.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() Bits(screen) = "100101100011110010100100", 3000), Bits(screen))
+                                    screen.Button1.PerformClick()
+                                    Ui.AnswerInputBox("24")
+                                    screen.Button_SREALY_ON.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() screen.TextBoxRecieve.Text.Contains("15 05 00 17 FF 00"), 2000), screen.TextBoxRecieve.Text)
+                                    screen.Button1.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() Bits(screen) = "100101100011110010100101", 3000), Bits(screen))
                                 End Sub)
                    Finally
                        flay_clat_static = True
+                       Array.Copy(saved, Ui.Device.Registers(21), 2)
                    End Try
                End Sub)
     End Sub
