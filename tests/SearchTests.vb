@@ -7,7 +7,7 @@ Public Class SearchTests
                    Assert.True(comm.IsDisposed, "the search did not end")
                    Assert.Equal("搜索完毕，是否关闭搜索", Ui.Messages.Single())
                    Dim rows = Ui.Forms.frmmain.ListView1.Items.Cast(Of ListViewItem)().Select(Function(r) String.Join(",", r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text))).ToArray()
-                   Assert.Equal({"3,JP23,V1.0,250,5,3,3", "4,JP23,V2.0,250,5,3,3", "5,JP23,V3.0,250,5,3,3", "6,JP12,V1.0,250,5,12,12"}, rows)
+                   Assert.Equal({"3,JP23,V1.0,250,5,3,3,10000", "4,JP23,V2.0,250,5,3,3,10000", "5,JP23,V3.0,250,5,3,3,10000", "6,JP12,V1.0,250,5,12,12,10000"}, rows)
                    Assert.Contains(Ui.Device.Requests, Function(r) r.StartsWith("06 03 00 4B 00 12 "))
                End Sub)
     End Sub
