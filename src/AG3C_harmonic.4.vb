@@ -122,7 +122,7 @@ Partial Public Class AG3C_harmonic
                 TextBox_SA.Text = Format(S_array(0) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / 10000.0, "0.000")
                 TextBox_SC.Text = Format(S_array(2) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / 10000.0, "0.000")
             ElseIf Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) < 300 Then
-                TextBox_PA.Text = Format(P_array(0) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / 10000.0, "0.00")
+                TextBox_PA.Text = Format(P_array(0) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / 1000.0, "0.00")
                 TextBox_PC.Text = Format(P_array(2) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / 1000.0, "0.00")
 
                 TextBox_QA.Text = Format(Q_array(0) * Val(TextBox_vrange.Text) * Val(TextBox_irange.Text) / 1000.0, "0.00")
