@@ -658,7 +658,7 @@ err_handle:
         flay_receive_error = 55
 
 
-        If (TabControl1.SelectedIndex = 2) And (flay_receive_arer = 55) Then
+        If (TabControl1.SelectedIndex = 4) And (flay_receive_arer = 55) Then
             Dim mesg As String
             mesg = ""
             For Each sendtime In send_buf
