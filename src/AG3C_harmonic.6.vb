@@ -48,7 +48,7 @@ Partial Public Class AG3C_harmonic
         ElseIf RadioButton_IC.Checked = True Then   'C相电流校准
             hand_i_over = &HC7
         ElseIf RadioButton_PA.Checked = True Then
-
+            hand_i_over = &HC8
         ElseIf RadioButton_PA.Checked = True Then   'A相功率校准(此时备用功率）
             hand_i_over = &HC8
         ElseIf RadioButton_PC.Checked = True Then   'C相功率校准(此时备用无功）
@@ -425,8 +425,8 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' Sends command 0xCF with zero data. Errors are swallowed, so the repeated calls in
-    ''' Button_init_Click cannot tell whether any frame was written.
+    ''' Sends command 0xCF with zero data. Errors are shown in a message box, but the repeated calls
+    ''' in Button_init_Click cannot tell whether any frame was written.
     ''' </summary>
     Sub send_init_progarm()
         On Error GoTo L0
@@ -449,6 +449,7 @@ L0:
 
         Exit Sub
 L0:
+        MsgBox("发送失败：" & Err.Description, MsgBoxStyle.OkOnly, "提示")
     End Sub
 
     Private Sub Button_init_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_init.Click
@@ -516,6 +517,7 @@ L0:
         End If
         Exit Sub
 L0:
+        MsgBox("发送失败：" & Err.Description, MsgBoxStyle.OkOnly, "提示")
 
     End Sub
 
