@@ -28,9 +28,9 @@ Partial Public Class AG4C_harmonic
             If a > 92 Then
                 ReDim receivedData(a - 1)
                 SerialPort1.Read(receivedData, 0, a)
-                ' The checksum sits in the last two bytes with the low byte first, so bytes 0x34
+                ' The checksum sits in bytes 91 and 92 with the low byte first, so bytes 0x34
                 ' 0x12 give 0x1234.
-                b = receivedData(a - 2) + receivedData(a - 1) * 256
+                b = receivedData(91) + receivedData(92) * 256
                 If CRC16(receivedData, 90) <> b Then
                     Exit Sub
                 End If
