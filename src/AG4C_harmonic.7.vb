@@ -4,7 +4,7 @@ Partial Public Class AG4C_harmonic
     Public Delegate Sub RecieveRefreshMethodDelegate(ByVal text As String)
 
     Public Sub send_init_progarm() '产品初始化命令
-        ' Any error, such as a closed port, ends the sub silently with nothing reported.
+        ' Any error, such as a closed port, ends the sub after showing the error in a message box.
         On Error GoTo err1
         Dim csdate(5) As Byte, Crc_Value As Integer
         csdate(0) = select_addr_value
@@ -26,6 +26,7 @@ Partial Public Class AG4C_harmonic
         Exit Sub
 
 err1:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "提示")
     End Sub
 
     Private Sub Button_init_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_init.Click
@@ -69,7 +70,7 @@ err1:
         Exit Sub
 
 err1:
-
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "提示")
     End Sub
 
     Private Sub Button_init_energy_Click(ByVal sender As Object, ByVal e As System.EventArgs)
