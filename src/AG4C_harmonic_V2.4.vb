@@ -165,9 +165,8 @@ Partial Public Class AG4C_harmonic_V2
                 SerialPort1.Read(buffer_rec, 0, num)
                 Dim rec_crc As Integer = 0
                 rec_crc = CInt(buffer_rec(num - 2) + buffer_rec(num - 1) * 256)
-                ' The CRC length here follows the read size, unlike the fixed 92 used for
-                ' circuit-one frames.
-                If CRC16(buffer_rec, num - 3) = rec_crc Then
+                ' The CRC length here is fixed at 68, as the fixed 92 is for circuit-one frames.
+                If CRC16(buffer_rec, 68) = rec_crc Then
                     flay_receive_error = &H58
                     ' The frame holds 33 unsigned words, 0 to 32, ending at bytes 67 and 68, so
                     ' har_value_array needs at least 33 entries.
@@ -187,7 +186,7 @@ Partial Public Class AG4C_harmonic_V2
                 SerialPort1.Read(buffer_rec, 0, num)
                 Dim rec_crc As Integer = 0
                 rec_crc = CInt(buffer_rec(num - 2) + buffer_rec(num - 1) * 256)
-                If CRC16(buffer_rec, num - 3) = rec_crc Then
+                If CRC16(buffer_rec, 88) = rec_crc Then
                     flay_receive_error = &H58
                     Dim jj As Integer = 0
                     ' This uses the circuit-one counter layout packed four bytes per counter:
