@@ -270,7 +270,9 @@ err1:
         send_data(6) = crc_value Mod 256
         send_data(7) = crc_value \ 256
         SerialPort1.Write(send_data, 0, 8)
+        Exit Sub
 err1:
+        MsgBox(Err.Description, vbOKOnly, "提示")
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -295,7 +297,9 @@ err1:
         send_data(6) = crc_value Mod 256
         send_data(7) = crc_value \ 256
         SerialPort1.Write(send_data, 0, 8)
+        Exit Sub
 err1:
+        MsgBox(Err.Description, vbOKOnly, "提示")
     End Sub
 
     Private Sub Button_hand_cal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_hand_cal.Click
@@ -430,7 +434,9 @@ err1:
         send_data(6) = crc_value Mod 256
         send_data(7) = crc_value \ 256
         SerialPort1.Write(send_data, 0, 8)
+        Exit Sub
 err1:
+        MsgBox(Err.Description, vbOKOnly, "提示")
     End Sub
 
     Private Sub TextBox_calt_count_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_calt_count.KeyPress
@@ -759,7 +765,8 @@ err1:
             Exit Sub
 
         End If
-
+        Exit Sub
 err1:
+        MsgBox(Err.Description, vbOKOnly, "提示")
     End Sub
 End Class
