@@ -12,7 +12,7 @@ Partial Public Class AG4C_harmonic_V2
     ''' <summary>
     ''' Builds the six-byte init frame (address, then &amp;HAE &amp;HDC &amp;H00 &amp;H00 &amp;H00),
     ''' appends a two-byte CRC and sends all eight bytes. Any error, such as a closed port, jumps to
-    ''' err and the sub ends silently.
+    ''' err and the error message is shown to the user.
     ''' </summary>
     Sub send_init_progarm()
         On Error GoTo err
@@ -35,7 +35,9 @@ Partial Public Class AG4C_harmonic_V2
         send_buf(6) = crc Mod 256
         send_buf(7) = crc \ 256
         SerialPort1.Write(send_buf, 0, 8)
+        Exit Sub
 err:
+        MsgBox(Err.Description, vbOKOnly, "提示")
     End Sub
 #Region "产品初始化设置"
 
@@ -76,7 +78,7 @@ err:
     '
     Private Sub Button_energy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_energy.Click
         ' The clear-energy frame is 06 00 FF AA 55 after the address, framed like the init
-        ' command. A serial error skips the send without any message.
+        ' command. A serial error skips the send and shows the error message.
         On Error GoTo err
         Dim crc_gal As Integer
         Dim warrning As Integer
@@ -95,8 +97,10 @@ err:
             send_buf(7) = crc_gal \ 256
             SerialPort1.Write(send_buf, 0, 8)
         End If
+        Exit Sub
 
 err:
+        MsgBox(Err.Description, vbOKOnly, "提示")
     End Sub
 
 #End Region
