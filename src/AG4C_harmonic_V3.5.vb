@@ -34,8 +34,8 @@ Partial Public Class AG4C_harmonic_V3
                 Call SerialPort1.Read(data_buffer, 0, buffer)
                 ' The received CRC is in the last two bytes, low byte first.
                 arh_buffer = CInt(data_buffer(buffer - 2) + (data_buffer(buffer - 1) * 256))
-                ' The checked length here is a fixed 92, while modes 2 and 3 derive it from
-                ' buffer.
+                ' The checked length here is a fixed 92, as modes 2 and 3 fix theirs at 68
+                ' and 88.
                 value = CRC16(data_buffer, 92)
                 ' On a mismatch the bytes are already consumed and are discarded, and
                 ' flay_receive_error is left unchanged.
@@ -221,9 +221,8 @@ Partial Public Class AG4C_harmonic_V3
                 temp_string = ""
                 Call SerialPort1.Read(data_buffer, 0, buffer)
                 arh_buffer = CInt(data_buffer(buffer - 2) + (data_buffer(buffer - 1) * 256))
-                ' The harmonic CRC length follows buffer, so longer replies are checked over their
-                ' whole body.
-                value = CRC16(data_buffer, buffer - 3)
+                ' The harmonic CRC length is fixed at 68, as the fixed 92 is for main readings.
+                value = CRC16(data_buffer, 68)
                 If value = arh_buffer Then
                     flay_receive_error = &H58
                     calt_count = 0
@@ -244,7 +243,7 @@ Partial Public Class AG4C_harmonic_V3
                 temp_string = ""
                 Call SerialPort1.Read(data_buffer, 0, buffer)
                 arh_buffer = CInt(data_buffer(buffer - 2) + (data_buffer(buffer - 1) * 256))
-                value = CRC16(data_buffer, buffer - 3)
+                value = CRC16(data_buffer, 88)
                 If value = arh_buffer Then
                     flay_receive_error = &H58
                     calt_count = 0
