@@ -279,9 +279,9 @@ quit_sub:
         aa(6) = k Mod 256
         aa(7) = k \ 256
         SerialPort1.Write(aa, 0, 8)
-
+        Exit Sub
 quit_sub:
-
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "提示")
     End Sub
 
 
@@ -303,9 +303,9 @@ quit_sub:
         aa(6) = k Mod 256
         aa(7) = k \ 256
         SerialPort1.Write(aa, 0, 8)
-
+        Exit Sub
 quit_sub:
-
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "提示")
 
     End Sub
 
@@ -429,7 +429,9 @@ quit_sub:
         aa(6) = k Mod 256
         aa(7) = k \ 256
         SerialPort1.Write(aa, 0, 8)
+        Exit Sub
 quit_sub2:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "提示")
 
     End Sub
 
@@ -808,7 +810,7 @@ quit_sub2:
         ' Needed so normal completion does not fall through into the error label.
         Exit Sub
 quit_subb:
-
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "提示")
 
     End Sub
 
