@@ -11,8 +11,8 @@ Partial Public Class AG4C_harmonic_V3
     Public Sub send_init_progarm()
 
         ' Any error, such as a closed port or a CRC2 value above 65535 overflowing a Byte, jumps
-        ' to the label at the end. The frame is then silently not sent, and the caller is not
-        ' told.
+        ' to the label at the end. The frame is then not sent, and the error is shown to the
+        ' user.
         On Error GoTo send_init_progarm_err
 
         Dim CRC2 As Integer, readData_132(5) As Byte
@@ -42,7 +42,9 @@ Partial Public Class AG4C_harmonic_V3
         '  发送读数据数组 发送的字节数组，设备内部缓冲区写入开始的偏移量，发送字节数
 
 
+        Exit Sub
 send_init_progarm_err:
+        MsgBox(Err.Description, vbExclamation, "提示")
     End Sub
 
     ''' <summary>
@@ -102,7 +104,9 @@ Button_init_Click_err:
 
         '  发送读数据数组 发送的字节数组，设备内部缓冲区写入开始的偏移量，发送字节数
 
+        Exit Sub
 Button_energy_Click_err:
+        MsgBox(Err.Description, vbExclamation, "提示")
     End Sub
 
     Private Sub Button_init_energy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
