@@ -417,7 +417,7 @@ Partial Class AGC44
         Me.Label169.Name = "Label169"
         Me.Label169.Size = New System.Drawing.Size(112, 16)
         Me.Label169.TabIndex = 33
-        Me.Label169.Text = "6路反相无功："
+        Me.Label169.Text = "5路反相无功："
         '
         'TextBox_NVARHB2
         '
