@@ -346,8 +346,8 @@ Partial Public Class AGC44
     ''' </summary>
     Private Sub Button_phase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_phase.Click
 
-        ' Any error, such as a closed port, jumps to the empty label at the end, so the frame is
-        ' dropped with no message.
+        ' Any error, such as a closed port, jumps to the label at the end, so the frame is
+        ' dropped with the error message.
         On Error GoTo msgwrite_err
         Dim CRC_R As Integer
         Dim write_bytes(5) As Byte
@@ -369,12 +369,13 @@ Partial Public Class AGC44
         write_bytes(7) = CRC_R \ (256)
         SerialPort1.Write(write_bytes, 0, 8)
 msgwrite_err:
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
 
     End Sub
 
     ''' <summary>
     ''' Builds the six-byte init frame (address, &amp;HCE, &amp;HD4, three zero bytes) plus the
-    ''' checksum. Errors end the method without a message.
+    ''' checksum. Errors end the method with the error message.
     ''' </summary>
     Public Sub send_init_progarm()
 
@@ -394,6 +395,7 @@ msgwrite_err:
         write_bytes(7) = CRC_R \ (256)
         SerialPort1.Write(write_bytes, 0, 8)
 msgwrite_err1:
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
 
     End Sub
 
@@ -714,8 +716,9 @@ msgwrite_err:
             SerialPort1.Write(write_bytes, 0, 57)
             TimeDelay(500)
         End If
-        Timer1.Enabled = True
 msgwrite_err:
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
+        Timer1.Enabled = True
 
     End Sub
 
@@ -821,9 +824,10 @@ msgwrite_err:
 
             SerialPort1.Write(write_bytes, 0, 73)
             TimeDelay(500)
-            Timer1.Enabled = True
         End If
 msgwrite_err:
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
+        Timer1.Enabled = True
     End Sub
 
     ''' <summary>
@@ -907,8 +911,9 @@ msgwrite_err:
             SerialPort1.Write(write_bytes, 0, 57)
             TimeDelay(500)
         End If
-        Timer1.Enabled = True
 msgwrite_err:
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
+        Timer1.Enabled = True
     End Sub
 
     ''' <summary>
@@ -992,8 +997,9 @@ msgwrite_err:
             SerialPort1.Write(write_bytes, 0, 57)
             TimeDelay(500)
         End If
-        Timer1.Enabled = True
 msgwrite_err:
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
+        Timer1.Enabled = True
     End Sub
 
     ''' <summary>
@@ -1025,7 +1031,8 @@ msgwrite_err:
             SerialPort1.Write(write_bytes, 0, 57)
             TimeDelay(500)
         End If
-        Timer1.Enabled = True
 msgwrite_err:
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
+        Timer1.Enabled = True
     End Sub
 End Class
