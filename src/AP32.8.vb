@@ -227,7 +227,7 @@ Partial Public Class AP32
     Private Sub Button_phase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_phase.Click
         Dim ADDR_TO_SEND(5) As Byte
         Dim cls_crc_out As Integer
-        ' Any error in this sub jumps to errexit and ends it silently with no frame sent. Writing
+        ' Any error in this sub jumps to errexit and ends it with a message and no frame sent. Writing
         ' while the serial port is not open is one such error.
         On Error GoTo errexit
         PF_ALL = 5000
@@ -253,6 +253,7 @@ Partial Public Class AP32
         End If
         Exit Sub
 errexit:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
     End Sub
     ''' <summary>
     ''' Uses the same eight-byte layout as the phase frame, with command byte &amp;HCC. Button_init
@@ -278,6 +279,7 @@ errexit:
         SerialPort1.Write(ADDR_TO_SEND, 0, 8)
         Exit Sub
 errexit:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
     End Sub
     ''' <summary>
     ''' Asks for confirmation first, because after initialisation the device has to be adjusted
@@ -356,6 +358,7 @@ errexit:
         End If
         Exit Sub
 errexit:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
     End Sub
     ''' <summary>
     ''' No confirmation here; one click sends the frame at once.
