@@ -254,8 +254,8 @@ Partial Public Class AP4B
     End Sub
 
     Private Sub Button_phase_Click(sender As System.Object, e As System.EventArgs) Handles Button_phase.Click
-        ' Any error, such as a closed port or an invalid CRC byte, jumps to L1 and ends the
-        ' handler silently. No frame is sent and no message is shown.
+        ' Any error, such as a closed port or an invalid CRC byte, jumps to L1, which shows the
+        ' error message. No frame is sent.
         On Error GoTo L1
 
         Dim crch_value As Integer
@@ -280,17 +280,18 @@ Partial Public Class AP4B
             send_byte(7) = crch_value \ 256
             SerialPort1.Write(send_byte, 0, 8)
         Else
-            MsgBox("请确保相位校准在60°或者0.5L", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, "提示")
+            MsgBox("请确保相位校准在60°或者0.5L", MsgBoxStyle.OkOnly, "提示")
         End If
 
         Exit Sub
 L1:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "提示")
 
     End Sub
 
 
     Sub send_init_progarm()
-        ' Errors here are swallowed, so Button_init_Click cannot tell whether a write failed.
+        ' Errors here show a message, but Button_init_Click cannot tell whether a write failed.
         On Error GoTo L2
         Dim crch_value As Integer
         Dim send_byte(5) As Byte
@@ -308,6 +309,7 @@ L1:
         SerialPort1.Write(send_byte, 0, 8)
         Exit Sub
 L2:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "提示")
 
     End Sub
     Private Sub Button_init_Click(sender As System.Object, e As System.EventArgs) Handles Button_init.Click
