@@ -1036,12 +1036,16 @@ Partial Public Class DUL24X_V2
 
 
         ' Open throws if the port name does not exist or another program holds the port. In that
-        ' case the rest of this method, including enabling Timer1, does not run.
-        SerialPort1.Open()
+        ' case the message is shown and the rest of this method still runs.
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
-        ' Timer1 is started only after Open returns, so the first tick finds the port open with
+        ' Timer1 is started only when the port is open, so the first tick finds the port open with
         ' the settings above.
-        Timer1.Enabled = True
+        Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0
         flay_receive_arer = 0
         Me.StartPosition = FormStartPosition.CenterScreen
