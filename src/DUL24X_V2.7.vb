@@ -799,6 +799,7 @@ Err_:
         SerialPort1.Write(test_data_arr, 0, 8)
 
 Err_:
+        If Err.Number <> 0 Then Err.Raise(Err.Number, Err.Source, Err.Description)
     End Sub
 
     Private Sub Button_init_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_init.Click
@@ -838,6 +839,7 @@ Err_:
         End If
 
 Err_:
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.OKOnly, "提示")
     End Sub
 
     Private Sub Button_energy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -1099,6 +1101,7 @@ Err_:
 
 
 Err_:
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.OKOnly, "提示")
     End Sub
 
     Private Sub Label22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
