@@ -264,11 +264,13 @@ Partial Public Class DUL24X_V2
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         On Error GoTo cmderr_handle
-        Dim sendbuf(0 To 5) As Byte, crc_value As Integer, tempval As Double, tempval2 As Integer
+        Dim sendbuf(0 To 5) As Byte, crc_value As Integer, tempval As Double, tempval2 As Integer, tempstr As String
 
-        ' A cancelled or non-numeric entry cannot convert to Double and jumps straight to
-        ' cmderr_handle, so the command is silently skipped.
-        tempval = InputBox("请输入额定值的百分比", "请输入校准值，最大额定值的100%", 50)
+        ' A cancelled entry skips the command; a non-numeric one cannot convert to Double and
+        ' jumps to cmderr_handle, which shows the error.
+        tempstr = InputBox("请输入额定值的百分比", "请输入校准值，最大额定值的100%", 50)
+        If tempstr = "" Then Exit Sub
+        tempval = tempstr
 
         ' Assigning the Double product to an Integer rounds to the nearest whole number, with
         ' halves going to the even value.
@@ -294,6 +296,7 @@ Partial Public Class DUL24X_V2
         SerialPort1.Write(sendbuf, 0, 8)
         Exit Sub
 cmderr_handle:
+        MsgBox(Err.Description, MsgBoxStyle.OKOnly, "提示")
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
