@@ -203,6 +203,7 @@ fenveza:
         dat(7) = i \ 256
         SerialPort1.Write(dat, 0, 8)
 fenveza:
+        If Err.Number <> 0 Then Err.Raise(Err.Number, Err.Source, Err.Description)
     End Sub
 
 
@@ -230,6 +231,7 @@ fenveza:
 
         End If
 fenveza:
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.OKOnly, "提示")
     End Sub
 
     Private Sub Button_energy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -434,6 +436,7 @@ fenveza:
         dat(12) = crc \ 256
         SerialPort1.Write(dat, 0, 13)
 fenveza:
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.OKOnly, "提示")
     End Sub
 
     Private Sub Label22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -677,12 +680,13 @@ fenveza:
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         On Error GoTo fenveza
-        Dim i, ci As Integer, amp As Double
+        Dim i, ci As Integer, amp As Double, s As String
         Dim dat(5) As Byte
 
-        ' If the user cancels, InputBox returns an empty string. Converting it to Double raises an
-        ' error, so control jumps to fenveza and no frame is sent.
-        amp = InputBox("请输入额定值的百分比", "请输入校准值，最大额定值的100%", 50)
+        ' If the user cancels, InputBox returns an empty string and no frame is sent.
+        s = InputBox("请输入额定值的百分比", "请输入校准值，最大额定值的100%", 50)
+        If s = "" Then Exit Sub
+        amp = s
         ' The calibration value is a percentage of vi_range. For example, 50% of 1000 gives 500,
         ' sent as dat(4) = 1 and dat(5) = &HF4. The conversion to Integer rounds any fraction.
         ci = amp * vi_range / 100
@@ -703,6 +707,7 @@ fenveza:
         SerialPort1.Write(dat, 0, 8)
 
 fenveza:
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.OKOnly, "提示")
     End Sub
 
 
