@@ -297,10 +297,16 @@ Out:
         Timer1.Enabled = False
         TimeDelay(100)
         If SerialPort1.IsOpen Then
-            SerialPort1.Close()
+            Dim closer As New Thread(AddressOf ClosePortQuietly)
+            closer.Start()
         End If
         Return
 Out:
+    End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
     End Sub
 
 
