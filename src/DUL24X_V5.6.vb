@@ -882,9 +882,11 @@ DisplayError:
         scratch(7) = check \ 256
 
         SerialPort1.Write(scratch, 0, 8)
+        Exit Sub
 
-' Reached on both success and failure, so a failed write ends the routine with no message.
+' Reached only on failure: a failed write shows the error.
 ERROR_SEND:
+        MsgBox(Err.Description, 64, "提示")
     End Sub
 
 
