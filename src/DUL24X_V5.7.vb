@@ -1,9 +1,11 @@
 Partial Public Class DUL24X_V5
     Inherits System.Windows.Forms.Form
 
+    Private init_send_failed As Boolean
+
     Private Sub Button_zero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_zero.Click
-        ' Any runtime error, such as writing to a closed port, jumps to exit_err and ends the
-        ' handler silently with nothing sent.
+        ' Any runtime error, such as writing to a closed port, jumps to exit_err, which shows the
+        ' error, and nothing is sent.
         On Error GoTo exit_err
         Dim crc, revalue As Integer, ToSendBuffer(5) As Byte
         ToSendBuffer(0) = select_addr_value '起始位
@@ -21,7 +23,9 @@ Partial Public Class DUL24X_V5
         ToSendBuffer(6) = (crc) Mod 256 'crc
         ToSendBuffer(7) = (crc) \ 256
         SerialPort1.Write(ToSendBuffer, 0, 8)
+        Exit Sub
 exit_err:
+        MsgBox(Err.Description, 64, "提示")
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -42,7 +46,9 @@ exit_err:
         ToSendBuffer(6) = (crc) Mod 256 'crc
         ToSendBuffer(7) = (crc) \ 256
         SerialPort1.Write(ToSendBuffer, 0, 8)
+        Exit Sub
 exit_err:
+        MsgBox(Err.Description, 64, "提示")
     End Sub
 
     Private Sub Button_hand_cal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_hand_cal.Click
@@ -60,7 +66,9 @@ exit_err:
         ToSendBuffer(6) = (crcdata) Mod 256 'crc
         ToSendBuffer(7) = (crcdata) \ 256
         SerialPort1.Write(ToSendBuffer, 0, 8)
+        Exit Sub
 exit_err:
+        MsgBox(Err.Description, 64, "提示")
     End Sub
 
     Private Sub TextBox_calt_count_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
@@ -389,7 +397,9 @@ exit_err:
         ToSendBuffer(6) = (crc) Mod 256  'crc
         ToSendBuffer(7) = (crc) \ 256
         SerialPort1.Write(ToSendBuffer, 0, 8)
+        Exit Sub
 exit_err:
+        init_send_failed = True
     End Sub
 
     Private Sub Button_init_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_init.Click
@@ -399,6 +409,7 @@ exit_err:
         ' Style 4 gives Yes/No buttons, and 6 is the Yes result.
         vval = MsgBox("产品初始化，初始化后产品将需要重新调试", 4, "提示")
         If vval = 6 Then
+            init_send_failed = False
             ' The init frame is sent five times, 100 ms apart, with the UI pumped between sends.
             ' vval is reused as the loop counter.
             For vval = 0 To 4
@@ -406,6 +417,10 @@ exit_err:
                 Threading.Thread.Sleep(100)
                 Windows.Forms.Application.DoEvents()
             Next vval
+            If init_send_failed Then
+                MsgBox("初始化指令发送失败", 64, "提示")
+                Exit Sub
+            End If
             ' After a 300 ms wait the device list on frmmain is cleared and this form closes,
             ' because the product must be set up again.
             Threading.Thread.Sleep(300)
