@@ -432,8 +432,10 @@ send_mima_end:
         tx_byte(7) = crc_value \ 256
 
         Me.SerialPort1.Write(tx_byte, 0, 8) '//发数据
+        Exit Sub
 
 pa_end:
+        MsgBox(Err.Description, 64, "提示")
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -457,8 +459,10 @@ pa_end:
         tx_byte(7) = crc_value \ 256
 
         Me.SerialPort1.Write(tx_byte, 0, 8) '//发数据
+        Exit Sub
 
 pb_end:
+        MsgBox(Err.Description, 64, "提示")
     End Sub
 
     ''' <summary>
@@ -655,8 +659,10 @@ send_end:
         tx_byte(7) = crc_value \ 256
 
         Me.SerialPort1.Write(tx_byte, 0, 8) '//发数据
+        Exit Sub
 
 pa_end:
+        MsgBox(Err.Description, 64, "提示")
     End Sub
 
     ''' <summary>
