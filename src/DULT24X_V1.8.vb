@@ -538,6 +538,7 @@ LineError_Name:
         Exit Sub
 LineError_Name:
     End Sub
+    Private init_write_failed As Boolean
     ''' <summary>
     ''' Subcommand 0xD4 initializes the device. Per the prompt in Button_init_Click, the device must
     ''' be recalibrated afterwards.
@@ -559,6 +560,7 @@ LineError_Name:
         SerialPort1.Write(write_buf, 0, 8)
         Exit Sub
 LineError_Name:
+        init_write_failed = True
     End Sub
     ''' <summary>
     ''' No reply is checked, so the init frame is sent five times (q_temp 0 to 4), 100 ms apart.
@@ -572,13 +574,15 @@ LineError_Name:
         q_temp = MsgBox("产品初始化，初始化后产品将需要重新调试", MsgBoxStyle.YesNo, "提示")
         If q_temp = vbYes Then
             q_temp = 0
+            init_write_failed = False
             Do
                 send_init_progarm()
                 Thread.Sleep(100)
                 Application.DoEvents()
                 q_temp = q_temp + 1
             Loop Until q_temp > 4
-            ' After the last send, the device list on frmmain is cleared and this form closes.
+            If init_write_failed Then Exit Sub
+            ' After the last send, if no write failed, the device list on frmmain is cleared and this form closes.
             Thread.Sleep(300)
             frmmain.ListView1.Clear()
             Me.Close()
