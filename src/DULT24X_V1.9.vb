@@ -630,11 +630,13 @@ sys_err:
         ' 6 is the Yes result of MsgBox. The init command is sent 5 times, 100 ms apart. DoEvents
         ' keeps the form responsive between sends.
         If a = 6 Then
+            init_write_failed = False
             For a = 0 To 4
                 send_init_progarm()
                 Thread.Sleep(100)
                 Application.DoEvents()
             Next a
+            If init_write_failed Then Exit Sub
             ' The wait lets the last frame leave before the device list in frmmain is cleared and
             ' this form closes.
             Thread.Sleep(300)
