@@ -122,10 +122,10 @@ Partial Public Class HP08
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
             ''''接收显示模式2
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-            If rec > 106 Then
-                ' Mode 2 polls 53 registers, giving a 111-byte reply, but only 107 bytes are
-                ' required here. The CRC is taken from the last two bytes actually read, so a
-                ' partial or run-on read fails the check and is dropped.
+            If rec > 110 Then
+                ' Mode 2 polls 53 registers, giving a 111-byte reply, so anything shorter is
+                ' left in the port buffer. The CRC is taken from the last two bytes actually
+                ' read, so a run-on read fails the check and is dropped.
                 Dim ReceiveData(rec - 1) As Byte
                 Dim ShowData As String = ""
                 SerialPort1.Read(ReceiveData, 0, rec)
