@@ -273,8 +273,8 @@ Partial Public Class HP08
 
 
     Public Sub send_init_progarm()
-        ' Any error, including a closed serial port, jumps to the label below and returns
-        ' silently, so no frame is written.
+        ' Any error, including a closed serial port, jumps to the label below and is passed on
+        ' to the caller, so no frame is written.
         On Error GoTo send_init_progarm_Error
 
 
@@ -295,8 +295,10 @@ Partial Public Class HP08
         data(6) = temp_data1 Mod 256
         data(7) = temp_data1 \ 256
         SerialPort1.Write(data, 0, 8)
+        Exit Sub
 
 send_init_progarm_Error:
+        Throw Err.GetException()
         Exit Sub
     End Sub
 
@@ -318,13 +320,15 @@ send_init_progarm_Error:
 
             Next
             ' After a further 300 ms, the list on frmmain is cleared and this form closes, so
-            ' initialising always ends the session here.
+            ' a successful initialising ends the session here.
             Thread.Sleep(300)
             frmmain.ListView1.Clear()
             Me.Close()
         End If
+        Exit Sub
 
 Button_init_Click_Error:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "提示")
         Exit Sub
     End Sub
 
@@ -535,8 +539,8 @@ Button_gain0_Click_Error:
         data(5) = 2
         data(6) = 4
         ' Values go high byte first, unlike the checksum. Example: 1000 becomes 3, then 232. A
-        ' value above 65535 or below 0 overflows a Byte, and the handler then returns without
-        ' sending.
+        ' value above 65535 or below 0 overflows a Byte, and the handler then shows the error
+        ' without sending.
         data(7) = temp_data1 \ 256
         data(8) = temp_data1 Mod 256
         data(9) = temp_data2 \ 256
@@ -547,8 +551,10 @@ Button_gain0_Click_Error:
         data(11) = crc_data1 Mod 256
         data(12) = crc_data1 \ 256
         SerialPort1.Write(data, 0, 13)
+        Exit Sub
 
 Button_range_Click_Error:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "提示")
         Exit Sub
     End Sub
 
