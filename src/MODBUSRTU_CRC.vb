@@ -26,6 +26,7 @@ Public Class MODBUSRTU_CRC
         ReDim send((input.Length / 2) - 1)
         ' Mid is 1-based: i1 = 1, 3, 5 fills send(0), send(1), send(2).
         For i1 As Integer = 1 To input.Length - 1 Step 2
+            If Not (Uri.IsHexDigit(input(i1 - 1)) AndAlso Uri.IsHexDigit(input(i1))) Then Err.Raise(13)
             send((i1 - 1) / 2) = Val("&H" & Mid(input, i1, 2))
         Next
         crc = CRC16(send, UBound(send))
@@ -74,6 +75,7 @@ errs:
         End If
         ReDim send((input.Length / 2) - 1)
         For i1 As Integer = 1 To input.Length - 1 Step 2
+            If Not (Uri.IsHexDigit(input(i1 - 1)) AndAlso Uri.IsHexDigit(input(i1))) Then Err.Raise(13)
             send((i1 - 1) / 2) = Val("&H" & Mid(input, i1, 2))
         Next
         ' Fewer than four bytes cannot hold data plus a two-byte checksum.
