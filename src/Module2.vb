@@ -353,7 +353,7 @@ Module Module2
             Case 55
                 ba1_resistor_array = 10496
             Case 56
-                ba1_resistor_array = 10760
+                ba1_resistor_array = 10660
             Case 57
                 ba1_resistor_array = 10823
             Case 58
@@ -391,7 +391,7 @@ Module Module2
             Case 74
                 ba1_resistor_array = 13520
             Case 75
-                ba1_resistor_array = 13573
+                ba1_resistor_array = 13673
             Case 76
                 ba1_resistor_array = 13827
             Case 77
@@ -478,7 +478,7 @@ Module Module2
             Case 31
                 ba2_resistor_array = 13910
             Case 32
-                ba2_resistor_array = 14210
+                ba2_resistor_array = 14294
             Case 33
                 ba2_resistor_array = 14678
             Case 34
@@ -550,7 +550,7 @@ Module Module2
             Case 67
                 ba2_resistor_array = 27018
             Case 68
-                ba2_resistor_array = 27343
+                ba2_resistor_array = 27360
             Case 69
                 ba2_resistor_array = 27701
             Case 70
@@ -3084,9 +3084,12 @@ Module Module2
                 Else
                     ' Negative cold-junction temperature. Rows below the zero row are 10 degrees
                     ' apart for every type, so this uses a fixed spacing of 10 instead of min_buf.
-                    ' Unlike Row in the negative measured branch, Row_col is not stepped back one
+                    ' As with Row in the negative measured branch, Row_col is stepped back one
                     ' row when the quotient is 0.
                     Row_col = pos_find_count_array(buffer_signal_type) + Cur_col_T \ 10
+                    If (Row_col = pos_find_count_array(buffer_signal_type)) Then
+                        Row_col = Row_col - 1
+                    End If
                     If (Row_col = find_count_array(buffer_signal_type)) Then
                         Row_col = find_count_array(buffer_signal_type) - 1
                     End If
@@ -3099,9 +3102,9 @@ Module Module2
                     ' Temperature of Row_col relative to the zero row, which is zero or negative
                     ' in this branch.
                     smal = (Row_col - pos_find_count_array(buffer_signal_type)) * 10
-                    ' Example, type 13 with buf_col_t = -5: -5 \ 10 = 0, so Row_col = 27, smal = 0
-                    ' and the factor is -0.5. The value is 0 + (798 - 0) × (-0.5) = -399, and the
-                    ' result is (Temp_up_mv + 399) / 1000.
+                    ' Example, type 13 with buf_col_t = -5: -5 \ 10 = 0, so Row_col steps back to
+                    ' 26, smal = -10 and the factor is 0.5. The value is -392 + (0 - (-392)) × 0.5
+                    ' = -196, and the result is (Temp_up_mv + 196) / 1000.
                     Temp_col_mv = out_look_table_value_progarm(buffer_signal_type, Row_col) + (out_look_table_value_progarm(buffer_signal_type, Row_col + 1) _
                     - out_look_table_value_progarm(buffer_signal_type, Row_col)) * (Cur_col_T - smal) / 10
 
@@ -3175,9 +3178,12 @@ Module Module2
 
                     cal_temp_change_r_mv = Temp_up_mv / 1000
                 Else
-                    ' Same negative cold-junction row choice as in the positive branch, with no
-                    ' one-row step back when the quotient is 0.
+                    ' Same negative cold-junction row choice as in the positive branch, with the
+                    ' same one-row step back when the quotient is 0.
                     Row_col = pos_find_count_array(buffer_signal_type) + Cur_col_T \ 10
+                    If (Row_col = pos_find_count_array(buffer_signal_type)) Then
+                        Row_col = Row_col - 1
+                    End If
                     If (Row_col = find_count_array(buffer_signal_type)) Then
                         Row_col = find_count_array(buffer_signal_type) - 1
                     End If
