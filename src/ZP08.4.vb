@@ -139,7 +139,7 @@ Partial Public Class ZP08
         ElseIf flay_receive_static = 2 Then
             ' The mode-2 request asks for 33 registers (&H21), giving 3 + 66 + 2 = 71 bytes. Only
             ' the first 24 registers are stored in F.
-            If iByte > 66 Then
+            If iByte > 70 Then
                 ReDim a_byte3(iByte - 1)
                 str3 = ""
                 SerialPort1.Read(a_byte3, 0, iByte)
