@@ -361,7 +361,7 @@ ByeByeError:
 
         Exit Sub
 ByeByeError:
-
+        Err.Raise(Err.Number, Err.Source, Err.Description)
     End Sub
     Private Sub Button_init_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_init.Click
         On Error GoTo ByeByeError '程序出错
@@ -394,7 +394,7 @@ ByeByeError:
 
         Exit Sub
 ByeByeError:
-
+        MsgBox(Err.Description, vbOKOnly, "提示")
     End Sub
 
     Private Sub Button_energy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -594,7 +594,8 @@ ByeByeError:
         ' data bytes that follow.
         write_bytes(6) = &H4    '字节数
         ' Register data is big-endian. For example, 2200 becomes 0x08, 0x98. A value outside 0 to
-        ' 65535 overflows the Byte assignment, the error jumps to ByeByeError and nothing is sent.
+        ' 65535 overflows the Byte assignment, the error jumps to ByeByeError, which shows it, and
+        ' nothing is sent.
         write_bytes(7) = voltage_range \ 256   '电压量程高
         write_bytes(8) = voltage_range Mod 256   '电压量程低
         write_bytes(9) = current_range \ 256    '电流量程高
@@ -608,6 +609,7 @@ ByeByeError:
 
         Exit Sub
 ByeByeError:
+        MsgBox(Err.Description, vbOKOnly, "提示")
     End Sub
 
     Private Sub Label22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
