@@ -219,7 +219,7 @@ Partial Public Class AJ3220
 
     Private Sub Button_phase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_phase.Click
         ' Any runtime error, such as a closed port or a write timeout, jumps to label1, and the
-        ' click ends with no message.
+        ' click ends with the error message.
         On Error GoTo label1
         Dim crc16_return As Integer
         Dim crc16_data_one(0 To 5) As Byte
@@ -249,10 +249,11 @@ Partial Public Class AJ3220
         End If
         Exit Sub
 label1:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
     End Sub
     Public Sub send_init_progarm()
-        ' Errors jump to label1 and return silently, so callers cannot tell whether the frame was
-        ' written.
+        ' Errors jump to label1, which shows the error message; callers cannot tell whether the
+        ' frame was written.
         On Error GoTo label1
         Dim crc16_return As Integer
         Dim crc16_data_one(0 To 5) As Byte
@@ -270,6 +271,7 @@ label1:
         SerialPort1.Write(crc16_data_one, 0, 8)
         Exit Sub
 label1:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
     End Sub
     Private Sub Button_init_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_init.Click
         On Error GoTo label1
@@ -339,6 +341,7 @@ label1:
         End If
         Exit Sub
 label1:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
     End Sub
 
     Private Sub Button_init_energy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_init_energy.Click
