@@ -259,6 +259,7 @@ Partial Public Class AG4C
         End If
         Exit Sub
 Err:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
     End Sub
     Sub send_init_progarm()
         Dim crc16_value As Integer
@@ -278,6 +279,7 @@ Err:
         SerialPort1.Write(send_data, 0, 8)
         Exit Sub
 Err:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
     End Sub
 
     Private Sub Button_init_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_init.Click
@@ -343,6 +345,7 @@ Err:
         End If
         Exit Sub
 Err:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
     End Sub
 
     Private Sub Button_init_energy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_init_energy.Click
