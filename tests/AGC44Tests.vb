@@ -79,6 +79,29 @@ Public Class AGC44Tests
     End Sub
 
     <Fact>
+    Public Sub FailedEnergyClearShowsTheErrorAndPollingGoesOn()
+        Ui.Run(Sub()
+                   Open(Sub(screen)
+                            screen.TabControl1.SelectedIndex = 1
+                            Assert.True(Ui.WaitFor(Function() screen.TextBox_FKWHA1.Text = "1000.0", 3000))
+
+                            ' The port closes before the confirmed clear, so the write fails.
+                            screen.SerialPort1.Close()
+                            Ui.Answer = DialogResult.Yes
+                            Ui.Messages.Clear()
+                            screen.Button_SFKWH_CLEAR.PerformClick()
+                            Assert.Equal(2, Ui.Messages.Count)
+                            Assert.Equal("您确定要清零吗", Ui.Messages(0))
+                            Assert.True(screen.Timer1.Enabled, "polling stopped")
+
+                            screen.SerialPort1.Open()
+                            Dim before As Integer = Ui.Device.Requests.Count
+                            Assert.True(Ui.WaitFor(Function() Sent(before).Any(Function(r) r.StartsWith("06 03 01 ")), 3000))
+                        End Sub)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CommTabCountsAndClears()
         Ui.Run(Sub()
                    Open(Sub(screen)
