@@ -188,4 +188,19 @@ Public Class HarmonicTests
                 Assert.Equal("产品初始化，初始化后产品将需要重新调试", Ui.Messages.Last())
             End Sub, unlocked:=True)
     End Sub
+
+    <Fact>
+    Public Sub JP23V1SaysWhenTheEnergyClearIsNotSent()
+        Open(Of AG4C_harmonic)(3,
+            Sub(screen)
+                screen.Button1.PerformClick()
+                Assert.True(Ui.WaitFor(Function() screen.TextBoxRecieve.Text.Contains("03 06 00 4E 55 AA 57 10"), 1000))
+                ' The port is gone (an adapter pulled out): the clear is not written, and a message says so.
+                screen.SerialPort1.Close()
+                Dim before As Integer = Ui.Messages.Count
+                screen.Button_energy.PerformClick()
+                Assert.True(Ui.WaitFor(Function() Ui.Messages.Count = before + 2, 1000), String.Join(" | ", Ui.Messages))
+                Assert.Equal("您确定要清零吗", Ui.Messages(before))
+            End Sub, unlocked:=True)
+    End Sub
 End Class
