@@ -160,4 +160,29 @@ Public Class DULTests
                    End Try
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub V5CommandsOnAClosedPortSayTheSendFailedAndInitKeepsTheScreen()
+        Ui.Run(Sub()
+                   Ui.Find(17)
+                   flay_clat_static = False
+                   Try
+                       Open(Sub(form)
+                                Dim screen = DirectCast(form, DUL24X_V5)
+                                screen.Button1.PerformClick()
+                                ' The adapter is pulled in debug mode.
+                                screen.SerialPort1.Close()
+                                Dim asked As Integer = Ui.Messages.Count
+                                screen.Button_zero.PerformClick()
+                                Assert.Equal(asked + 1, Ui.Messages.Count)
+                                screen.Button_init.PerformClick()
+                                Assert.Equal({"产品初始化，初始化后产品将需要重新调试", "初始化指令发送失败"}, Ui.Messages.Skip(asked + 1))
+                                Assert.True(screen.Visible)
+                                Assert.Equal(1, Ui.Forms.frmmain.ListView1.Items.Count)
+                            End Sub)
+                   Finally
+                       flay_clat_static = True
+                   End Try
+               End Sub)
+    End Sub
 End Class
