@@ -157,4 +157,28 @@ Public Class DULTYXTests
                    End Try
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub DULTInitWithTheWriteFailingKeepsTheScreenAndTheList()
+        Ui.Run(Sub()
+                   Ui.Find(20)
+                   flay_clat_static = False
+                   Try
+                       Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
+                                Sub(form)
+                                    Dim screen = DirectCast(form, DULT24X_V1)
+                                    screen.Button1.PerformClick()
+                                    ' The adapter is gone: every init write fails.
+                                    screen.SerialPort1.Close()
+                                    screen.Button_init.PerformClick()
+                                    Assert.Contains("产品初始化，初始化后产品将需要重新调试", Ui.Messages)
+                                    Assert.False(screen.IsDisposed)
+                                    Assert.True(screen.Visible)
+                                    Assert.Equal(1, Ui.Forms.frmmain.ListView1.Items.Count)
+                                End Sub)
+                   Finally
+                       flay_clat_static = True
+                   End Try
+               End Sub)
+    End Sub
 End Class
