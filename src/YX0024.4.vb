@@ -204,7 +204,7 @@ Partial Public Class YX0024
         Dim x As Integer
         x = InputBox("请输入继电器通道", , )
         If x > 24 Or x < 1 Then
-            MsgBox("通道错误", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.YesNo, "警告")
+            MsgBox("通道错误", MsgBoxStyle.OkOnly, "警告")
             Exit Sub
         End If
 
@@ -230,7 +230,7 @@ Partial Public Class YX0024
         Dim set_output_relay(5) As Byte
         x = InputBox("请输入继电器通道", , )
         If x > 24 Or x < 1 Then
-            MsgBox("通道错误", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.YesNo, "警告")
+            MsgBox("通道错误", MsgBoxStyle.OkOnly, "警告")
             Exit Sub
         End If
         set_output_relay(0) = select_addr_value
