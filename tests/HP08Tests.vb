@@ -84,6 +84,31 @@ Public Class HP08Tests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub InitOnAFailedPortKeepsTheScreenAndTheListAndSaysSo()
+        Ui.Run(Sub()
+                   Ui.Find(7)
+                   flay_clat_static = False
+                   Try
+                       Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
+                                Sub(form)
+                                    Dim screen = DirectCast(form, HP08)
+                                    screen.Button1.PerformClick()
+                                    ' The line fails (the port is gone) before the init is confirmed.
+                                    screen.SerialPort1.Close()
+                                    Dim shown As Integer = Ui.Messages.Count
+                                    screen.Button_init.PerformClick()
+                                    ' The init question (answered Yes), then the write's error.
+                                    Assert.True(Ui.WaitFor(Function() Ui.Messages.Count = shown + 2, 2000), String.Join("|", Ui.Messages))
+                                    Assert.True(screen.Visible, "the screen closed as if the module had been initialised")
+                                    Assert.Equal(1, Ui.Forms.frmmain.ListView1.Items.Count)
+                                End Sub)
+                   Finally
+                       flay_clat_static = True
+                   End Try
+               End Sub)
+    End Sub
+
     Private Shared Function Requests() As String()
         SyncLock Ui.Device.Requests
             Return Ui.Device.Requests.ToArray()
