@@ -185,4 +185,18 @@ Public Class DULTests
                    End Try
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub V2OpensWithAMessageWhenItsPortIsGone()
+        Ui.Run(Sub()
+                   Ui.Find(14)
+                   ' The module was found, then its port went away (an unplugged adapter).
+                   com_partname = "/dev/ttyGONE"
+                   Ui.Messages.Clear()
+                   Dim shown As Boolean = False
+                   Open(Sub(form) shown = TypeOf form Is DUL24X_V2)
+                   Assert.True(shown, "the screen did not open")
+                   Assert.Single(Ui.Messages)
+               End Sub)
+    End Sub
 End Class
