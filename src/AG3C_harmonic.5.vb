@@ -495,8 +495,12 @@ err_handle:
         SerialPort1.Parity = com_Parity
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        SerialPort1.Open()
-        Timer1.Enabled = True
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0
         flay_receive_arer = 0
         Me.StartPosition = FormStartPosition.CenterScreen

@@ -404,10 +404,14 @@ exitsub1: Exit Sub
 
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        SerialPort1.Open()  '打开串口
+        Try
+            SerialPort1.Open()  '打开串口
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
         ' Polling starts only after the port is open. A tick before that would fail at Write and
         ' exit silently.
-        Timer1.Enabled = True '使能显示
+        Timer1.Enabled = SerialPort1.IsOpen '使能显示
 
         '开定时器显示
         flay_receive_static = 0 '测量返回值

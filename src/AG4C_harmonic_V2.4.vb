@@ -508,10 +508,14 @@ a:
         SerialPort1.Parity = com_Parity
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        SerialPort1.Open()
-        ' Polling starts only after Open returns. If Open throws, this line is not reached and the
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        ' Polling starts only when the port opened. If Open throws, its error is shown and the
         ' timer stays off.
-        Timer1.Enabled = True
+        Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0
         flay_receive_arer = 0
         Me.StartPosition = FormStartPosition.CenterScreen

@@ -641,11 +641,15 @@ exit5107:
         SerialPort1.Parity = CInt(com_Parity)
         SerialPort1.DataBits = CInt(com_databit)
         SerialPort1.StopBits = CInt(com_stopbit)
-        SerialPort1.Open()
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
         ' Polling starts only after the port is open, with mode 0 set on the next line before any
         ' reply can be parsed.
-        Timer1.Enabled = True
+        Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0
         flay_receive_arer = 0
         StartPosition = FormStartPosition.CenterScreen

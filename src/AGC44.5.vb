@@ -461,10 +461,14 @@ err_:
         SerialPort1.Parity = com_Parity
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        SerialPort1.Open()
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
         ' Polling starts only after the port is open, because every tick writes to it.
-        Timer1.Enabled = True
+        Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0
         flay_receive_arer = 0
         RadioButton_jt.Checked = True

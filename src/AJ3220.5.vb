@@ -375,15 +375,19 @@ ErrExit:
         TextBox_vrange.Focus()
         TabControl1.SelectTab(TabPage1)
         ' PortName and the other settings cannot be changed on an open port, so it is closed
-        ' first. If Open throws, the rest of Load does not run and the timer stays off.
+        ' first. If Open throws, its error is shown and the timer stays off.
         If SerialPort1.IsOpen Then SerialPort1.Close()
         SerialPort1.PortName = com_partname           '字符串
         SerialPort1.BaudRate = com_baud             '数字
         SerialPort1.Parity = CInt(com_Parity)
         SerialPort1.DataBits = CInt(com_databit)
         SerialPort1.StopBits = CInt(com_stopbit)
-        SerialPort1.Open()
-        Timer1.Enabled = True
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0
         flay_receive_arer = 0
         StartPosition = FormStartPosition.CenterScreen

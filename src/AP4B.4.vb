@@ -405,9 +405,13 @@ err1:
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
 
-        ' Open has no error handler here, so a missing or busy port raises out of Load.
-        SerialPort1.Open()
-        Timer1.Enabled = True
+        ' A missing or busy port shows its error, and the timer below stays off.
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0
         flay_receive_arer = 0
         Me.StartPosition = FormStartPosition.CenterScreen

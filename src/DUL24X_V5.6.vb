@@ -678,10 +678,14 @@ Partial Public Class DUL24X_V5
         SerialPort1.Parity = com_Parity
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        SerialPort1.Open()
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
         ' Enabled only after Open, so the first tick writes to an open port.
-        Timer1.Enabled = True       '打开定时轮询函数
+        Timer1.Enabled = SerialPort1.IsOpen       '打开定时轮询函数
         ' State 0 makes the first tick send the 31-register read from register 0.
         flay_receive_static = 0 '标识第一次要发送的指令
         flay_receive_arer = 0    '不接收串口数据

@@ -826,11 +826,15 @@ wrong:
         SerialPort1.Parity = com_Parity
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        ' If Open throws, Load ends here and the timer below is never enabled.
-        SerialPort1.Open()
+        ' If Open throws, its error is shown and the timer below is not enabled.
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
         ' Polling starts only after the port is open.
-        Timer1.Enabled = True
+        Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0
         flay_receive_arer = 0
 

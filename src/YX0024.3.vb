@@ -405,9 +405,13 @@ adc_jump_error:
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
         ' The port opens before the timer is enabled, so the first Tick writes to an open port.
-        SerialPort1.Open()
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
-        Timer1.Enabled = True ''此语句和中断有关，开中断方能开定时器
+        Timer1.Enabled = SerialPort1.IsOpen ''此语句和中断有关，开中断方能开定时器
 
         flay_receive_static = 0
         flay_receive_arer = 0
