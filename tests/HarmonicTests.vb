@@ -203,4 +203,26 @@ Public Class HarmonicTests
                 Assert.Equal("您确定要清零吗", Ui.Messages(before))
             End Sub, unlocked:=True)
     End Sub
+
+    <Fact>
+    Public Sub JP23V2ShowsNoCircuitOneReplyAfterATabSwitch()
+        Open(Of AG4C_harmonic_V2)(4,
+            Sub(screen)
+                Shows(screen.TextBox_VA, "220.40")
+                ' Each tab is chosen right after a circuit-one poll goes out, before its reply is read.
+                Dim poll As String = "04 03 00 60 00 2D 85 9C"
+                Dim polls As Integer = Count(poll)
+                Assert.True(Ui.WaitFor(Function() Count(poll) > polls, 2000))
+                screen.TabControl1.SelectedIndex = 2
+                Assert.False(Ui.WaitFor(Function() screen.TextBox_har2.Text = "264.00", 1000), "the circuit-one reply is shown as harmonics")
+                Shows(screen.TextBox_haraii, "3.04", screen.TextBox_har2, "0.30")
+
+                screen.TabControl1.SelectedIndex = 0
+                polls = Count(poll)
+                Assert.True(Ui.WaitFor(Function() Count(poll) > polls, 2000))
+                screen.TabControl1.SelectedIndex = 1
+                Assert.False(Ui.WaitFor(Function() screen.TextBox_VA2.Text = "314.56", 1000), "the circuit-one reply is shown as circuit two")
+                Shows(screen.TextBox_VA2, "230.40")
+            End Sub)
+    End Sub
 End Class
