@@ -360,10 +360,16 @@ err_handle:
         Timer1.Enabled = False
         TimeDelay(100)
         If (SerialPort1.IsOpen) Then
-            SerialPort1.Close()
+            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+            closer.Start()
         End If
         Exit Sub
 err_handle:
+    End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
     End Sub
 
 

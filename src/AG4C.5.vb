@@ -251,10 +251,16 @@ exitsub: Exit Sub
         Timer1.Enabled = False
         TimeDelay(100)
         If SerialPort1.IsOpen = True Then
-            SerialPort1.Close()
+            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+            closer.Start()
         End If
         Exit Sub
 exitsub1: Exit Sub
+    End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
     End Sub
 
     Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

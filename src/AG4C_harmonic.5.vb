@@ -468,9 +468,15 @@ last:
         Timer1.Enabled = False
         Call TimeDelay(100)
         If SerialPort1.IsOpen Then
-            SerialPort1.Close()
+            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+            closer.Start()
         End If
 last:
+    End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
     End Sub
 
     Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

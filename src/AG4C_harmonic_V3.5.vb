@@ -490,10 +490,16 @@ exit5107: Exit Sub
         Timer1.Enabled = False
         Call TimeDelay(100)
         If SerialPort1.IsOpen = True Then
-            SerialPort1.Close()
+            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+            closer.Start()
         End If
 ' Errors while closing are ignored so the form can still close.
 exit5107:
+    End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
     End Sub
 
     Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -322,10 +322,19 @@ err_:
         ' This gives a pending reply time to be handled before the port closes. Errors from
         ' closing are ignored.
         TimeDelay(100)
-        If SerialPort1.IsOpen Then SerialPort1.Close()
+        If SerialPort1.IsOpen Then
+            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+            closer.Start()
+        End If
         Exit Sub
 err_:
     End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
+    End Sub
+
     Private Sub AG4C40_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim temp1 As Integer = 80
         ' At 9600 baud, 80*110/9600 is about 0.92, and times 200 it stays under 300. Any rate

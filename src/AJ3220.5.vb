@@ -250,9 +250,17 @@ ErrExit:
         ' are swallowed by On Error.
         Timer1.Enabled = False
         TimeDelay(100)
-        If SerialPort1.IsOpen Then SerialPort1.Close()
+        If SerialPort1.IsOpen Then
+            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+            closer.Start()
+        End If
 Exit Sub
 ErrExit:
+    End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
     End Sub
 
     Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

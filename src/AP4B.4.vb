@@ -252,11 +252,17 @@ err1:
         Timer1.Enabled = False
         TimeDelay(100)
         If (SerialPort1.IsOpen) Then
-            SerialPort1.Close()
+            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+            closer.Start()
         End If
         Exit Sub
 err1:
 
+    End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
     End Sub
 
     Private Sub AP4B_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

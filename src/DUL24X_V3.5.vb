@@ -299,12 +299,18 @@ Partial Public Class DUL24X_V3
         Timer1.Enabled = False
         Call TimeDelay(100)
         If SerialPort1.IsOpen Then
-            SerialPort1.Close()
+            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+            closer.Start()
 
         End If
         Exit Sub
 1:
 
+    End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
     End Sub
 
     Private Sub AG4C_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

@@ -280,10 +280,16 @@ wrong:
         Timer1.Enabled = False
         Call TimeDelay(100)
         If SerialPort1.IsOpen = True Then
-            SerialPort1.Close()
+            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+            closer.Start()
         End If
         Exit Sub
 wrong:
+    End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
     End Sub
 
     Private Sub AG4C_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -367,10 +367,18 @@ err_:
         ' Polling stops before the port closes, so no further request is written to it.
         Timer1.Enabled = False
         Call TimeDelay(100)
-        If SerialPort1.IsOpen Then SerialPort1.Close()
+        If SerialPort1.IsOpen Then
+            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+            closer.Start()
+        End If
         Exit Sub
 err_:
         On Error GoTo 0
+    End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
     End Sub
 
     Private Sub AG4C_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

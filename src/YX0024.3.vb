@@ -247,9 +247,15 @@ adc_jump_error:
         Timer1.Enabled = False
         TimeDelay(100)
         If SerialPort1.IsOpen Then
-            SerialPort1.Close()
+            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+            closer.Start()
         End If
 adc_jump_error:
+    End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
     End Sub
 
     Private Sub AP4B_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -369,13 +369,19 @@ tagerror:
         TimeDelay(100)
 
         If SerialPort1.IsOpen = True Then
-            SerialPort1.Close()
+            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+            closer.Start()
 
         End If
 
         Exit Sub
 tagError:
 
+    End Sub
+
+    Private Sub ClosePortQuietly()
+        On Error Resume Next
+        SerialPort1.Close()
     End Sub
 
     Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
