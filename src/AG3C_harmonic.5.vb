@@ -355,7 +355,7 @@ err_handle:
     ''' The timer is stopped and a short wait made before closing, so no tick writes to a port being
     ''' closed. Errors on close are ignored.
     ''' </summary>
-    Private Sub AG4C_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub AG3C_harmonic_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo err_handle
         Timer1.Enabled = False
         TimeDelay(100)
@@ -374,7 +374,7 @@ err_handle:
 
 
 
-    Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AG3C_harmonic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim max_count As Integer
         max_count = 80
         ' 80 × 110 / baud × 200 gives about 183 ms at 9600 baud, which is raised to the 300 ms

@@ -461,7 +461,7 @@ last:
         End If
     End Sub
 
-    Private Sub AG4C_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub AG4C_harmonic_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo last
         ' The timer stops before the port closes, so no tick sends on a closed port. Errors while
         ' closing are ignored.
@@ -479,7 +479,7 @@ last:
         SerialPort1.Close()
     End Sub
 
-    Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AG4C_harmonic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim num As Integer
 

@@ -376,7 +376,7 @@ a:
         End If
     End Sub
 
-    Private Sub AG4C_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub AG4C_harmonic_V2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo a
         ' Polling stops before the port closes. Any error while closing is ignored.
         Timer1.Enabled = False
@@ -394,7 +394,7 @@ a:
         SerialPort1.Close()
     End Sub
 
-    Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AG4C_harmonic_V2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim bytewidth = 80
         autosend_time = bytewidth * 110 / com_baud
         autosend_time = autosend_time * 200

@@ -483,7 +483,7 @@ exit5107: Exit Sub
         End If
     End Sub
 
-    Private Sub AG4C_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub AG4C_harmonic_V3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo exit5107
         ' The timer stops first and the delay lets any exchange in progress finish before the port
         ' closes.
@@ -502,7 +502,7 @@ exit5107:
         SerialPort1.Close()
     End Sub
 
-    Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AG4C_harmonic_V3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         Dim s1 As Integer

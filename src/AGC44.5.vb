@@ -316,7 +316,7 @@ err_:
         End If
 
     End Sub
-    Private Sub AG4C_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub AGC44_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo err_
         Timer1.Enabled = False
         ' This gives a pending reply time to be handled before the port closes. Errors from
@@ -335,7 +335,7 @@ err_:
         SerialPort1.Close()
     End Sub
 
-    Private Sub AG4C40_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AGC44_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim temp1 As Integer = 80
         ' At 9600 baud, 80*110/9600 is about 0.92, and times 200 it stays under 300. Any rate
         ' above about 5867 baud therefore gets the 300 ms floor.
@@ -683,7 +683,7 @@ err_:
             TextBox_sendtime.Enabled = False
         Else
             TextBox_sendtime.Enabled = True
-            ' Unchecking resets the interval to 200 ms, not to the value computed in AG4C40_Load.
+            ' Unchecking resets the interval to 200 ms, not to the value computed in AGC44_Load.
             Timer1.Interval = 200
             TextBox_sendtime.Text = 200
         End If

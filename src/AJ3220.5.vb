@@ -244,7 +244,7 @@ ErrExit:
         End If
     End Sub
 
-    Private Sub AG4C_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub AJ3220_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo ErrExit
         ' The timer stops first so no tick writes to the port while it closes. Errors from Close
         ' are swallowed by On Error.
@@ -263,7 +263,7 @@ ErrExit:
         SerialPort1.Close()
     End Sub
 
-    Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AJ3220_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim temp1 As Integer
         temp1 = 80       ' 485数据发送的字节数
         ' This is 80 bytes at 11 bits each, 80*11*1000/com_baud ms, times 2. At 9600 baud the

@@ -263,7 +263,7 @@ loop2:
             End If
         End If
     End Sub
-    Private Sub AG4C_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub AP32_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo loop2526
         ' Polling stops first so no tick writes to the port while it closes. Errors during close
         ' are ignored.
@@ -282,7 +282,7 @@ loop2526:
         SerialPort1.Close()
     End Sub
 
-    Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AP32_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim byte_count As Integer = 80
         ' The poll interval scales with baud rate, with a 300 ms floor. At 9600 baud the formula
         ' gives well under 300, so 300 is used.
@@ -711,7 +711,7 @@ loop47:
             calt_all_count = 100
             TextBox_calt_count.Text = 100
         End If
-        ' Changing the sample count also clears all statistics. This block mirrors AG4C_Load, and
+        ' Changing the sample count also clears all statistics. This block mirrors AP32_Load, and
         ' the two must stay in step.
         max_ia_value = &H0
         min_ia_value = &H7FFF

@@ -246,7 +246,7 @@ err1:
         End If
     End Sub
 
-    Private Sub AG4C_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub AP4B_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo err1
         ' Polling stops before the port closes, so no tick writes to a closed port.
         Timer1.Enabled = False

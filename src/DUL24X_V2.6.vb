@@ -9,7 +9,7 @@ Partial Public Class DUL24X_V2
     ''' counters. Last, it closes, reconfigures and reopens SerialPort1 from the com_* settings and
     ''' starts Timer1. The port is configured before it is opened, and the timer is enabled last.
     ''' </summary>
-    Private Sub AG4C_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DUL24X_V2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim temptime As Integer
 
         temptime = 20 + 60

@@ -291,7 +291,7 @@ Partial Public Class DUL24X_V3
 
     End Sub
 
-    Private Sub AG4C_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub DUL24X_V3_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo 1
 
         ' Polling stops before the delay and the close, so no new frame is written to a port about
@@ -313,7 +313,7 @@ Partial Public Class DUL24X_V3
         SerialPort1.Close()
     End Sub
 
-    Private Sub AG4C_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub DUL24X_V3_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Dim ddd1 As Integer = 80
         ' Poll period is 80 bytes at 11 bits per character, scaled by 200 and floored at 300 ms.

@@ -290,7 +290,7 @@ Out:
 
         End If
     End Sub
-    Private Sub AG4C_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub DUL24X_V5_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo Out
         ' The timer stops before the port closes, so no tick reaches a closed port; errors while
         ' closing are ignored.

@@ -6,7 +6,7 @@ Partial Public Class DUL24X_V5
     ''' timing from the baud rate, reset statistics and counters. It then opens the serial port and
     ''' starts polling.
     ''' </summary>
-    Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DUL24X_V5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The second character of select_produce_name picks which range and channel fields show:
         ' "U" shows voltage only, "I" current only, and "P", "H" or anything else shows both. A

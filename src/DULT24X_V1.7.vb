@@ -15,7 +15,7 @@ Partial Public Class DULT24X_V1
         Dim temp_byte_array() As Byte
         Dim temp_byte As Byte
         ' Waits for the rest of the reply to arrive before counting bytes. The delay is derived
-        ' from the baud rate in AG4C_Load.
+        ' from the baud rate in DULT24X_V1_Load.
         Call TimeDelay(send_delay_time)
         Dim temp As Integer
         Dim tempstring As String
@@ -273,7 +273,7 @@ wrong:
 
     End Sub
 
-    Private Sub AG4C_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub DULT24X_V1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo wrong
         ' The timer stops first, and the 100 wait lets a pending poll finish before the port
         ' closes. Any error during close is ignored.
@@ -292,7 +292,7 @@ wrong:
         SerialPort1.Close()
     End Sub
 
-    Private Sub AG4C_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub DULT24X_V1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim ssssssssspeed As Integer
         ssssssssspeed = 80
         ' This is the poll period in milliseconds, used as Timer1.Interval. At 9600 baud, 8800 /

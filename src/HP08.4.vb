@@ -361,7 +361,7 @@ err_:
         End If
     End Sub
 
-    Private Sub AG4C_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub HP08_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo err_
 
         ' Polling stops before the port closes, so no further request is written to it.
@@ -381,7 +381,7 @@ err_:
         SerialPort1.Close()
     End Sub
 
-    Private Sub AG4C_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HP08_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim bytecount As Integer = 80                 '每帧字节数
         ' Frame time uses 11 bits per byte. At 9600 baud, 80 * 11 * 100 / 9600 = 9.17, which

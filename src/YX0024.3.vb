@@ -241,7 +241,7 @@ adc_jump_error:
 
     End Sub
 
-    Private Sub AG4C_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub YX0024_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo adc_jump_error
         ' Polling stops before the port closes, so no Tick writes to a closed port.
         Timer1.Enabled = False
@@ -258,7 +258,7 @@ adc_jump_error:
         SerialPort1.Close()
     End Sub
 
-    Private Sub AP4B_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub YX0024_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim baud_xishu As Integer
         baud_xishu = 80
         ' Poll interval scales inversely with baud rate and has a floor of 300 ms. Example: at
@@ -941,7 +941,7 @@ loop_jump_error:
 
 
             frmMain.ListView1.Clear()
-            ' Closing runs AG4C_FormClosed, which stops the timer and closes the port.
+            ' Closing runs YX0024_FormClosed, which stops the timer and closes the port.
             Me.Close()
         End If
 loop_jump_error:

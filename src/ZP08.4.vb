@@ -362,7 +362,7 @@ tagerror:
         End If
     End Sub
 
-    Private Sub AG4C_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub ZP08_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo tagError
         ' The timer is stopped first so no tick writes to the port while it is being closed.
         Timer1.Enabled = False
@@ -384,7 +384,7 @@ tagError:
         SerialPort1.Close()
     End Sub
 
-    Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ZP08_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim temp_long As Integer
         temp_long = 130
         ' The poll period is CInt(130*110/baud)*200 ms, with a floor of 300. At 9600 baud,
