@@ -1,6 +1,71 @@
 Partial Class AP32
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents TextBox_vrange As System.Windows.Forms.TextBox
+    Friend WithEvents Button_zero As System.Windows.Forms.Button
+    Friend WithEvents TextBoxRecieve As System.Windows.Forms.RichTextBox
+    Friend WithEvents Button_max As System.Windows.Forms.Button
+    Friend WithEvents Button_hand_cal As System.Windows.Forms.Button
+    Friend WithEvents Button_init As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton_IC As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_IB As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_IA As System.Windows.Forms.RadioButton
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBox_VB As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_IA As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_VA As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_sendtime As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox_sendtime As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox_display As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton_dt As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_jt As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox_IC As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox_avgic As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_minic As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_maxic As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox_IB As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_avgib As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_minib As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_maxib As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox_IA As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox_avgia As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_minia As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_maxia As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Button_clr_zero As System.Windows.Forms.Button
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox_calt_count As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox_en_calt_count As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents RichTextBox_receive As System.Windows.Forms.RichTextBox
+
     Friend WithEvents Button_init_energy As System.Windows.Forms.Button
     Friend WithEvents GroupBox_VC As System.Windows.Forms.GroupBox
     Friend WithEvents TextBox_avgvc As System.Windows.Forms.TextBox
