@@ -460,7 +460,7 @@ L0:
         Dim mes_di As Byte
         ' 6 is MsgBoxResult.Yes. Any other answer sends nothing.
         mes_di = MsgBox("产品初始化，初始化后产品将需要重新调试", MsgBoxStyle.YesNo, "提示")
-        If mes_di = 6 Then
+        If mes_di = vbYes Then
             ' The init frame is sent five times, 100 ms apart. DoEvents keeps the form responsive
             ' between sends.
             For k = 0 To 4
@@ -484,7 +484,7 @@ L0:
         Dim mes_di As Int32
 
         mes_di = MsgBox("您确定要清零吗", MsgBoxStyle.YesNo, "提示")
-        If mes_di = 6 Then
+        If mes_di = vbYes Then
             send_dat(0) = select_addr_value
             send_dat(1) = &H10
             send_dat(2) = 0

@@ -34,7 +34,7 @@ err1:
         Dim csdate(5) As Byte, result As Byte, i As Byte
         result = MsgBox("产品初始化，初始化后产品将需要重新调试", MsgBoxStyle.YesNo, "提示")
         ' 6 is the value MsgBox returns for Yes; any other answer sends nothing.
-        If result = 6 Then
+        If result = vbYes Then
             ' The loop runs five times, so the initialise frame goes out five times, about 100 ms
             ' apart.
             For i = 0 To 4
@@ -54,7 +54,7 @@ err1:
         Dim csdate(5) As Byte, Crc_Value As Integer, result As Integer
         result = MsgBox("您确定要清零吗", MsgBoxStyle.YesNo, "提示")
         ' The clear frame is sent once, and only after the user answers Yes.
-        If result = 6 Then
+        If result = vbYes Then
             csdate(0) = select_addr_value
             csdate(1) = &H6
             csdate(2) = &H0

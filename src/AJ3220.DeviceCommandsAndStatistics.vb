@@ -277,10 +277,10 @@ label1:
         On Error GoTo label1
         Dim i, i1 As Byte
         Dim crc16_data_one(0 To 5) As Byte
-        ' Style 4 shows Yes and No buttons, and 6 is the Yes result. Any other answer leaves
+        ' Any answer other than Yes leaves
         ' without sending.
-        i = MsgBox("兄弟你确定产品初始化，初始化后产品将需要重新调试", 4, "提示")
-        If i = 6 Then
+        i = MsgBox("兄弟你确定产品初始化，初始化后产品将需要重新调试", vbYesNo, "提示")
+        If i = vbYes Then
             i1 = 0
             ' The reset frame is sent five times, 100 ms apart, and DoEvents keeps the form
             ' responsive during the roughly half-second loop. Because send_init_progarm swallows
@@ -303,8 +303,8 @@ label1:
         Dim crc16_return, i As Integer
         Dim crc16_data_one(0 To 22) As Byte
         ' Same Yes/No check as the init button: only Yes sends the clear frame.
-        i = MsgBox("您确定要清零吗", 4, "提示")
-        If i = 6 Then
+        i = MsgBox("您确定要清零吗", vbYesNo, "提示")
+        If i = vbYes Then
             crc16_data_one(0) = select_addr_value
             crc16_data_one(1) = &H10
             crc16_data_one(2) = &H0

@@ -293,7 +293,7 @@ errexit:
         output = MsgBox("兄弟你确定产品初始化，初始化后产品将需要重新调试", MsgBoxStyle.YesNo, "提示")
         ' Same Yes check (6). CntI runs from 0 to 4, so the init frame goes out five times, about
         ' 100 ms apart. DoEvents keeps the form responsive between sends.
-        If output = 6 Then
+        If output = vbYes Then
             CntI = 0
             Do
                 Call send_init_progarm()
@@ -319,7 +319,7 @@ errexit:
         Dim ADDR_TO_SEND(22) As Byte
         output = MsgBox("您确定要清零吗", MsgBoxStyle.YesNo, "提示")
         ' 6 is the value MsgBox returns for Yes. Any other answer sends nothing.
-        If output = 6 Then
+        If output = vbYes Then
             ADDR_TO_SEND(0) = select_addr_value
             ADDR_TO_SEND(1) = &H10
             ADDR_TO_SEND(2) = &H0

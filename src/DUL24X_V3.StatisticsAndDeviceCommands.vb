@@ -213,8 +213,7 @@ fenveza:
         Dim i As Byte
         Dim dat(5) As Byte
         m = MsgBox("产品初始化，初始化后产品将需要重新调试", MsgBoxStyle.YesNo, "提示")
-        ' 6 is the Yes result of MsgBox.
-        If m = 6 Then
+        If m = vbYes Then
             ' The init frame is sent five times, 100 ms apart. DoEvents keeps the form responsive
             ' during the Sleep calls.
             For i = 0 To 4
@@ -241,7 +240,7 @@ fenveza:
         Dim dat(22) As Byte
 
         m = MsgBox("您确定要清零吗", MsgBoxStyle.YesNo, "提示")
-        If m = 6 Then
+        If m = vbYes Then
             dat(0) = select_addr_value
             dat(1) = &H10
             dat(2) = &H0

@@ -435,7 +435,7 @@ send_mima_end:
         Exit Sub
 
 pa_end:
-        MsgBox(Err.Description, 64, "提示")
+        MsgBox(Err.Description, vbInformation, "提示")
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -462,7 +462,7 @@ pa_end:
         Exit Sub
 
 pb_end:
-        MsgBox(Err.Description, 64, "提示")
+        MsgBox(Err.Description, vbInformation, "提示")
     End Sub
 
     ''' <summary>
@@ -662,7 +662,7 @@ send_end:
         Exit Sub
 
 pa_end:
-        MsgBox(Err.Description, 64, "提示")
+        MsgBox(Err.Description, vbInformation, "提示")
     End Sub
 
     ''' <summary>

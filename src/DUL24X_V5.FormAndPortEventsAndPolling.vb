@@ -890,7 +890,7 @@ DisplayError:
 
 ' Reached only on failure: a failed write shows the error.
 ERROR_SEND:
-        MsgBox(Err.Description, 64, "提示")
+        MsgBox(Err.Description, vbInformation, "提示")
     End Sub
 
 

@@ -25,7 +25,7 @@ Partial Public Class DUL24X_V5
         SerialPort1.Write(ToSendBuffer, 0, 8)
         Exit Sub
 exit_err:
-        MsgBox(Err.Description, 64, "提示")
+        MsgBox(Err.Description, vbInformation, "提示")
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -48,7 +48,7 @@ exit_err:
         SerialPort1.Write(ToSendBuffer, 0, 8)
         Exit Sub
 exit_err:
-        MsgBox(Err.Description, 64, "提示")
+        MsgBox(Err.Description, vbInformation, "提示")
     End Sub
 
     Private Sub Button_hand_cal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_hand_cal.Click
@@ -68,7 +68,7 @@ exit_err:
         SerialPort1.Write(ToSendBuffer, 0, 8)
         Exit Sub
 exit_err:
-        MsgBox(Err.Description, 64, "提示")
+        MsgBox(Err.Description, vbInformation, "提示")
     End Sub
 
     Private Sub TextBox_calt_count_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
@@ -91,7 +91,7 @@ exit_err:
             Else
                 calt_all_count = 10
                 TextBox_calt_count.Text = 10
-                MsgBox("请输入10到30000之间！", 64, "提示")
+                MsgBox("请输入10到30000之间！", vbInformation, "提示")
             End If
             ' The count box stays locked while the checkbox is ticked, so calt_all_count cannot
             ' drift from the text shown.
@@ -378,7 +378,7 @@ exit_err:
             ToSendBuffer(7) = (crc) \ 256
             SerialPort1.Write(ToSendBuffer, 0, 8)
         Else
-            MsgBox("请确保相位校准在60°或者0.5L", 64, "提示")
+            MsgBox("请确保相位校准在60°或者0.5L", vbInformation, "提示")
         End If
 exit_err:
     End Sub
@@ -406,9 +406,8 @@ exit_err:
         On Error GoTo exit_err
         Dim vval As Byte, ToSendBuffer(5) As Byte
         Dim iCount As Integer
-        ' Style 4 gives Yes/No buttons, and 6 is the Yes result.
-        vval = MsgBox("产品初始化，初始化后产品将需要重新调试", 4, "提示")
-        If vval = 6 Then
+        vval = MsgBox("产品初始化，初始化后产品将需要重新调试", vbYesNo, "提示")
+        If vval = vbYes Then
             init_send_failed = False
             ' The init frame is sent five times, 100 ms apart, with the UI pumped between sends.
             ' vval is reused as the loop counter.
@@ -418,7 +417,7 @@ exit_err:
                 Windows.Forms.Application.DoEvents()
             Next vval
             If init_send_failed Then
-                MsgBox("初始化指令发送失败", 64, "提示")
+                MsgBox("初始化指令发送失败", vbInformation, "提示")
                 Exit Sub
             End If
             ' After a 300 ms wait the device list on frmmain is cleared and this form closes,
@@ -435,8 +434,8 @@ exit_err:
         Dim crc As Integer, revalue As Integer, ToSendBuffer(22) As Byte
         Dim vval_qr As Integer
         ' Energy is cleared only after the user answers Yes.
-        vval_qr = MsgBox("您确定要清零吗", 4, "提示")
-        If vval_qr = 6 Then
+        vval_qr = MsgBox("您确定要清零吗", vbYesNo, "提示")
+        If vval_qr = vbYes Then
             ' This is laid out as a Modbus write-multiple-registers request: function 0x10, start
             ' register 0x0037, 8 registers, then 0x10 = 16 data bytes, all zero. That is 7 + 16 =
             ' 23 bytes plus 2 CRC bytes = 25 sent.

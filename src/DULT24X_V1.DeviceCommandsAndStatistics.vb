@@ -627,9 +627,9 @@ sys_err:
         Dim msg(5) As Byte
         a = MsgBox("产品初始化，初始化后产品将需要重新调试", MsgBoxStyle.YesNo, "提示")
 
-        ' 6 is the Yes result of MsgBox. The init command is sent 5 times, 100 ms apart. DoEvents
+        ' The init command is sent 5 times, 100 ms apart. DoEvents
         ' keeps the form responsive between sends.
-        If a = 6 Then
+        If a = vbYes Then
             init_write_failed = False
             For a = 0 To 4
                 send_init_progarm()

@@ -148,8 +148,8 @@ ERR_PROC:
         Dim k1(5) As Byte
         Timer1.Enabled = False
         xs = MsgBox("您确定要清零吗", MsgBoxStyle.YesNo, "提示")
-        ' 6 is the Yes result. On No nothing is sent, but Timer1 is still re-enabled.
-        If xs = 6 Then
+        ' On No nothing is sent, but Timer1 is still re-enabled.
+        If xs = vbYes Then
             k1(0) = select_addr_value
             k1(1) = 6
             k1(2) = &H0

@@ -925,8 +925,7 @@ loop_jump_error:
         Dim i As Byte
 
         respon_yn = MsgBox("兄弟你确定产品初始化，初始化后产品将需要重新调试", MsgBoxStyle.YesNo, "提示")
-        ' 6 is the Yes result of MsgBox.
-        If respon_yn = 6 Then
+        If respon_yn = vbYes Then
             ' The init command goes out five times, 100 ms apart. DoEvents lets the form process
             ' events between sends.
             For i = 0 To 4

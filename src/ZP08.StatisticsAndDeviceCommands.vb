@@ -374,8 +374,8 @@ ByeByeError:
         ' The Byte len holds the MsgBox result, which is small enough to fit.
         len = MsgBox("兄弟你确定产品初始化，初始化后产品将需要重新调试", vbYesNo, "提示")
 
-        ' 6 is the vbYes result of MsgBox; any other answer leaves the product untouched.
-        If len = 6 Then
+        ' Any answer other than Yes leaves the product untouched.
+        If len = vbYes Then
             ' The init frame is sent five times, 100 ms apart. DoEvents keeps the form responsive
             ' during the sleeps.
             For i = 0 To 4
@@ -406,7 +406,7 @@ ByeByeError:
 
         len = MsgBox("您确定要清零吗", vbYesNo, "提示")
 
-        If len = 6 Then
+        If len = vbYes Then
             write_bytes(0) = select_addr_value '地址
             write_bytes(1) = &H10    '功能码
             write_bytes(2) = &H0   '寄存器高字节

@@ -297,8 +297,7 @@ err_hand:
             Else
                 Dim ret_value As Integer
                 ret_value = MsgBox("搜索完毕，是否关闭搜索", MsgBoxStyle.YesNo, "警告")
-                ' 6 is the value of vbYes.
-                If ret_value = 6 Then
+                If ret_value = vbYes Then
                     Me.Close()
                 End If
             End If
@@ -397,7 +396,7 @@ errhand:
             End If
         ElseIf flay_hardware_interface_error = 3 Then
             ret_value = MsgBox(" RS232接口修改成功,是否从新搜索产品", MsgBoxStyle.YesNo, "提示")
-            If ret_value = 6 Then
+            If ret_value = vbYes Then
                 find_count = 0
 
                 Label16.Visible = True

@@ -22,8 +22,7 @@ Public Class set_produce
         TextBoxRecieve.Text = str
         if flay_receive_display=0 then
             i=MsgBox("产品修改参数成功！,是否关闭设置", vbYesNo, "提示")
-            ' MsgBox returns 6 for Yes.
-            if i=6 then
+            if i=vbYes then
                  frmmain.ListView1.Clear()
                  Close()
              end if
@@ -241,7 +240,7 @@ L0:
          ' No keeps the dialog open with every control that sends a frame disabled.
          if select_produce_name="" Or select_addr_value=0 then
             a=MsgBox("您还没有选中产品，是否关闭产品设置！", vbYesNo, "提示")
-            if  a=6  then
+            if  a=vbYes  then
                 Close()
                 if SerialPort1.IsOpen then
                 SerialPort1.Close()
@@ -505,7 +504,7 @@ L0:
         Dim flay As Integer
        On Error GoTo L0
         flay =  MsgBox("您确定要修改上面参数吗！", vbYesNo, "提示")
-        If flay = 6 Then
+        If flay = vbYes Then
         
             Dim str_send_parity(12) As Byte
 
@@ -673,7 +672,7 @@ L0:
         If flay_set_time=1 then
             Label3.text = ""
         End If
-        If S = 6 Then
+        If S = vbYes Then
             if SerialPort1.IsOpen then
                 SerialPort1.Close()
             End If
@@ -883,7 +882,7 @@ L0:
         On Error GoTo L0
         Dim flay As Integer
         flay = MsgBox("您确定要修改产品型号吗！", vbYesNo, "提示")
-        If flay = 6 Then
+        If flay = vbYes Then
             If SerialPort1.IsOpen Then
                 SerialPort1.Close()
             End If
