@@ -360,16 +360,10 @@ err_handle:
         Timer1.Enabled = False
         TimeDelay(100)
         If (SerialPort1.IsOpen) Then
-            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
-            closer.Start()
+            ClosePortOnItsOwnThread(SerialPort1)
         End If
         Exit Sub
 err_handle:
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
 
@@ -501,11 +495,7 @@ err_handle:
         SerialPort1.Parity = com_Parity
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
         Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0
         flay_receive_arer = 0

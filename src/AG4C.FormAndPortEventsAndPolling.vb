@@ -251,16 +251,10 @@ exitsub: Exit Sub
         Timer1.Enabled = False
         TimeDelay(100)
         If SerialPort1.IsOpen = True Then
-            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
-            closer.Start()
+            ClosePortOnItsOwnThread(SerialPort1)
         End If
         Exit Sub
 exitsub1: Exit Sub
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
     Private Sub AG4C_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -410,11 +404,7 @@ exitsub1: Exit Sub
 
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        Try
-            SerialPort1.Open()  '打开串口
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)  '打开串口
         ' Polling starts only after the port is open. A tick before that would fail at Write and
         ' exit silently.
         Timer1.Enabled = SerialPort1.IsOpen '使能显示

@@ -468,15 +468,9 @@ last:
         Timer1.Enabled = False
         Call TimeDelay(100)
         If SerialPort1.IsOpen Then
-            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
-            closer.Start()
+            ClosePortOnItsOwnThread(SerialPort1)
         End If
 last:
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
     Private Sub AG4C_harmonic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -633,11 +627,7 @@ last:
         SerialPort1.Parity = com_Parity
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
         ' Polling starts only after the port is open, with mode 0 selected for the first circuit
         ' block.
         Timer1.Enabled = SerialPort1.IsOpen

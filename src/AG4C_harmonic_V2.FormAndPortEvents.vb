@@ -382,16 +382,10 @@ a:
         Timer1.Enabled = False
         TimeDelay(100)
         If SerialPort1.IsOpen Then
-            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
-            closer.Start()
+            ClosePortOnItsOwnThread(SerialPort1)
         End If
         Exit Sub
 a:
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
     Private Sub AG4C_harmonic_V2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -514,11 +508,7 @@ a:
         SerialPort1.Parity = com_Parity
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
         ' Polling starts only when the port opened. If Open throws, its error is shown and the
         ' timer stays off.
         Timer1.Enabled = SerialPort1.IsOpen

@@ -490,16 +490,10 @@ exit5107: Exit Sub
         Timer1.Enabled = False
         Call TimeDelay(100)
         If SerialPort1.IsOpen = True Then
-            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
-            closer.Start()
+            ClosePortOnItsOwnThread(SerialPort1)
         End If
 ' Errors while closing are ignored so the form can still close.
 exit5107:
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
     Private Sub AG4C_harmonic_V3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -647,11 +641,7 @@ exit5107:
         SerialPort1.Parity = CInt(com_Parity)
         SerialPort1.DataBits = CInt(com_databit)
         SerialPort1.StopBits = CInt(com_stopbit)
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
 
         ' Polling starts only after the port is open, with mode 0 set on the next line before any
         ' reply can be parsed.

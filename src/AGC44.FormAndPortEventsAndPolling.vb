@@ -322,17 +322,9 @@ err_:
         ' This gives a pending reply time to be handled before the port closes. Errors from
         ' closing are ignored.
         TimeDelay(100)
-        If SerialPort1.IsOpen Then
-            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
-            closer.Start()
-        End If
+        If SerialPort1.IsOpen Then ClosePortOnItsOwnThread(SerialPort1)
         Exit Sub
 err_:
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
     Private Sub AGC44_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -470,11 +462,7 @@ err_:
         SerialPort1.Parity = com_Parity
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
 
         ' Polling starts only after the port is open, because every tick writes to it.
         Timer1.Enabled = SerialPort1.IsOpen

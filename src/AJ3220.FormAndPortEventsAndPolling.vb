@@ -250,17 +250,9 @@ ErrExit:
         ' are swallowed by On Error.
         Timer1.Enabled = False
         TimeDelay(100)
-        If SerialPort1.IsOpen Then
-            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
-            closer.Start()
-        End If
+        If SerialPort1.IsOpen Then ClosePortOnItsOwnThread(SerialPort1)
 Exit Sub
 ErrExit:
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
     Private Sub AJ3220_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -390,11 +382,7 @@ ErrExit:
         SerialPort1.Parity = CInt(com_Parity)
         SerialPort1.DataBits = CInt(com_databit)
         SerialPort1.StopBits = CInt(com_stopbit)
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
         Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0
         flay_receive_arer = 0

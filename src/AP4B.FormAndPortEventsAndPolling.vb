@@ -252,17 +252,11 @@ err1:
         Timer1.Enabled = False
         TimeDelay(100)
         If (SerialPort1.IsOpen) Then
-            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
-            closer.Start()
+            ClosePortOnItsOwnThread(SerialPort1)
         End If
         Exit Sub
 err1:
 
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
     Private Sub AP4B_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -412,11 +406,7 @@ err1:
         SerialPort1.StopBits = com_stopbit
 
         ' A missing or busy port shows its error, and the timer below stays off.
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
         Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0
         flay_receive_arer = 0

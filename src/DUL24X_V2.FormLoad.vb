@@ -1037,11 +1037,7 @@ Partial Public Class DUL24X_V2
 
         ' Open throws if the port name does not exist or another program holds the port. In that
         ' case the message is shown and the rest of this method still runs.
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
 
         ' Timer1 is started only when the port is open, so the first tick finds the port open with
         ' the settings above.

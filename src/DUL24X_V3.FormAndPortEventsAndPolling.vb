@@ -299,18 +299,12 @@ Partial Public Class DUL24X_V3
         Timer1.Enabled = False
         Call TimeDelay(100)
         If SerialPort1.IsOpen Then
-            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
-            closer.Start()
+            ClosePortOnItsOwnThread(SerialPort1)
 
         End If
         Exit Sub
 1:
 
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
     Private Sub DUL24X_V3_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -465,11 +459,7 @@ Partial Public Class DUL24X_V3
         SerialPort1.Parity = com_Parity
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
 
         Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0

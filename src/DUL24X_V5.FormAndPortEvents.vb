@@ -297,16 +297,10 @@ Out:
         Timer1.Enabled = False
         TimeDelay(100)
         If SerialPort1.IsOpen Then
-            Dim closer As New Thread(AddressOf ClosePortQuietly)
-            closer.Start()
+            ClosePortOnItsOwnThread(SerialPort1)
         End If
         Return
 Out:
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
 

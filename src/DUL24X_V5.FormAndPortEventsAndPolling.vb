@@ -678,11 +678,7 @@ Partial Public Class DUL24X_V5
         SerialPort1.Parity = com_Parity
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
 
         ' Enabled only after Open, so the first tick writes to an open port.
         Timer1.Enabled = SerialPort1.IsOpen       '打开定时轮询函数

@@ -280,16 +280,10 @@ wrong:
         Timer1.Enabled = False
         Call TimeDelay(100)
         If SerialPort1.IsOpen = True Then
-            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
-            closer.Start()
+            ClosePortOnItsOwnThread(SerialPort1)
         End If
         Exit Sub
 wrong:
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
     Private Sub DULT24X_V1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -833,11 +827,7 @@ wrong:
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
         ' If Open throws, its error is shown and the timer below is not enabled.
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
 
         ' Polling starts only after the port is open.
         Timer1.Enabled = SerialPort1.IsOpen

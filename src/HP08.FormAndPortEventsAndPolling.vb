@@ -367,18 +367,10 @@ err_:
         ' Polling stops before the port closes, so no further request is written to it.
         Timer1.Enabled = False
         Call TimeDelay(100)
-        If SerialPort1.IsOpen Then
-            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
-            closer.Start()
-        End If
+        If SerialPort1.IsOpen Then ClosePortOnItsOwnThread(SerialPort1)
         Exit Sub
 err_:
         On Error GoTo 0
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
     Private Sub HP08_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -508,11 +500,7 @@ err_:
         SerialPort1.Parity = com_Parity
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
         Timer1.Enabled = SerialPort1.IsOpen
         flay_receive_static = 0    '普通采集
         flay_receive_arer = 0      '普通采集

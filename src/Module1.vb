@@ -74,4 +74,30 @@ Module Module1
             Threading.Thread.Sleep(1)
         Loop
     End Sub
+
+    ''' <summary>
+    ''' Opens a screen's port in its Load. A port that can't be opened shows its error instead of
+    ''' raising it out of Load, so the screen still opens, and its timer stays off.
+    ''' </summary>
+    Public Sub OpenPort(ByVal port As IO.Ports.SerialPort)
+        Try
+            port.Open()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Closes a screen's port on a thread of its own: a receive handler waiting in Invoke for the
+    ''' window thread would otherwise hold Close, and the window with it. Errors are ignored.
+    ''' </summary>
+    Public Sub ClosePortOnItsOwnThread(ByVal port As IO.Ports.SerialPort)
+        Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
+        closer.Start(port)
+    End Sub
+
+    Private Sub ClosePortQuietly(ByVal port As Object)
+        On Error Resume Next
+        DirectCast(port, IO.Ports.SerialPort).Close()
+    End Sub
 End Module

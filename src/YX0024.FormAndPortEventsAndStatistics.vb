@@ -247,15 +247,9 @@ adc_jump_error:
         Timer1.Enabled = False
         TimeDelay(100)
         If SerialPort1.IsOpen Then
-            Dim closer As New Threading.Thread(AddressOf ClosePortQuietly)
-            closer.Start()
+            ClosePortOnItsOwnThread(SerialPort1)
         End If
 adc_jump_error:
-    End Sub
-
-    Private Sub ClosePortQuietly()
-        On Error Resume Next
-        SerialPort1.Close()
     End Sub
 
     Private Sub YX0024_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -411,11 +405,7 @@ adc_jump_error:
         SerialPort1.DataBits = com_databit
         SerialPort1.StopBits = com_stopbit
         ' The port opens before the timer is enabled, so the first Tick writes to an open port.
-        Try
-            SerialPort1.Open()
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-        End Try
+        OpenPort(SerialPort1)
 
         Timer1.Enabled = SerialPort1.IsOpen ''此语句和中断有关，开中断方能开定时器
 
