@@ -605,7 +605,7 @@ Partial Public Class AG4C_harmonic
             TextBox_har19.Text = Format(har_value_array(18) / 100.0, "0.00")
             TextBox_har20.Text = Format(har_value_array(19) / 100.0, "0.00")
             TextBox_har21.Text = Format(har_value_array(20) / 100.0, "0.00")
-            TextBox_har22.Text = Format(har_value_array(20) / 100.0, "0.00")
+            TextBox_har22.Text = Format(har_value_array(21) / 100.0, "0.00")
 
             Return
 

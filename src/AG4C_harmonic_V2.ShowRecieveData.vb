@@ -544,7 +544,7 @@ Partial Public Class AG4C_harmonic_V2
             Me.TextBox_har19.Text = Format(har_value_array(18) / 100, "0.00")
             Me.TextBox_har20.Text = Format(har_value_array(19) / 100, "0.00")
             Me.TextBox_har21.Text = Format(har_value_array(20) / 100, "0.00")
-            Me.TextBox_har22.Text = Format(har_value_array(20) / 100, "0.00")
+            Me.TextBox_har22.Text = Format(har_value_array(21) / 100, "0.00")
         ElseIf flay_receive_static = 3 Then
             ' Mode 3 shows the second phase set at array indices 3 to 5, with the same range
             ' scaling and decimal rules as mode 0. It does not touch the statistics or the receive

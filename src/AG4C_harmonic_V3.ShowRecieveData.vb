@@ -543,7 +543,7 @@ Partial Public Class AG4C_harmonic_V3
             TextBox_har20.Text = Format(har_value_array(19) / 100, "0.00")
 
             TextBox_har21.Text = Format(har_value_array(20) / 100, "0.00")
-            TextBox_har22.Text = Format(har_value_array(20) / 100, "0.00")
+            TextBox_har22.Text = Format(har_value_array(21) / 100, "0.00")
 
         ElseIf (flay_receive_static = 3) Then        '基波
 

@@ -70,7 +70,7 @@ Public Class HarmonicTests
                 ' A1 voltage (&H1DC) by default, then B1 current (&H230).
                 Shows(screen.TextBox_haraii, "3.02", screen.TextBox_har2, "0.30", screen.TextBox_har3, "3.00")
                 screen.RadioButton_harib.Checked = True
-                Shows(screen.TextBox_haraii, "8.42", screen.TextBox_har2, "0.34", screen.TextBox_har3, "8.04", screen.TextBox_har21, "1.18")
+                Shows(screen.TextBox_haraii, "8.42", screen.TextBox_har2, "0.34", screen.TextBox_har3, "8.04", screen.TextBox_har21, "1.18", screen.TextBox_har22, "8.52")
                 Assert.True(Sent("02 03 02 30 00 21 84 56"))
             End Sub)
     End Sub
@@ -90,7 +90,7 @@ Public Class HarmonicTests
                 Shows(screen.TextBox_VA2, "230.40", screen.TextBox_IA2, "4.004", screen.TextBox_PFB2, "0.505",
                       screen.TextBox_F2, "50.05", screen.TextBox_UB2FKWH, "131.264")
                 screen.TabControl1.SelectedIndex = 2
-                Shows(screen.TextBox_haraii, "3.04", screen.TextBox_har3, "3.00", screen.TextBox_har21, "0.42")
+                Shows(screen.TextBox_haraii, "3.04", screen.TextBox_har3, "3.00", screen.TextBox_har21, "0.42", screen.TextBox_har22, "3.14")
 
                 screen.TabControl1.SelectedIndex = 4
                 Assert.True(Ui.WaitFor(Function() Val(screen.TextBox_receive_count.Text) >= 2, 2000))
