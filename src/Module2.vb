@@ -3084,9 +3084,8 @@ Module Module2
                 Else
                     ' Negative cold-junction temperature. Rows below the zero row are 10 degrees
                     ' apart for every type, so this uses a fixed spacing of 10 instead of min_buf.
-                    ' As with Row in the negative measured branch, Row_col is stepped back one
-                    ' row when the quotient is 0.
-                    Row_col = pos_find_count_array(buffer_signal_type) + Cur_col_T \ 10
+                    ' As with Row in the negative measured branch, Int rounds the quotient down.
+                    Row_col = pos_find_count_array(buffer_signal_type) + Int(Cur_col_T / 10)
                     If (Row_col = pos_find_count_array(buffer_signal_type)) Then
                         Row_col = Row_col - 1
                     End If
@@ -3102,7 +3101,7 @@ Module Module2
                     ' Temperature of Row_col relative to the zero row, which is zero or negative
                     ' in this branch.
                     smal = (Row_col - pos_find_count_array(buffer_signal_type)) * 10
-                    ' Example, type 13 with buf_col_t = -5: -5 \ 10 = 0, so Row_col steps back to
+                    ' Example, type 13 with buf_col_t = -5: Int(-0.5) = -1, so Row_col is
                     ' 26, smal = -10 and the factor is 0.5. The value is -392 + (0 - (-392)) × 0.5
                     ' = -196, and the result is (Temp_up_mv + 196) / 1000.
                     Temp_col_mv = out_look_table_value_progarm(buffer_signal_type, Row_col) + (out_look_table_value_progarm(buffer_signal_type, Row_col + 1) _
@@ -3116,13 +3115,12 @@ Module Module2
 
         Else                                  '不是b型的情况
             ' Negative measured temperature for any type except 11. Rows below the zero row are 10
-            ' degrees apart for every type, so the spacing here is a fixed 10 and not min_buf. The
-            ' `\` operator truncates toward zero, so -25 gives -2 and -5 gives 0.
-            Row = pos_find_count_array(buffer_signal_type) + Cur_T \ 10
+            ' degrees apart for every type, so the spacing here is a fixed 10 and not min_buf. Int
+            ' rounds the quotient down, so -25 gives -3 and -5 gives -1.
+            Row = pos_find_count_array(buffer_signal_type) + Int(Cur_T / 10)
 
-            ' A quotient of 0 (-9.5 < buf_t < 0 after rounding) would put Row on the zero row,
-            ' whose segment runs upward into positive temperatures. Stepping back one row uses the
-            ' segment just below zero instead, so -5 lands between the -10 row and the zero row.
+            ' Row never lands on the zero row here, whose segment runs upward into positive
+            ' temperatures, so -5 lies between the -10 row and the zero row.
             If (Row = pos_find_count_array(buffer_signal_type)) Then
                 Row = Row - 1
             End If
@@ -3137,9 +3135,8 @@ Module Module2
             ' temperature the positive branch calls smal. Example, type 13 at -5 degrees: Row =
             ' 26, factor (-5 - 260 + 270) / 10 = 0.5, value -392 + (0 - (-392)) × 0.5 = -196.
             ' Example, type 1 at -5 degrees: Row = 19, factor 0.5, value 9609 + 391 × 0.5 =
-            ' 9804.5, returned as 98.045. At -25 with type 13, Row is 25, whose row temperature is
-            ' -20, and the factor is -0.5, so the value is taken half a row below row 25 along the
-            ' row 25 segment.
+            ' 9804.5, returned as 98.045. At -25 with type 13, Row is 24, whose row temperature is
+            ' -30, and the factor is 0.5.
             Temp_up_mv = out_look_table_value_progarm(buffer_signal_type, Row) + (out_look_table_value_progarm(buffer_signal_type, Row + 1) _
                 - out_look_table_value_progarm(buffer_signal_type, Row)) * (Cur_T - 10 * Row + start_temp_array(buffer_signal_type) / 10) / 10
             ' Resistance types return here. Thermocouple types go on to the cold-junction
@@ -3178,9 +3175,8 @@ Module Module2
 
                     cal_temp_change_r_mv = Temp_up_mv / 1000
                 Else
-                    ' Same negative cold-junction row choice as in the positive branch, with the
-                    ' same one-row step back when the quotient is 0.
-                    Row_col = pos_find_count_array(buffer_signal_type) + Cur_col_T \ 10
+                    ' Same negative cold-junction row choice as in the positive branch.
+                    Row_col = pos_find_count_array(buffer_signal_type) + Int(Cur_col_T / 10)
                     If (Row_col = pos_find_count_array(buffer_signal_type)) Then
                         Row_col = Row_col - 1
                     End If

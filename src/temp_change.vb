@@ -103,7 +103,7 @@ Public Class temp_change
                     TextBox_r.Text = Format((out_value / 1000), "0.000")
                 Else
                     '负温度值处理冷端温度
-                    find_count = pos_find_count_array(buffer_signal_type) + temp \ 10
+                    find_count = pos_find_count_array(buffer_signal_type) + Int(temp / 10)
                     If (find_count = pos_find_count_array(buffer_signal_type)) Then find_count = find_count - 1
                     If (find_count = find_count_array(buffer_signal_type)) Then
                         '如果是查到断面上的最后1个点，直接输出
@@ -118,9 +118,8 @@ Public Class temp_change
             End If
         Else
             '负温度值处理
-            find_count = pos_find_count_array(buffer_signal_type) + temp \ 10
-            ' For -5, temp\10 is 0 and would land on the 0-degree entry. Stepping back one uses
-            ' the segment below zero.
+            find_count = pos_find_count_array(buffer_signal_type) + Int(temp / 10)
+            ' Int rounds down, so -5 lands on the segment -10..0 and -15 on -20..-10.
             If (find_count = pos_find_count_array(buffer_signal_type)) Then
                 '如果是查到断面上的第一个点，减去1
                 find_count = find_count - 1
@@ -151,7 +150,7 @@ Public Class temp_change
                     TextBox_r.Text = Format((out_value / 1000), "0.000")
                 Else
                     '热电偶负温度冷端温度处理
-                    find_count = pos_find_count_array(buffer_signal_type) + temp \ 10
+                    find_count = pos_find_count_array(buffer_signal_type) + Int(temp / 10)
                     If (find_count = pos_find_count_array(buffer_signal_type)) Then find_count = find_count - 1
                     If (find_count = find_count_array(buffer_signal_type)) Then
                         '如果是查到断面上的最后1个点，直接输出

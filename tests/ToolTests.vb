@@ -60,6 +60,13 @@ Public Class ToolTests
                    tool.TextBox_t.Text = "-50"
                    tool.Button_t_change_r.PerformClick()
                    Assert.Equal("-1.693", tool.TextBox_r.Text)
+                   ' -15 °C lies on the segment -20..-10 (-0.778..-0.392 mV): E(-15) = -0.585 mV.
+                   tool.TextBox_t.Text = "-15"
+                   tool.Button_t_change_r.PerformClick()
+                   Assert.Equal("-0.389", tool.TextBox_r.Text)
+                   tool.TextBox_t.Text = ""
+                   tool.Button_r_change_t.PerformClick()
+                   Assert.Equal("-15.00", tool.TextBox_t.Text)
                    tool.Close()
                End Sub)
     End Sub
