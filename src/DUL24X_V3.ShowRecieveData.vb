@@ -429,36 +429,37 @@ Partial Public Class DUL24X_V3
             Else
                 ' The count returns to 0 here, so the next call starts a new cycle at 1.
                 calt_count = 0
-                ' The trimmed average subtracts the channel's max_vi_value twice from the running
-                ' sum and divides by calt_all_count - 3. That divisor equals the number of summed
-                ' samples (calt_all_count - 1) less the two removed values. For example, with
-                ' calt_all_count = 10, nine readings summing to 900 and a max of 110, the raw
-                ' average is (900 - 220) / 7 = 97.14, which is then scaled by the current range.
+                ' The trimmed average subtracts the channel's max_vi_value and min_vi_value from
+                ' the running sum and divides by calt_all_count - 3. That divisor equals the number
+                ' of summed samples (calt_all_count - 1) less the two removed values. For example,
+                ' with calt_all_count = 10, nine readings summing to 900, a max of 110 and a min of
+                ' 90, the raw average is (900 - 200) / 7 = 100, which is then scaled by the
+                ' current range.
                 ' calt_all_count has to be above 3, because at 3 the divisor is zero.
-                TextBox_avgvi1.Text = Format(((all_vi_value(0) - max_vi_value(0) - max_vi_value(0)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi2.Text = Format(((all_vi_value(1) - max_vi_value(1) - max_vi_value(1)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi3.Text = Format(((all_vi_value(2) - max_vi_value(2) - max_vi_value(2)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi4.Text = Format(((all_vi_value(3) - max_vi_value(3) - max_vi_value(3)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi5.Text = Format(((all_vi_value(4) - max_vi_value(4) - max_vi_value(4)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi6.Text = Format(((all_vi_value(5) - max_vi_value(5) - max_vi_value(5)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi7.Text = Format(((all_vi_value(6) - max_vi_value(6) - max_vi_value(6)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi8.Text = Format(((all_vi_value(7) - max_vi_value(7) - max_vi_value(7)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi9.Text = Format(((all_vi_value(8) - max_vi_value(8) - max_vi_value(8)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi10.Text = Format(((all_vi_value(9) - max_vi_value(9) - max_vi_value(9)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi11.Text = Format(((all_vi_value(10) - max_vi_value(10) - max_vi_value(10)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi12.Text = Format(((all_vi_value(11) - max_vi_value(11) - max_vi_value(11)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi13.Text = Format(((all_vi_value(12) - max_vi_value(12) - max_vi_value(12)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi14.Text = Format(((all_vi_value(13) - max_vi_value(13) - max_vi_value(13)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi15.Text = Format(((all_vi_value(14) - max_vi_value(14) - max_vi_value(14)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi16.Text = Format(((all_vi_value(15) - max_vi_value(15) - max_vi_value(15)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi17.Text = Format(((all_vi_value(16) - max_vi_value(16) - max_vi_value(16)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_AVGVI18.Text = Format(((all_vi_value(17) - max_vi_value(17) - max_vi_value(17)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_AVGVI19.Text = Format(((all_vi_value(18) - max_vi_value(18) - max_vi_value(18)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_AVGVI20.Text = Format(((all_vi_value(19) - max_vi_value(19) - max_vi_value(19)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBoX_AVGVI21.Text = Format(((all_vi_value(20) - max_vi_value(20) - max_vi_value(20)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_AVGVI22.Text = Format(((all_vi_value(21) - max_vi_value(21) - max_vi_value(21)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_AVGVI23.Text = Format(((all_vi_value(22) - max_vi_value(22) - max_vi_value(22)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_AVGVI24.Text = Format(((all_vi_value(23) - max_vi_value(23) - max_vi_value(23)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi1.Text = Format(((all_vi_value(0) - max_vi_value(0) - min_vi_value(0)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi2.Text = Format(((all_vi_value(1) - max_vi_value(1) - min_vi_value(1)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi3.Text = Format(((all_vi_value(2) - max_vi_value(2) - min_vi_value(2)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi4.Text = Format(((all_vi_value(3) - max_vi_value(3) - min_vi_value(3)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi5.Text = Format(((all_vi_value(4) - max_vi_value(4) - min_vi_value(4)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi6.Text = Format(((all_vi_value(5) - max_vi_value(5) - min_vi_value(5)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi7.Text = Format(((all_vi_value(6) - max_vi_value(6) - min_vi_value(6)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi8.Text = Format(((all_vi_value(7) - max_vi_value(7) - min_vi_value(7)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi9.Text = Format(((all_vi_value(8) - max_vi_value(8) - min_vi_value(8)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi10.Text = Format(((all_vi_value(9) - max_vi_value(9) - min_vi_value(9)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi11.Text = Format(((all_vi_value(10) - max_vi_value(10) - min_vi_value(10)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi12.Text = Format(((all_vi_value(11) - max_vi_value(11) - min_vi_value(11)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi13.Text = Format(((all_vi_value(12) - max_vi_value(12) - min_vi_value(12)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi14.Text = Format(((all_vi_value(13) - max_vi_value(13) - min_vi_value(13)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi15.Text = Format(((all_vi_value(14) - max_vi_value(14) - min_vi_value(14)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi16.Text = Format(((all_vi_value(15) - max_vi_value(15) - min_vi_value(15)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi17.Text = Format(((all_vi_value(16) - max_vi_value(16) - min_vi_value(16)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_AVGVI18.Text = Format(((all_vi_value(17) - max_vi_value(17) - min_vi_value(17)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_AVGVI19.Text = Format(((all_vi_value(18) - max_vi_value(18) - min_vi_value(18)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_AVGVI20.Text = Format(((all_vi_value(19) - max_vi_value(19) - min_vi_value(19)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBoX_AVGVI21.Text = Format(((all_vi_value(20) - max_vi_value(20) - min_vi_value(20)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_AVGVI22.Text = Format(((all_vi_value(21) - max_vi_value(21) - min_vi_value(21)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_AVGVI23.Text = Format(((all_vi_value(22) - max_vi_value(22) - min_vi_value(22)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_AVGVI24.Text = Format(((all_vi_value(23) - max_vi_value(23) - min_vi_value(23)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
 
 
                 ' These start values set the bounds for the next cycle. max_vi_value starts at 0
