@@ -198,230 +198,230 @@ Partial Public Class DUL24X_V3
                 Next
 
                 ' Max and min boxes are rewritten only when a new extreme arrives, not on every
-                ' reading. They are scaled with TextBox_irange rather than TextBox_vrange, which
-                ' the live values use, and formatted with an empty format string, so they carry no
-                ' fixed number of decimals.
+                ' reading. They are scaled with TextBox_vrange, as the live values are, but
+                ' formatted with an empty format string, so they carry no fixed number of
+                ' decimals.
                 If vi_array(0) > max_vi_value(0) Then
                     max_vi_value(0) = vi_array(0)
-                    TextBox_maxvi1.Text = Format((vi_array(0) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi1.Text = Format((vi_array(0) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(0) < min_vi_value(0) Then
                     min_vi_value(0) = vi_array(0)
-                    TextBox_minvi1.Text = Format((vi_array(0) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi1.Text = Format((vi_array(0) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(1) > max_vi_value(1) Then
                     max_vi_value(1) = vi_array(1)
-                    TextBox_maxvi2.Text = Format((vi_array(1) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi2.Text = Format((vi_array(1) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(1) < min_vi_value(1) Then
                     min_vi_value(1) = vi_array(1)
-                    TextBox_minvi2.Text = Format((vi_array(1) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi2.Text = Format((vi_array(1) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(2) > max_vi_value(2) Then
                     max_vi_value(2) = vi_array(2)
-                    TextBox_maxvi3.Text = Format((vi_array(2) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi3.Text = Format((vi_array(2) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(2) < min_vi_value(2) Then
                     min_vi_value(2) = vi_array(2)
-                    TextBox_minvi3.Text = Format((vi_array(2) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi3.Text = Format((vi_array(2) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(3) > max_vi_value(3) Then
                     max_vi_value(3) = vi_array(3)
-                    TextBox_maxvi4.Text = Format((vi_array(3) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi4.Text = Format((vi_array(3) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(3) < min_vi_value(3) Then
                     min_vi_value(3) = vi_array(3)
-                    TextBox_minvi4.Text = Format((vi_array(3) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi4.Text = Format((vi_array(3) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(4) > max_vi_value(4) Then
                     max_vi_value(4) = vi_array(4)
-                    TextBox_maxvi5.Text = Format((vi_array(4) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi5.Text = Format((vi_array(4) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(4) < min_vi_value(4) Then
                     min_vi_value(4) = vi_array(4)
-                    TextBox_minvi5.Text = Format((vi_array(4) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi5.Text = Format((vi_array(4) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(5) > max_vi_value(5) Then
                     max_vi_value(5) = vi_array(5)
-                    TextBox_maxvi6.Text = Format((vi_array(5) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi6.Text = Format((vi_array(5) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(5) < min_vi_value(5) Then
                     min_vi_value(5) = vi_array(5)
-                    TextBox_minvi6.Text = Format((vi_array(5) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi6.Text = Format((vi_array(5) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(6) > max_vi_value(6) Then
                     max_vi_value(6) = vi_array(6)
-                    TextBox_maxvi7.Text = Format((vi_array(6) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi7.Text = Format((vi_array(6) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(6) < min_vi_value(6) Then
                     min_vi_value(6) = vi_array(6)
-                    TextBox_minvi7.Text = Format((vi_array(6) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi7.Text = Format((vi_array(6) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(7) > max_vi_value(7) Then
                     max_vi_value(7) = vi_array(7)
-                    TextBox_maxvi8.Text = Format((vi_array(7) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi8.Text = Format((vi_array(7) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(7) < min_vi_value(7) Then
                     min_vi_value(7) = vi_array(7)
-                    TextBox_minvi8.Text = Format((vi_array(7) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi8.Text = Format((vi_array(7) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(8) > max_vi_value(8) Then
                     max_vi_value(8) = vi_array(8)
-                    TextBox_maxvi9.Text = Format((vi_array(8) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi9.Text = Format((vi_array(8) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(8) < min_vi_value(8) Then
                     min_vi_value(8) = vi_array(8)
-                    TextBox_minvi9.Text = Format((vi_array(8) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi9.Text = Format((vi_array(8) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(9) > max_vi_value(9) Then
                     max_vi_value(9) = vi_array(9)
-                    TextBox_maxvi10.Text = Format((vi_array(9) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi10.Text = Format((vi_array(9) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(9) < min_vi_value(9) Then
                     min_vi_value(9) = vi_array(9)
-                    TextBox_minvi10.Text = Format((vi_array(9) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi10.Text = Format((vi_array(9) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(10) > max_vi_value(10) Then
                     max_vi_value(10) = vi_array(10)
-                    TextBox_maxvi11.Text = Format((vi_array(10) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi11.Text = Format((vi_array(10) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(10) < min_vi_value(10) Then
                     min_vi_value(10) = vi_array(10)
-                    TextBox_minvi11.Text = Format((vi_array(10) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi11.Text = Format((vi_array(10) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(11) > max_vi_value(11) Then
                     max_vi_value(11) = vi_array(11)
-                    TextBox_maxvi12.Text = Format((vi_array(11) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi12.Text = Format((vi_array(11) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(11) < min_vi_value(11) Then
                     min_vi_value(11) = vi_array(11)
-                    TextBox_minvi12.Text = Format((vi_array(11) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi12.Text = Format((vi_array(11) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(12) > max_vi_value(12) Then
                     max_vi_value(12) = vi_array(12)
-                    TextBox_maxvi13.Text = Format((vi_array(12) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi13.Text = Format((vi_array(12) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(12) < min_vi_value(12) Then
                     min_vi_value(12) = vi_array(12)
-                    TextBox_minvi13.Text = Format((vi_array(12) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi13.Text = Format((vi_array(12) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(13) > max_vi_value(13) Then
                     max_vi_value(13) = vi_array(13)
-                    TextBox_maxvi14.Text = Format((vi_array(13) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi14.Text = Format((vi_array(13) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(13) < min_vi_value(13) Then
                     min_vi_value(13) = vi_array(13)
-                    TextBox_minvi14.Text = Format((vi_array(13) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi14.Text = Format((vi_array(13) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(14) > max_vi_value(14) Then
                     max_vi_value(14) = vi_array(14)
-                    TextBox_maxvi15.Text = Format((vi_array(14) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi15.Text = Format((vi_array(14) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(14) < min_vi_value(14) Then
                     min_vi_value(14) = vi_array(14)
-                    TextBox_minvi15.Text = Format((vi_array(14) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi15.Text = Format((vi_array(14) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(15) > max_vi_value(15) Then
                     max_vi_value(15) = vi_array(15)
-                    TextBox_maxvi16.Text = Format((vi_array(15) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi16.Text = Format((vi_array(15) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(15) < min_vi_value(15) Then
                     min_vi_value(15) = vi_array(15)
-                    TextBox_minvi16.Text = Format((vi_array(15) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi16.Text = Format((vi_array(15) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(16) > max_vi_value(16) Then
                     max_vi_value(16) = vi_array(16)
-                    TextBox_maxvi17.Text = Format((vi_array(16) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_maxvi17.Text = Format((vi_array(16) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(16) < min_vi_value(16) Then
                     min_vi_value(16) = vi_array(16)
-                    TextBox_minvi17.Text = Format((vi_array(16) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_minvi17.Text = Format((vi_array(16) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(17) > max_vi_value(17) Then
                     max_vi_value(17) = vi_array(17)
-                    TextBox_MAXVI18.Text = Format((vi_array(17) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MAXVI18.Text = Format((vi_array(17) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(17) < min_vi_value(17) Then
                     min_vi_value(17) = vi_array(17)
-                    TextBox_MINVI18.Text = Format((vi_array(17) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MINVI18.Text = Format((vi_array(17) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(18) > max_vi_value(18) Then
                     max_vi_value(18) = vi_array(18)
-                    TextBox_MAXVI19.Text = Format((vi_array(18) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MAXVI19.Text = Format((vi_array(18) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(18) < min_vi_value(18) Then
                     min_vi_value(18) = vi_array(18)
-                    TextBox_MINVI19.Text = Format((vi_array(18) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MINVI19.Text = Format((vi_array(18) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(19) > max_vi_value(19) Then
                     max_vi_value(19) = vi_array(19)
-                    TextBox_MAXVI20.Text = Format((vi_array(19) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MAXVI20.Text = Format((vi_array(19) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(19) < min_vi_value(19) Then
                     min_vi_value(19) = vi_array(19)
-                    TextBox_MINVI20.Text = Format((vi_array(19) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MINVI20.Text = Format((vi_array(19) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(20) > max_vi_value(20) Then
                     max_vi_value(20) = vi_array(20)
-                    TextBox_MAXVI21.Text = Format((vi_array(20) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MAXVI21.Text = Format((vi_array(20) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(20) < min_vi_value(20) Then
                     min_vi_value(20) = vi_array(20)
-                    TextBox_MINVI21.Text = Format((vi_array(20) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MINVI21.Text = Format((vi_array(20) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(21) > max_vi_value(21) Then
                     max_vi_value(21) = vi_array(21)
-                    TextBox_MAXVI22.Text = Format((vi_array(21) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MAXVI22.Text = Format((vi_array(21) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(21) < min_vi_value(21) Then
                     min_vi_value(21) = vi_array(21)
-                    TextBox_MINVI22.Text = Format((vi_array(21) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MINVI22.Text = Format((vi_array(21) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(22) > max_vi_value(22) Then
                     max_vi_value(22) = vi_array(22)
-                    TextBox_MAXVI23.Text = Format((vi_array(22) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MAXVI23.Text = Format((vi_array(22) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(22) < min_vi_value(22) Then
                     min_vi_value(22) = vi_array(22)
-                    TextBox_MINVI23.Text = Format((vi_array(22) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MINVI23.Text = Format((vi_array(22) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(22) > max_vi_value(22) Then
                     max_vi_value(22) = vi_array(22)
-                    TextBox_MAXVI23.Text = Format((vi_array(22) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MAXVI23.Text = Format((vi_array(22) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(23) < min_vi_value(23) Then
                     min_vi_value(23) = vi_array(23)
-                    TextBox_MINVI24.Text = Format((vi_array(23) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MINVI24.Text = Format((vi_array(23) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
 
                 If vi_array(23) > max_vi_value(23) Then
                     max_vi_value(23) = vi_array(23)
-                    TextBox_MAXVI24.Text = Format((vi_array(23) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MAXVI24.Text = Format((vi_array(23) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 If vi_array(23) < min_vi_value(23) Then
                     min_vi_value(23) = vi_array(23)
-                    TextBox_MINVI24.Text = Format((vi_array(23) * Val(TextBox_irange.Text)) / vi_range, "")
+                    TextBox_MINVI24.Text = Format((vi_array(23) * Val(TextBox_vrange.Text)) / vi_range, "")
                 End If
                 ' The label shows how far the current statistics cycle has progressed, from 1 up
                 ' to calt_all_count - 1.
@@ -434,32 +434,32 @@ Partial Public Class DUL24X_V3
                 ' of summed samples (calt_all_count - 1) less the two removed values. For example,
                 ' with calt_all_count = 10, nine readings summing to 900, a max of 110 and a min of
                 ' 90, the raw average is (900 - 200) / 7 = 100, which is then scaled by the
-                ' current range.
+                ' range in TextBox_vrange, as the live values are.
                 ' calt_all_count has to be above 3, because at 3 the divisor is zero.
-                TextBox_avgvi1.Text = Format(((all_vi_value(0) - max_vi_value(0) - min_vi_value(0)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi2.Text = Format(((all_vi_value(1) - max_vi_value(1) - min_vi_value(1)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi3.Text = Format(((all_vi_value(2) - max_vi_value(2) - min_vi_value(2)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi4.Text = Format(((all_vi_value(3) - max_vi_value(3) - min_vi_value(3)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi5.Text = Format(((all_vi_value(4) - max_vi_value(4) - min_vi_value(4)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi6.Text = Format(((all_vi_value(5) - max_vi_value(5) - min_vi_value(5)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi7.Text = Format(((all_vi_value(6) - max_vi_value(6) - min_vi_value(6)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi8.Text = Format(((all_vi_value(7) - max_vi_value(7) - min_vi_value(7)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi9.Text = Format(((all_vi_value(8) - max_vi_value(8) - min_vi_value(8)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi10.Text = Format(((all_vi_value(9) - max_vi_value(9) - min_vi_value(9)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi11.Text = Format(((all_vi_value(10) - max_vi_value(10) - min_vi_value(10)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi12.Text = Format(((all_vi_value(11) - max_vi_value(11) - min_vi_value(11)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi13.Text = Format(((all_vi_value(12) - max_vi_value(12) - min_vi_value(12)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi14.Text = Format(((all_vi_value(13) - max_vi_value(13) - min_vi_value(13)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi15.Text = Format(((all_vi_value(14) - max_vi_value(14) - min_vi_value(14)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi16.Text = Format(((all_vi_value(15) - max_vi_value(15) - min_vi_value(15)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_avgvi17.Text = Format(((all_vi_value(16) - max_vi_value(16) - min_vi_value(16)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_AVGVI18.Text = Format(((all_vi_value(17) - max_vi_value(17) - min_vi_value(17)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_AVGVI19.Text = Format(((all_vi_value(18) - max_vi_value(18) - min_vi_value(18)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_AVGVI20.Text = Format(((all_vi_value(19) - max_vi_value(19) - min_vi_value(19)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBoX_AVGVI21.Text = Format(((all_vi_value(20) - max_vi_value(20) - min_vi_value(20)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_AVGVI22.Text = Format(((all_vi_value(21) - max_vi_value(21) - min_vi_value(21)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_AVGVI23.Text = Format(((all_vi_value(22) - max_vi_value(22) - min_vi_value(22)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
-                TextBox_AVGVI24.Text = Format(((all_vi_value(23) - max_vi_value(23) - min_vi_value(23)) / (calt_all_count - 3)) * Val(TextBox_irange.Text) / vi_range, "")
+                TextBox_avgvi1.Text = Format(((all_vi_value(0) - max_vi_value(0) - min_vi_value(0)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi2.Text = Format(((all_vi_value(1) - max_vi_value(1) - min_vi_value(1)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi3.Text = Format(((all_vi_value(2) - max_vi_value(2) - min_vi_value(2)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi4.Text = Format(((all_vi_value(3) - max_vi_value(3) - min_vi_value(3)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi5.Text = Format(((all_vi_value(4) - max_vi_value(4) - min_vi_value(4)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi6.Text = Format(((all_vi_value(5) - max_vi_value(5) - min_vi_value(5)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi7.Text = Format(((all_vi_value(6) - max_vi_value(6) - min_vi_value(6)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi8.Text = Format(((all_vi_value(7) - max_vi_value(7) - min_vi_value(7)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi9.Text = Format(((all_vi_value(8) - max_vi_value(8) - min_vi_value(8)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi10.Text = Format(((all_vi_value(9) - max_vi_value(9) - min_vi_value(9)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi11.Text = Format(((all_vi_value(10) - max_vi_value(10) - min_vi_value(10)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi12.Text = Format(((all_vi_value(11) - max_vi_value(11) - min_vi_value(11)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi13.Text = Format(((all_vi_value(12) - max_vi_value(12) - min_vi_value(12)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi14.Text = Format(((all_vi_value(13) - max_vi_value(13) - min_vi_value(13)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi15.Text = Format(((all_vi_value(14) - max_vi_value(14) - min_vi_value(14)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi16.Text = Format(((all_vi_value(15) - max_vi_value(15) - min_vi_value(15)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_avgvi17.Text = Format(((all_vi_value(16) - max_vi_value(16) - min_vi_value(16)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_AVGVI18.Text = Format(((all_vi_value(17) - max_vi_value(17) - min_vi_value(17)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_AVGVI19.Text = Format(((all_vi_value(18) - max_vi_value(18) - min_vi_value(18)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_AVGVI20.Text = Format(((all_vi_value(19) - max_vi_value(19) - min_vi_value(19)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBoX_AVGVI21.Text = Format(((all_vi_value(20) - max_vi_value(20) - min_vi_value(20)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_AVGVI22.Text = Format(((all_vi_value(21) - max_vi_value(21) - min_vi_value(21)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_AVGVI23.Text = Format(((all_vi_value(22) - max_vi_value(22) - min_vi_value(22)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
+                TextBox_AVGVI24.Text = Format(((all_vi_value(23) - max_vi_value(23) - min_vi_value(23)) / (calt_all_count - 3)) * Val(TextBox_vrange.Text) / vi_range, "")
 
 
                 ' These start values set the bounds for the next cycle. max_vi_value starts at 0
