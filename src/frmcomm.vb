@@ -422,11 +422,13 @@ errhand:
         RecvBytes = SerialPort1.BytesToRead
 
         ' The expected reply to the 18-register read is at least 41 bytes: address, function and
-        ' byte count (3), data (36) and CRC (2). Anything shorter is not read here.
+        ' byte count (3), data (36) and CRC (2). Anything shorter (an exception reply, or a reply
+        ' cut off) is read and dropped, so its bytes do not join the next address's reply.
+        ReDim ReceivedBuf(RecvBytes - 1)
         If RecvBytes <= 40 Then
+            SerialPort1.Read(ReceivedBuf, 0, RecvBytes)
             Exit Sub
         End If
-        ReDim ReceivedBuf(RecvBytes - 1)
 
 
         SerialPort1.Read(ReceivedBuf, 0, RecvBytes)
