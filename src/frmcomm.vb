@@ -475,9 +475,10 @@ errhand:
             flay_hardware_interface_error = 1
 
             flay_receive_byte = 0
-            ' Controls may only be touched on the UI thread. Invoke marshals the call and blocks
-            ' this thread until ShowRecieveData returns.
-            Me.TextBoxRecieve.Invoke(RecieveRefresh, StrBuf)
+            ' Controls may only be touched on the UI thread. BeginInvoke queues the call there and
+            ' returns at once: a Close of the port on the UI thread waits for this handler, so
+            ' waiting here for the UI thread would hang both.
+            Me.TextBoxRecieve.BeginInvoke(RecieveRefresh, StrBuf)
 
         End If
 
