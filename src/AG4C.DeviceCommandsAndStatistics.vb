@@ -232,7 +232,6 @@ Partial Public Class AG4C
         Dim send_data(5) As Byte
         Dim tmp_value(3) As Double
         On Error GoTo Err
-        PF_ALL = 5000
         If PF_ALL > 4500 And PF_ALL < 5500 Then
             send_data(0) = select_addr_value
             ' Phase calibration frame: function 206, sub-code 203 and three zero bytes.

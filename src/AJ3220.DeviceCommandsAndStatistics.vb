@@ -223,7 +223,6 @@ Partial Public Class AJ3220
         On Error GoTo label1
         Dim crc16_return As Integer
         Dim crc16_data_one(0 To 5) As Byte
-        PF_ALL = 5000
         If (PF_ALL > 4900 And PF_ALL < 5100) Then
             crc16_data_one(0) = select_addr_value
             ' Frame layout: address, &H5A, command byte, three parameter bytes, then two checksum

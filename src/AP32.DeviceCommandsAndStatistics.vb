@@ -230,7 +230,6 @@ Partial Public Class AP32
         ' Any error in this sub jumps to errexit and ends it with a message and no frame sent. Writing
         ' while the serial port is not open is one such error.
         On Error GoTo errexit
-        PF_ALL = 5000
         If PF_ALL > 4900 And PF_ALL < 5100 Then
             ADDR_TO_SEND(0) = select_addr_value
             ADDR_TO_SEND(1) = &H5A

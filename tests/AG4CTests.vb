@@ -63,4 +63,39 @@ Public Class AG4CTests
                             End Sub)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub PhaseCalibrationIsSentOnlyAtPowerFactorHalf()
+        Ui.Run(Sub()
+                   Ui.Find(1)
+                   flay_clat_static = False
+                   Try
+                       Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
+                                Sub(form)
+                                    Dim screen = DirectCast(form, AG4C)
+                                    ' Register 14 is PF_ALL: first 0.867, where phase calibration is refused.
+                                    Assert.True(Ui.WaitFor(Function() screen.TextBox_PF.Text = "0.867", 3000), "no reading shown")
+                                    screen.Button1.PerformClick()
+                                    Ui.Messages.Clear()
+                                    screen.Button_phase.PerformClick()
+                                    Assert.Equal("请确保相位校准在60°,0.5L", Ui.Messages.Single())
+                                    Ui.Idle(200)
+                                    SyncLock Ui.Device.Requests
+                                        Assert.DoesNotContain(Ui.Device.Requests, Function(r) r.StartsWith("01 CE CB "))
+                                    End SyncLock
+
+                                    ' Back to readings at PF 0.5, then again into debug mode.
+                                    Ui.Device.Registers(1)(14) = 5000
+                                    screen.Button1.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() screen.TextBox_PF.Text = "0.500", 2000))
+                                    screen.Button1.PerformClick()
+                                    screen.Button_phase.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() screen.TextBoxRecieve.Text.Contains("01 CE CB 00 00 00 "), 1000), "calibration echo not shown")
+                                End Sub)
+                   Finally
+                       flay_clat_static = True
+                       Ui.Device.Registers(1)(14) = 8667
+                   End Try
+               End Sub)
+    End Sub
 End Class

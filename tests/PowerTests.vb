@@ -130,6 +130,26 @@ Public Class PowerTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Ap32AndAj3220RefusePhaseCalibrationAwayFromPowerFactorHalf()
+        ' AP32 (module 10) reads PF 0.866 and AJ3220 (module 12) 0.906: phase calibration is refused on both.
+        For Each address As Integer In {10, 12}
+            Dim frame As String = address.ToString("X2") & " 5A CB "
+            Open(address, True, Sub(form)
+                                    Dim pf As TextBox = DirectCast(form.Controls.Find("TextBox_PF", True).Single(), TextBox)
+                                    Assert.True(Ui.WaitFor(Function() pf.Text = If(address = 10, "0.866", "0.906"), 3000), "PF = " & pf.Text)
+                                    DirectCast(form.Controls.Find("Button1", True).Single(), Button).PerformClick()
+                                    Ui.Messages.Clear()
+                                    DirectCast(form.Controls.Find("Button_phase", True).Single(), Button).PerformClick()
+                                    Assert.Equal("请确保相位校准在60°或者0.5L", Ui.Messages.Single())
+                                    Ui.Idle(200)
+                                    SyncLock Ui.Device.Requests
+                                        Assert.DoesNotContain(Ui.Device.Requests, Function(r) r.StartsWith(frame))
+                                    End SyncLock
+                                End Sub)
+        Next
+    End Sub
+
     ''' <summary>
     ''' Searches the address and opens its screen from the selected row. unlocked: the test lifts the
     ''' user lock first, as a developer would, so Load keeps Button1 (产品调试、检验).
