@@ -465,7 +465,8 @@ Err:
         Dim cuont As Integer
         On Error GoTo Err
         Call TimeDelay(autosend_time)
-        ' Timer1 stays off from here until the write below has gone out.
+        ' Timer1 stays off from here until the write below has gone out, or until Err, which
+        ' turns it back on in reading mode.
         Timer1.Enabled = False
         TextBoxRecieve.Text = ""
         send_mima_progarm()
@@ -486,6 +487,7 @@ Err:
         Timer1.Enabled = True
         Exit Sub
 Err:
+        If flay_receive_static = 0 Then Timer1.Enabled = True
     End Sub
 
     '电流清道(1-8)

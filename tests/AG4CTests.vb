@@ -65,6 +65,22 @@ Public Class AG4CTests
     End Sub
 
     <Fact>
+    Public Sub ZeroMaskCancelledInReadingModeLetsPollingResume()
+        Ui.Run(Sub()
+                   Ui.Find(1)
+                   Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
+                            Sub(form)
+                                Dim screen = DirectCast(form, AG4C)
+                                Assert.True(Ui.WaitFor(Function() screen.TextBox_VA.Text = "220.00", 3000), "no reading shown")
+                                Ui.AnswerInputBox(Nothing)
+                                screen.Button_CUT_ZERO.PerformClick()
+                                Dim received As Integer = CInt(screen.TextBox_receive_count.Text)
+                                Assert.True(Ui.WaitFor(Function() CInt(screen.TextBox_receive_count.Text) > received, 3000), "polling did not resume")
+                            End Sub)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PhaseCalibrationIsSentOnlyAtPowerFactorHalf()
         Ui.Run(Sub()
                    Ui.Find(1)
