@@ -38,6 +38,7 @@ ERR_PROC:
     End Sub
 
     Private Sub Button_IP_INIT_Click(sender As Object, e As EventArgs) Handles Button_IP_INIT.Click '进入防读卡
+        On Error GoTo ERR_PROC
         ' This call swallows its own errors, so the frame below is still sent a second later even
         ' if that one failed.
         send_mima_progarm22()
@@ -55,6 +56,7 @@ ERR_PROC:
         k1(6) = crc Mod 256
         k1(7) = crc \ 256
         SerialPort1.Write(k1, 0, 8)
+ERR_PROC:
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click    '重初始化

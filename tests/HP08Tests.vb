@@ -109,6 +109,22 @@ Public Class HP08Tests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub IpInitOnAClosedPortKeepsTheScreen()
+        Ui.Run(Sub()
+                   Ui.Find(7)
+                   Ui.Modal(Sub() Ui.Forms.frmmain.receive_produce_name(),
+                            Sub(form)
+                                Dim screen = DirectCast(form, HP08)
+                                ' The designer hides the button; the test shows it to click it.
+                                screen.Button_IP_INIT.Visible = True
+                                screen.SerialPort1.Close()
+                                screen.Button_IP_INIT.PerformClick()
+                                Assert.True(screen.Visible)
+                            End Sub)
+               End Sub)
+    End Sub
+
     Private Shared Function Requests() As String()
         SyncLock Ui.Device.Requests
             Return Ui.Device.Requests.ToArray()
