@@ -359,11 +359,8 @@ cmderr_handle:
         Exit Sub
 cmderr_handle:
     End Sub
-    ''' <summary>
-    ''' Unlike the other senders, this one has no error handler, so a write failure here is raised
-    ''' to the caller.
-    ''' </summary>
     Private Sub Button_IP_INIT_Click(sender As Object, e As EventArgs) Handles Button_IP_INIT.Click
+        On Error GoTo cmderr_handle
         Dim crc_value As Integer
 
         ' send_mima_progarm22 has its own handler that swallows errors, so the second frame is
@@ -390,6 +387,7 @@ cmderr_handle:
 
         SerialPort1.Write(sendbuf, 0, 8)
 
+cmderr_handle:
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click

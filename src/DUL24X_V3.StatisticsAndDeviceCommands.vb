@@ -780,6 +780,7 @@ fenveza:
     End Sub
 
     Private Sub Button_IP_INIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_IP_INIT.Click
+        On Error GoTo fenveza
         '算法解密
         Dim i As Integer
         ' This frame must go out before the &HD7 frame, and TimeDelay(1000) separates the two.
@@ -797,10 +798,9 @@ fenveza:
         ReDim Preserve dat(7)
         dat(6) = i Mod 256
         dat(7) = i \ 256
-        ' This handler has no On Error, so a serial write failure propagates instead of being
-        ' skipped.
         SerialPort1.Write(dat, 0, 8)
 
+fenveza:
     End Sub
 
 

@@ -383,6 +383,7 @@ send_mima_end:
     End Sub
 
     Private Sub Button_IP_INIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_IP_INIT.Click
+        On Error GoTo ip_init_end
         Dim crc_value As Integer
 
         Dim tx_byte(5) As [Byte]
@@ -406,6 +407,7 @@ send_mima_end:
 
         Me.SerialPort1.Write(tx_byte, 0, 8) '//发数据
 
+ip_init_end:
     End Sub
 
     ''' <summary>

@@ -361,6 +361,7 @@ sys_err:
     End Sub
 
     Private Sub Button_IP_INIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_IP_INIT.Click
+        On Error GoTo sys_err
 
         Dim msg(5) As Byte
 
@@ -384,6 +385,7 @@ sys_err:
         msg(7) = temp \ &H100
 
         SerialPort1.Write(msg, 0, UBound(msg) + 1)
+sys_err:
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click

@@ -72,6 +72,7 @@ err:
     End Sub
 
     Private Sub Button_IP_INIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_IP_INIT.Click
+        On Error GoTo err
         Dim sendbufflen As Integer
         Dim sendbuff(5) As Byte
         ' The unlock frame must go first. It is followed by a pause before the address reset
@@ -84,13 +85,12 @@ err:
         sendbuff(3) = &H0
         sendbuff(4) = &H12
         sendbuff(5) = &H34
-        ' Unlike the other senders, this one has no error handler, so a write failure raises to
-        ' the click event.
         sendbufflen = CRC16(sendbuff, UBound(sendbuff))
         ReDim Preserve sendbuff(7)
         sendbuff(6) = sendbufflen Mod 256
         sendbuff(7) = sendbufflen \ 256
         SerialPort1.Write(sendbuff, 0, 8)
+err:
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
