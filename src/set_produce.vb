@@ -146,8 +146,8 @@ L0:
                 ' A confirmation arrived, so Timer1 is stopped before its 3000 ms tick can report
                 ' failure.
                 Timer1.Enabled=false
-                ' 0 makes ShowRecieveData show the success prompt for this confirmation.
-                flay_receive_display=0
+                ' The flag is kept: 0 makes ShowRecieveData show the success prompt, and 1 (the
+                ' reply to a model write's password frame) is shown without it.
             SerialPort1.Read(com_data, 0, i)
             CRC1=com_data(6)+com_data(7)*256
             CRC2 = CRC16(com_data, 5)             '对前6个数据CRC校验

@@ -98,6 +98,38 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub SettingsWriteTheModelAfterThePassword()
+        Ui.Run(Sub()
+                   Ui.Find(14)
+                   Ui.Messages.Clear()
+                   flay_clat_static = False
+                   Dim table() As Integer = Ui.Device.Registers(14)
+                   Dim saved() As Integer = {table(9), table(&H55), table(&H56)}
+                   Try
+                       Ui.Modal(Sub() Ui.Forms.frmmain.ToolStripButton2.PerformClick(),
+                                Sub(form)
+                                    Dim screen = DirectCast(form, set_produce)
+                                    screen.TabControl1.SelectedIndex = 2
+                                    Assert.True(screen.RadioButton_4.Checked)
+                                    screen.RadioButton_8.Checked = True
+                                    screen.Button_protuce.PerformClick()
+                                    Assert.True(Ui.WaitFor(Function() Not screen.Visible, 3000), "no confirmation")
+                                End Sub)
+                       ' The password reply is taken silently; the model write's reply asks to close.
+                       Assert.Equal({"您确定要修改产品型号吗！", "产品修改参数成功！,是否关闭设置"}, Ui.Messages)
+                       Assert.Contains("0E 06 00 09 12 34 ", String.Join("|", Ui.Device.Requests))
+                       ' ZU04 becomes ZU08.
+                       Assert.Equal({AscW("Z"c) * 256 + AscW("U"c), AscW("0"c) * 256 + AscW("8"c)}, table.Skip(&H55).Take(2))
+                   Finally
+                       flay_clat_static = True
+                       table(9) = saved(0)
+                       table(&H55) = saved(1)
+                       table(&H56) = saved(2)
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NothingSelectedOpensNoScreenAndSettingsAskToSearch()
         Ui.Run(Sub()
                    Search(60, 61)
