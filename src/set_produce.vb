@@ -567,6 +567,7 @@ L0:
         Dim iCRC_number As Integer
         Dim str_send_read_time(5) As Byte
 				dim flay As Integer
+        On Error GoTo L0
         if Not TabControl1.SelectedIndex = 2 Then
             TabControl1.Height = 245
             Me.Height = 269
@@ -600,7 +601,8 @@ L0:
             TabControl1.Height = 525
             Me.Height = 525
         end if
-
+        Exit Sub
+L0:
     End Sub
 
     ''' <summary>

@@ -130,6 +130,25 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub SettingsSecondTabWithAMissingPortRaisesNothing()
+        Ui.Run(Sub()
+                   Ui.Find(14)
+                   Ui.Messages.Clear()
+                   Ui.Modal(Sub() Ui.Forms.frmmain.ToolStripButton2.PerformClick(),
+                            Sub(form)
+                                Dim screen = DirectCast(form, set_produce)
+                                ' The port named in the port dialog is gone (a USB adapter pulled out).
+                                com_partname = Ui.PortName & "-missing"
+                                Dim sent As Integer = Ui.Device.Requests.Count
+                                screen.TabControl1.SelectedIndex = 1
+                                Assert.Equal(1, screen.TabControl1.SelectedIndex)
+                                Assert.Equal(sent, Ui.Device.Requests.Count)
+                            End Sub)
+                   Assert.Empty(Ui.Messages)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NothingSelectedOpensNoScreenAndSettingsAskToSearch()
         Ui.Run(Sub()
                    Search(60, 61)
