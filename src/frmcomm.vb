@@ -425,13 +425,11 @@ errhand:
         ' byte count (3), data (36) and CRC (2). Anything shorter (an exception reply, or a reply
         ' cut off) is read and dropped, so its bytes do not join the next address's reply.
         ReDim ReceivedBuf(RecvBytes - 1)
+        SerialPort1.Read(ReceivedBuf, 0, RecvBytes)
         If RecvBytes <= 40 Then
-            SerialPort1.Read(ReceivedBuf, 0, RecvBytes)
             Exit Sub
         End If
 
-
-        SerialPort1.Read(ReceivedBuf, 0, RecvBytes)
 
         ' The CRC travels low byte first. For example, bytes &H34 then &H12 give &H1234.
         crc_value = ReceivedBuf(RecvBytes - 2) + (ReceivedBuf(RecvBytes - 1) * 256)
