@@ -3086,9 +3086,6 @@ Module Module2
                     ' apart for every type, so this uses a fixed spacing of 10 instead of min_buf.
                     ' As with Row in the negative measured branch, Int rounds the quotient down.
                     Row_col = pos_find_count_array(buffer_signal_type) + Int(Cur_col_T / 10)
-                    If (Row_col = pos_find_count_array(buffer_signal_type)) Then
-                        Row_col = Row_col - 1
-                    End If
                     If (Row_col = find_count_array(buffer_signal_type)) Then
                         Row_col = find_count_array(buffer_signal_type) - 1
                     End If
@@ -3119,11 +3116,6 @@ Module Module2
             ' rounds the quotient down, so -25 gives -3 and -5 gives -1.
             Row = pos_find_count_array(buffer_signal_type) + Int(Cur_T / 10)
 
-            ' Row never lands on the zero row here, whose segment runs upward into positive
-            ' temperatures, so -5 lies between the -10 row and the zero row.
-            If (Row = pos_find_count_array(buffer_signal_type)) Then
-                Row = Row - 1
-            End If
             ' Below the first table row, Row is held at 0. The factor then becomes negative and
             ' the first segment is extended downward.
             If (Row < 0) Then
@@ -3177,9 +3169,6 @@ Module Module2
                 Else
                     ' Same negative cold-junction row choice as in the positive branch.
                     Row_col = pos_find_count_array(buffer_signal_type) + Int(Cur_col_T / 10)
-                    If (Row_col = pos_find_count_array(buffer_signal_type)) Then
-                        Row_col = Row_col - 1
-                    End If
                     If (Row_col = find_count_array(buffer_signal_type)) Then
                         Row_col = find_count_array(buffer_signal_type) - 1
                     End If

@@ -104,7 +104,6 @@ Public Class temp_change
                 Else
                     '负温度值处理冷端温度
                     find_count = pos_find_count_array(buffer_signal_type) + Int(temp / 10)
-                    If (find_count = pos_find_count_array(buffer_signal_type)) Then find_count = find_count - 1
                     If (find_count = find_count_array(buffer_signal_type)) Then
                         '如果是查到断面上的最后1个点，直接输出
                         find_count = find_count_array(buffer_signal_type) - 1
@@ -120,10 +119,6 @@ Public Class temp_change
             '负温度值处理
             find_count = pos_find_count_array(buffer_signal_type) + Int(temp / 10)
             ' Int rounds down, so -5 lands on the segment -10..0 and -15 on -20..-10.
-            If (find_count = pos_find_count_array(buffer_signal_type)) Then
-                '如果是查到断面上的第一个点，减去1
-                find_count = find_count - 1
-            End If
             ' Temperatures below the table start are held to its first segment.
             If (find_count < 0) Then find_count = 0
             ' Below zero, index i stands for 10*i - start_temp_array/10 degrees. This is the same
@@ -151,7 +146,6 @@ Public Class temp_change
                 Else
                     '热电偶负温度冷端温度处理
                     find_count = pos_find_count_array(buffer_signal_type) + Int(temp / 10)
-                    If (find_count = pos_find_count_array(buffer_signal_type)) Then find_count = find_count - 1
                     If (find_count = find_count_array(buffer_signal_type)) Then
                         '如果是查到断面上的最后1个点，直接输出
                         find_count = find_count_array(buffer_signal_type) - 1
